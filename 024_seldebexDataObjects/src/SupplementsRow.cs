@@ -1,0 +1,792 @@
+namespace seldebex.DataObjects
+{
+/// <summary>
+/// Typed view over one C1DataRow of the Supplements table; every accessor reads or writes the
+/// wrapped row directly, so changes show up on that row and nothing is cached here.
+/// </summary>
+public class SupplementsRow
+{
+private C1.Data.C1DataRow _c1DataRow;
+/// <summary>
+/// Internal so callers outside the assembly go through Obj, which checks the table first; this
+/// constructor does no check and accepts any row, including null.
+/// </summary>
+internal SupplementsRow(C1.Data.C1DataRow row)
+{
+_c1DataRow = row;
+}
+public static SupplementsRow Obj(C1.Data.C1DataRow r)
+{
+// Returns null rather than throwing when the row is missing or belongs to another rowset, so
+// callers must test the result before using it.
+if (r == null || !r.CheckFullRowsetName("", "Supplements"))
+return null;
+return new SupplementsRow(r);
+}
+public C1.Data.C1DataRow Row
+{
+get
+{
+return _c1DataRow;
+}
+}
+public static string TableName
+{
+get
+{
+return "Supplements";
+}
+}
+/// <summary>
+/// Fields are addressed by ordinal, not by name: 0 here through 21 for Reference. The ordinals must
+/// match the column order of the Supplements table, or every accessor reads the wrong column.
+/// </summary>
+public int SupplementKey
+{
+get
+{
+// GetFieldValueNotNull is used so a null field is not cast straight to a value type; check
+// IsSupplementKeyNull first when the column may be empty.
+return (int)(_c1DataRow.GetFieldValueNotNull((int)0));
+}
+set
+{
+// Value types are boxed to object here; the cast back in the getter must use the same type, so a
+// stored int cannot be read as float or the reverse.
+_c1DataRow.SetFieldValue((int)0, (object)value);
+}
+}
+public bool IsSupplementKeyNull()
+{
+return _c1DataRow.IsFieldValueNull((int)0);
+}
+public void SetSupplementKeyNull()
+{
+_c1DataRow.SetFieldValueNull((int)0);
+}
+/// <summary>
+/// The FieldName properties return the column names as strings for code that works with columns by
+/// name; each must stay in step with the ordinal used above it.
+/// </summary>
+public static string FieldNameSupplementKey
+{
+get
+{
+return "SupplementKey";
+}
+}
+public string SupplementName
+{
+get
+{
+return (string)(_c1DataRow.GetFieldValueNotNull((int)1));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)1, (object)value);
+}
+}
+public bool IsSupplementNameNull()
+{
+return _c1DataRow.IsFieldValueNull((int)1);
+}
+public void SetSupplementNameNull()
+{
+_c1DataRow.SetFieldValueNull((int)1);
+}
+public static string FieldNameSupplementName
+{
+get
+{
+return "SupplementName";
+}
+}
+public bool SupplementActiveFlag
+{
+get
+{
+return (bool)(_c1DataRow.GetFieldValueNotNull((int)2));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)2, (object)value);
+}
+}
+public bool IsSupplementActiveFlagNull()
+{
+return _c1DataRow.IsFieldValueNull((int)2);
+}
+public void SetSupplementActiveFlagNull()
+{
+_c1DataRow.SetFieldValueNull((int)2);
+}
+public static string FieldNameSupplementActiveFlag
+{
+get
+{
+return "SupplementActiveFlag";
+}
+}
+public int ServingSizeUOMkey
+{
+get
+{
+return (int)(_c1DataRow.GetFieldValueNotNull((int)3));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)3, (object)value);
+}
+}
+public bool IsServingSizeUOMkeyNull()
+{
+return _c1DataRow.IsFieldValueNull((int)3);
+}
+public void SetServingSizeUOMkeyNull()
+{
+_c1DataRow.SetFieldValueNull((int)3);
+}
+public static string FieldNameServingSizeUOMkey
+{
+get
+{
+return "ServingSizeUOMkey";
+}
+}
+public int SupplementTypeKey
+{
+get
+{
+return (int)(_c1DataRow.GetFieldValueNotNull((int)4));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)4, (object)value);
+}
+}
+public bool IsSupplementTypeKeyNull()
+{
+return _c1DataRow.IsFieldValueNull((int)4);
+}
+public void SetSupplementTypeKeyNull()
+{
+_c1DataRow.SetFieldValueNull((int)4);
+}
+public static string FieldNameSupplementTypeKey
+{
+get
+{
+return "SupplementTypeKey";
+}
+}
+public int GlycemicIndex
+{
+get
+{
+return (int)(_c1DataRow.GetFieldValueNotNull((int)5));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)5, (object)value);
+}
+}
+public bool IsGlycemicIndexNull()
+{
+return _c1DataRow.IsFieldValueNull((int)5);
+}
+public void SetGlycemicIndexNull()
+{
+_c1DataRow.SetFieldValueNull((int)5);
+}
+public static string FieldNameGlycemicIndex
+{
+get
+{
+return "GlycemicIndex";
+}
+}
+public int ManufacturerKey
+{
+get
+{
+return (int)(_c1DataRow.GetFieldValueNotNull((int)6));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)6, (object)value);
+}
+}
+public bool IsManufacturerKeyNull()
+{
+return _c1DataRow.IsFieldValueNull((int)6);
+}
+public void SetManufacturerKeyNull()
+{
+_c1DataRow.SetFieldValueNull((int)6);
+}
+public static string FieldNameManufacturerKey
+{
+get
+{
+return "ManufacturerKey";
+}
+}
+public string SupplementCode
+{
+get
+{
+return (string)(_c1DataRow.GetFieldValueNotNull((int)7));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)7, (object)value);
+}
+}
+public bool IsSupplementCodeNull()
+{
+return _c1DataRow.IsFieldValueNull((int)7);
+}
+public void SetSupplementCodeNull()
+{
+_c1DataRow.SetFieldValueNull((int)7);
+}
+public static string FieldNameSupplementCode
+{
+get
+{
+return "SupplementCode";
+}
+}
+public int SupplementMethodKey
+{
+get
+{
+return (int)(_c1DataRow.GetFieldValueNotNull((int)8));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)8, (object)value);
+}
+}
+public bool IsSupplementMethodKeyNull()
+{
+return _c1DataRow.IsFieldValueNull((int)8);
+}
+public void SetSupplementMethodKeyNull()
+{
+_c1DataRow.SetFieldValueNull((int)8);
+}
+public static string FieldNameSupplementMethodKey
+{
+get
+{
+return "SupplementMethodKey";
+}
+}
+public int SupplementGroupKey
+{
+get
+{
+return (int)(_c1DataRow.GetFieldValueNotNull((int)9));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)9, (object)value);
+}
+}
+public bool IsSupplementGroupKeyNull()
+{
+return _c1DataRow.IsFieldValueNull((int)9);
+}
+public void SetSupplementGroupKeyNull()
+{
+_c1DataRow.SetFieldValueNull((int)9);
+}
+public static string FieldNameSupplementGroupKey
+{
+get
+{
+return "SupplementGroupKey";
+}
+}
+/// <summary>
+/// ServingSize and ServingMilligrams are unboxed as float, so the underlying column must hold
+/// System.Single values; a double in the row fails the cast.
+/// </summary>
+public float ServingSize
+{
+get
+{
+return (float)(_c1DataRow.GetFieldValueNotNull((int)10));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)10, (object)value);
+}
+}
+public bool IsServingSizeNull()
+{
+return _c1DataRow.IsFieldValueNull((int)10);
+}
+public void SetServingSizeNull()
+{
+_c1DataRow.SetFieldValueNull((int)10);
+}
+public static string FieldNameServingSize
+{
+get
+{
+return "ServingSize";
+}
+}
+public float ServingMilligrams
+{
+get
+{
+return (float)(_c1DataRow.GetFieldValueNotNull((int)11));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)11, (object)value);
+}
+}
+public bool IsServingMilligramsNull()
+{
+return _c1DataRow.IsFieldValueNull((int)11);
+}
+public void SetServingMilligramsNull()
+{
+_c1DataRow.SetFieldValueNull((int)11);
+}
+public static string FieldNameServingMilligrams
+{
+get
+{
+return "ServingMilligrams";
+}
+}
+public int ConserveMethodKey
+{
+get
+{
+return (int)(_c1DataRow.GetFieldValueNotNull((int)12));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)12, (object)value);
+}
+}
+public bool IsConserveMethodKeyNull()
+{
+return _c1DataRow.IsFieldValueNull((int)12);
+}
+public void SetConserveMethodKeyNull()
+{
+_c1DataRow.SetFieldValueNull((int)12);
+}
+public static string FieldNameConserveMethodKey
+{
+get
+{
+return "ConserveMethodKey";
+}
+}
+/// <summary>
+/// BarscanCode is stored as int, so a code longer than int range or with leading zeros cannot be
+/// kept as written.
+/// </summary>
+public int BarscanCode
+{
+get
+{
+return (int)(_c1DataRow.GetFieldValueNotNull((int)13));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)13, (object)value);
+}
+}
+public bool IsBarscanCodeNull()
+{
+return _c1DataRow.IsFieldValueNull((int)13);
+}
+public void SetBarscanCodeNull()
+{
+_c1DataRow.SetFieldValueNull((int)13);
+}
+public static string FieldNameBarscanCode
+{
+get
+{
+return "BarscanCode";
+}
+}
+public string SupplementDesc
+{
+get
+{
+return (string)(_c1DataRow.GetFieldValueNotNull((int)14));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)14, (object)value);
+}
+}
+public bool IsSupplementDescNull()
+{
+return _c1DataRow.IsFieldValueNull((int)14);
+}
+public void SetSupplementDescNull()
+{
+_c1DataRow.SetFieldValueNull((int)14);
+}
+public static string FieldNameSupplementDesc
+{
+get
+{
+return "SupplementDesc";
+}
+}
+public string RecommendedUse
+{
+get
+{
+return (string)(_c1DataRow.GetFieldValueNotNull((int)15));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)15, (object)value);
+}
+}
+public bool IsRecommendedUseNull()
+{
+return _c1DataRow.IsFieldValueNull((int)15);
+}
+public void SetRecommendedUseNull()
+{
+_c1DataRow.SetFieldValueNull((int)15);
+}
+public static string FieldNameRecommendedUse
+{
+get
+{
+return "RecommendedUse";
+}
+}
+public string Warning
+{
+get
+{
+return (string)(_c1DataRow.GetFieldValueNotNull((int)16));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)16, (object)value);
+}
+}
+public bool IsWarningNull()
+{
+return _c1DataRow.IsFieldValueNull((int)16);
+}
+public void SetWarningNull()
+{
+_c1DataRow.SetFieldValueNull((int)16);
+}
+public static string FieldNameWarning
+{
+get
+{
+return "Warning";
+}
+}
+public string Theory
+{
+get
+{
+return (string)(_c1DataRow.GetFieldValueNotNull((int)17));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)17, (object)value);
+}
+}
+public bool IsTheoryNull()
+{
+return _c1DataRow.IsFieldValueNull((int)17);
+}
+public void SetTheoryNull()
+{
+_c1DataRow.SetFieldValueNull((int)17);
+}
+public static string FieldNameTheory
+{
+get
+{
+return "Theory";
+}
+}
+public string ScientificSupport
+{
+get
+{
+return (string)(_c1DataRow.GetFieldValueNotNull((int)18));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)18, (object)value);
+}
+}
+public bool IsScientificSupportNull()
+{
+return _c1DataRow.IsFieldValueNull((int)18);
+}
+public void SetScientificSupportNull()
+{
+_c1DataRow.SetFieldValueNull((int)18);
+}
+public static string FieldNameScientificSupport
+{
+get
+{
+return "ScientificSupport";
+}
+}
+public string Safety
+{
+get
+{
+return (string)(_c1DataRow.GetFieldValueNotNull((int)19));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)19, (object)value);
+}
+}
+public bool IsSafetyNull()
+{
+return _c1DataRow.IsFieldValueNull((int)19);
+}
+public void SetSafetyNull()
+{
+_c1DataRow.SetFieldValueNull((int)19);
+}
+public static string FieldNameSafety
+{
+get
+{
+return "Safety";
+}
+}
+public string Value
+{
+get
+{
+return (string)(_c1DataRow.GetFieldValueNotNull((int)20));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)20, (object)value);
+}
+}
+public bool IsValueNull()
+{
+return _c1DataRow.IsFieldValueNull((int)20);
+}
+public void SetValueNull()
+{
+_c1DataRow.SetFieldValueNull((int)20);
+}
+public static string FieldNameValue
+{
+get
+{
+return "Value";
+}
+}
+public string Reference
+{
+get
+{
+return (string)(_c1DataRow.GetFieldValueNotNull((int)21));
+}
+set
+{
+_c1DataRow.SetFieldValue((int)21, (object)value);
+}
+}
+public bool IsReferenceNull()
+{
+return _c1DataRow.IsFieldValueNull((int)21);
+}
+public void SetReferenceNull()
+{
+_c1DataRow.SetFieldValueNull((int)21);
+}
+public static string FieldNameReference
+{
+get
+{
+return "Reference";
+}
+}
+/// <summary>
+/// Wraps each child row reached through the named relation; with no children it returns an empty
+/// array, never null.
+/// </summary>
+public ShoppingItemsRow[] GetShoppingItemsRows()
+{
+// The relation name must match the one defined in the data schema exactly, including the spaces
+// around the dash.
+C1.Data.C1DataRow[] temp = _c1DataRow.GetChildRows("Supplements - ShoppingItems");
+int length_temp = temp.Length;
+// Length is never negative, so the uint casts here and in the loop step do not change the values
+// in practice.
+ShoppingItemsRow[] ret = new ShoppingItemsRow[(uint)length_temp];
+for (int i = 0; i < length_temp; i = (int)((uint)i + 1))
+{
+ret[i] = new ShoppingItemsRow(temp[i]);
+}
+return ret;
+}
+/// <summary>
+/// The triple underscore in this name stands for the " - " in the relation name it returns.
+/// </summary>
+public static string RelationNameSupplements___ShoppingItems
+{
+get
+{
+return "Supplements - ShoppingItems";
+}
+}
+public SupplementClaimsRow[] GetSupplementClaimsRows()
+{
+C1.Data.C1DataRow[] temp = _c1DataRow.GetChildRows("Supplements - SupplementClaims");
+int length_temp = temp.Length;
+SupplementClaimsRow[] ret = new SupplementClaimsRow[(uint)length_temp];
+for (int i = 0; i < length_temp; i = (int)((uint)i + 1))
+{
+ret[i] = new SupplementClaimsRow(temp[i]);
+}
+return ret;
+}
+public static string RelationNameSupplements___SupplementClaims
+{
+get
+{
+return "Supplements - SupplementClaims";
+}
+}
+public SupplementFactsRow[] GetSupplementFactsRows()
+{
+C1.Data.C1DataRow[] temp = _c1DataRow.GetChildRows("Supplements - SupplementFacts");
+int length_temp = temp.Length;
+SupplementFactsRow[] ret = new SupplementFactsRow[(uint)length_temp];
+for (int i = 0; i < length_temp; i = (int)((uint)i + 1))
+{
+ret[i] = new SupplementFactsRow(temp[i]);
+}
+return ret;
+}
+public static string RelationNameSupplements___SupplementFacts
+{
+get
+{
+return "Supplements - SupplementFacts";
+}
+}
+public SupplementImagesRow[] GetSupplementImagesRows()
+{
+C1.Data.C1DataRow[] temp = _c1DataRow.GetChildRows("Supplements - SupplementImages");
+int length_temp = temp.Length;
+SupplementImagesRow[] ret = new SupplementImagesRow[(uint)length_temp];
+for (int i = 0; i < length_temp; i = (int)((uint)i + 1))
+{
+ret[i] = new SupplementImagesRow(temp[i]);
+}
+return ret;
+}
+public static string RelationNameSupplements___SupplementImages
+{
+get
+{
+return "Supplements - SupplementImages";
+}
+}
+public SupplementIngredientsRow[] GetSupplementIngredientsRows()
+{
+C1.Data.C1DataRow[] temp = _c1DataRow.GetChildRows("Supplements - SupplementIngredients");
+int length_temp = temp.Length;
+SupplementIngredientsRow[] ret = new SupplementIngredientsRow[(uint)length_temp];
+for (int i = 0; i < length_temp; i = (int)((uint)i + 1))
+{
+ret[i] = new SupplementIngredientsRow(temp[i]);
+}
+return ret;
+}
+public static string RelationNameSupplements___SupplementIngredients
+{
+get
+{
+return "Supplements - SupplementIngredients";
+}
+}
+/// <summary>
+/// Same pattern as the other child getters; the result holds the plan entries that point at this
+/// supplement.
+/// </summary>
+public SupplementPlanSupRow[] GetSupplementPlanSupRows()
+{
+C1.Data.C1DataRow[] temp = _c1DataRow.GetChildRows("Supplements - SupplementPlanSup");
+int length_temp = temp.Length;
+SupplementPlanSupRow[] ret = new SupplementPlanSupRow[(uint)length_temp];
+for (int i = 0; i < length_temp; i = (int)((uint)i + 1))
+{
+ret[i] = new SupplementPlanSupRow(temp[i]);
+}
+return ret;
+}
+public static string RelationNameSupplements___SupplementPlanSup
+{
+get
+{
+return "Supplements - SupplementPlanSup";
+}
+}
+public SupplementPurposesRow[] GetSupplementPurposesRows()
+{
+C1.Data.C1DataRow[] temp = _c1DataRow.GetChildRows("Supplements - SupplementPurposes");
+int length_temp = temp.Length;
+SupplementPurposesRow[] ret = new SupplementPurposesRow[(uint)length_temp];
+for (int i = 0; i < length_temp; i = (int)((uint)i + 1))
+{
+ret[i] = new SupplementPurposesRow(temp[i]);
+}
+return ret;
+}
+public static string RelationNameSupplements___SupplementPurposes
+{
+get
+{
+return "Supplements - SupplementPurposes";
+}
+}
+public SupplementRelationsRow[] GetSupplementRelationsRows()
+{
+C1.Data.C1DataRow[] temp = _c1DataRow.GetChildRows("Supplements - SupplementRelations");
+int length_temp = temp.Length;
+SupplementRelationsRow[] ret = new SupplementRelationsRow[(uint)length_temp];
+for (int i = 0; i < length_temp; i = (int)((uint)i + 1))
+{
+ret[i] = new SupplementRelationsRow(temp[i]);
+}
+return ret;
+}
+public static string RelationNameSupplements___SupplementRelations
+{
+get
+{
+return "Supplements - SupplementRelations";
+}
+}
+}
+}

@@ -1,0 +1,3 @@
+Public Class InstallerPlaceholder
+
+End Class

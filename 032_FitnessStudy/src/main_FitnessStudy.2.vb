@@ -1,0 +1,4 @@
+Partial Public Class main_FitnessStudy
+    Inherits System.Windows.Forms.Form
+
+End Class
