@@ -1,4 +1,4 @@
-// Stand-in for ComponentOne's localizer: returns the English text it is given.
+// Stand-in for the C1 components' localizer: returns the English text it is given.
 namespace C1.Util.Localization
 {
     public static class C1Localizer

@@ -1,4 +1,4 @@
-// Stand-in for ComponentOne's licence provider: it never grants a licence.
+// Stand-in for the C1 components' licence provider: it never grants a licence.
 using System;
 using System.ComponentModel;
 
