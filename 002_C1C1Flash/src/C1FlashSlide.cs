@@ -742,7 +742,7 @@ namespace C1.C1Flash
 				return null;
 			}
 
-			return CreateNavigatorButton(m_imageIndex, ButtonType.First, new Rectangle(m_firstButton.Location, m_firstButton.Size));
+			return CreateNavigatorButton(ImageIndex, ButtonType.First, new Rectangle(m_firstButton.Location, m_firstButton.Size));
 		}
 
 		/// <summary>
@@ -757,7 +757,7 @@ namespace C1.C1Flash
 				return null;
 			}
 
-			return CreateNavigatorButton(m_imageIndex, ButtonType.Back, new Rectangle(m_prevButton.Location, m_prevButton.Size));
+			return CreateNavigatorButton(ImageIndex, ButtonType.Back, new Rectangle(m_prevButton.Location, m_prevButton.Size));
 		}
 
 		/// <summary>
@@ -772,7 +772,7 @@ namespace C1.C1Flash
 				return null;
 			}
 
-			return CreateNavigatorButton(m_imageIndex, ButtonType.Next, new Rectangle(m_nextButton.Location, m_nextButton.Size)); 
+			return CreateNavigatorButton(ImageIndex, ButtonType.Next, new Rectangle(m_nextButton.Location, m_nextButton.Size)); 
 		}
 
 		/// <summary>
@@ -787,7 +787,7 @@ namespace C1.C1Flash
 				return null;
 			}
 			
-			return CreateNavigatorButton(m_imageIndex, ButtonType.Last, new Rectangle(m_lastButton.Location, m_lastButton.Size));
+			return CreateNavigatorButton(ImageIndex, ButtonType.Last, new Rectangle(m_lastButton.Location, m_lastButton.Size));
 		}
 
 		/// <summary>
@@ -850,8 +850,8 @@ namespace C1.C1Flash
 
 			Rectangle bounds = new Rectangle(pageNumber.Location, pageNumber.Size);
 			SolidBrush bgColor = new SolidBrush(pageNumber.ForeColor);
-			// The number shown is the zero-based page index, so the first page shows 0.
-			FEditText text = FPage.CreateFEditText(index.ToString(), pageNumber.Font, bgColor, bounds, true, StringFormat.GenericDefault);
+			// The number shown counts from 1, so the first page (index 0) shows 1.
+			FEditText text = FPage.CreateFEditText((index + 1).ToString(), pageNumber.Font, bgColor, bounds, true, StringFormat.GenericDefault);
 			bgColor.Dispose();
 
 			return text;

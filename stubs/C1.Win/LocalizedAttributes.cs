@@ -29,7 +29,9 @@ namespace C1.Util.Localization
 
         private static void LocalizeControl(Control control)
         {
-            control.Text = S(control.Text);
+            string text = S(control.Text);
+            if (text != control.Text)
+                control.Text = text;
             foreach (Control child in control.Controls)
                 LocalizeControl(child);
         }
