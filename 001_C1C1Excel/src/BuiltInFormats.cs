@@ -19,6 +19,34 @@ namespace C1.C1Excel
         static DateTime _minJpDate;
         static Calendar _jpCalendar;
 
+        // The built-in number formats of the file format (index: format code) and the Japanese eras
+        // (Meiji, Taisho, Showa, Heisei, Reiwa) by full name, short name and letter.
+        static BuiltInFormats()
+        {
+            string[] formats = {
+                "General", "0", "0.00", "#,##0", "#,##0.00",
+                "\"$\"#,##0_);(\"$\"#,##0)", "\"$\"#,##0_);[Red](\"$\"#,##0)",
+                "\"$\"#,##0.00_);(\"$\"#,##0.00)", "\"$\"#,##0.00_);[Red](\"$\"#,##0.00)",
+                "0%", "0.00%", "0.00E+00", "# ?/?", "# ??/??", "m/d/yy", "d-mmm-yy", "d-mmm", "mmm-yy",
+                "h:mm AM/PM", "h:mm:ss AM/PM", "h:mm", "h:mm:ss", "m/d/yy h:mm" };
+            string[] formats37 = {
+                "#,##0_);(#,##0)", "#,##0_);[Red](#,##0)", "#,##0.00_);(#,##0.00)", "#,##0.00_);[Red](#,##0.00)",
+                "_(* #,##0_);_(* (#,##0);_(* \"-\"_);_(@_)", "_(\"$\"* #,##0_);_(\"$\"* (#,##0);_(\"$\"* \"-\"_);_(@_)",
+                "_(* #,##0.00_);_(* (#,##0.00);_(* \"-\"??_);_(@_)",
+                "_(\"$\"* #,##0.00_);_(\"$\"* (#,##0.00);_(\"$\"* \"-\"??_);_(@_)",
+                "mm:ss", "[h]:mm:ss", "mm:ss.0", "##0.0E+0", "@" };
+            _formats = new Hashtable();
+            for (int i = 0; i < formats.Length; i++)
+                _formats[(short)i] = formats[i];
+            for (int i = 0; i < formats37.Length; i++)
+                _formats[(short)(37 + i)] = formats37[i];
+
+            _htEraGgg = new string[] { "\u660E\u6CBB", "\u5927\u6B63", "\u662D\u548C", "\u5E73\u6210", "\u4EE4\u548C" };
+            _htEraGg = new string[] { "\u660E", "\u5927", "\u662D", "\u5E73", "\u4EE4" };
+            _htEraG = new string[] { "M", "T", "S", "H", "R" };
+            _minJpDate = new JapaneseCalendar().MinSupportedDateTime;
+        }
+
         internal static IDictionary GetFormats()
         {
             return _formats;

@@ -1015,7 +1015,7 @@ namespace C1.C1Excel {
                 record.Close();
             }
             record.Open(BiffCode.DEFCOLWIDTH);
-            record.Write((this._defColWidth / 256));
+            record.Write(((ushort)(this._defColWidth / 256)));
             record.Close();
             record.Open(BiffCode.STANDARDWIDTH);
             record.Write(this._defColWidth);
