@@ -1,5 +1,4 @@
 namespace garrelor.DataObjects {
-using C1.DataObjects;
 using System.Windows;
 
 	    /// <summary>

@@ -1,6 +1,7 @@
 // Stand-in for the C1 components' licence provider: it never grants a licence.
 using System;
 using System.ComponentModel;
+using System.Windows.Forms;
 
 namespace C1.Win
 {
@@ -17,6 +18,13 @@ namespace C1.Win
         public static void Validate(Type type, object instance)
         {
             new ProviderInfo().GetLicense(LicenseManager.CurrentContext, type, instance, true);
+        }
+
+        // Shows the component's name and version, and that no licence is installed.
+        public static void ShowAboutBox(object instance)
+        {
+            Type type = instance.GetType();
+            MessageBox.Show(type.FullName + " " + type.Assembly.GetName().Version + "\nNo licence is installed.", "About " + type.Name);
         }
     }
 }

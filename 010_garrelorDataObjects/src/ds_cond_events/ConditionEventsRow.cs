@@ -1,7 +1,6 @@
 using System;
 using System.Xml.Serialization;
 using C1.Data;
-using C1.Win.C1TrueDBGrid;
 namespace garrelor.DataObjects.ds_cond_events {
 	/// <summary>
 	/// Typed view over a ConditionEvents row. It is the parent of three child rowsets and a child

@@ -1,6 +1,5 @@
 using System.Xml.Serialization;
 using C1.Data;
-using C1.Win.C1TrueDBGrid;
 namespace garrelor.DataObjects.ds_cond_plan {
 	/// <summary>
 	/// Typed view over one row of the CondPlan_UOMclass rowset. It holds only a reference to the

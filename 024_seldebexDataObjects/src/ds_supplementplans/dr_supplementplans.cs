@@ -4,7 +4,6 @@ using C1.Data;
 using System.Runtime.Serialization.Formatters.Soap;
 using System.Runtime.Serialization.Formatters.Binary;
 using System.Runtime.Remoting.Messaging;
-using BLLBase.RowSupport;
 
 namespace seldebex.DataObjects.ds_supplementplans {
 #region Rowset Wrapper Classes
