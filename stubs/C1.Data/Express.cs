@@ -189,12 +189,13 @@ namespace C1.Data
             }
         }
 
-        // The fields of the rows the command gives.
+        // The fields of the rows the command gives (not the key columns a provider adds to describe them).
         public static List<Field> ReadFields(DbCommand command)
         {
             using (command)
             using (DbDataReader reader = command.ExecuteReader(CommandBehavior.KeyInfo | CommandBehavior.SchemaOnly))
                 return reader.GetSchemaTable().Rows.Cast<DataRow>()
+                    .Where(c => !(c.Table.Columns.Contains("IsHidden") && c["IsHidden"] as bool? == true))
                     .Select(c => new Field((string)c["ColumnName"], (Type)c["DataType"], c["IsKey"] as bool? == true)).ToList();
         }
     }
@@ -390,9 +391,13 @@ namespace C1.Data
             DataSetDef def = _schema.DataSetDefs[DataSetDefName];
             Relations.Clear();
             Tables.Clear();
-            foreach (TableView view in def.TableViews)
-                AddTable(view.Name, view.Fields);
-            foreach (Relation relation in def.Relations)
+            if (def == null)
+                foreach (Table table in _schema.Tables)
+                    AddTable(table.Name, table.Fields);
+            else
+                foreach (TableView view in def.TableViews)
+                    AddTable(view.Name, view.Fields);
+            foreach (Relation relation in def == null ? _schema.Relations : def.Relations)
             {
                 DataTable parent = Tables[relation.ParentTable], child = Tables[relation.ChildTable];
                 if (parent != null && child != null)
