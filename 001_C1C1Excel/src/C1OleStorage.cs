@@ -6,7 +6,7 @@ namespace C1.C1Excel
     using OpenMcdf;
 
     // A compound (OLE structured storage) file, handled by OpenMcdf. A file that is not a compound file, or that lacks
-    // the stream asked for, raises COMException STG_E_FILENOTFOUND, as the system storage does.
+    // the stream asked for, raises COMException STG_E_FILENOTFOUND, which the book reports as an invalid file format.
     internal class C1OleStorage : IDisposable
     {
         const int STG_E_FILENOTFOUND = unchecked((int)0x80030002);

@@ -12,10 +12,6 @@ namespace C1.C1Excel
         string _hyperlink;
         internal int _ixfe;
 
-        public XLCell()
-        {
-        }
-
         public object Value
         {
             get { return _value; }
@@ -318,12 +314,10 @@ namespace C1.C1Excel
 
     public class XLCellRangeCollection : IEnumerable
     {
-        XLSheet _sheet;
         ArrayList _list = new ArrayList();
 
         internal XLCellRangeCollection(XLSheet sheet)
         {
-            _sheet = sheet;
         }
 
         public int Count

@@ -2,8 +2,8 @@ namespace C1.C1Excel
 {
     using System;
 
-    // How a sheet is printed: margins (inches), header and footer, centering, headings and grid lines, and the page
-    // setup (paper, orientation, scale).
+    // How a sheet is printed: headings and grid lines; the margins, header and footer, centering and page setup
+    // (paper, orientation, scale) read from a file are written back unchanged.
     public class XLPrintSettings
     {
         bool _printHeaders, _printGridlines, _centerHorizontal, _centerVertical;
@@ -28,41 +28,6 @@ namespace C1.C1Excel
 
         public bool PrintHeaders { get { return _printHeaders; } set { _printHeaders = value; } }
         public bool PrintGridlines { get { return _printGridlines; } set { _printGridlines = value; } }
-        public bool CenterHorizontal { get { return _centerHorizontal; } set { _centerHorizontal = value; } }
-        public bool CenterVertical { get { return _centerVertical; } set { _centerVertical = value; } }
-        public double MarginLeft { get { return _marginLeft; } set { _marginLeft = value; } }
-        public double MarginRight { get { return _marginRight; } set { _marginRight = value; } }
-        public double MarginTop { get { return _marginTop; } set { _marginTop = value; } }
-        public double MarginBottom { get { return _marginBottom; } set { _marginBottom = value; } }
-        public string Header { get { return _header; } set { _header = value; } }
-        public string Footer { get { return _footer; } set { _footer = value; } }
-
-        // Paper size code of the file format (1 letter, 9 A4, ...).
-        public int PaperKind
-        {
-            get { return BitConverter.ToUInt16(_setup, 0); }
-            set { SetSetup(0, value); }
-        }
-
-        // Print scale in percent.
-        public int ScalingFactor
-        {
-            get { return BitConverter.ToUInt16(_setup, 2); }
-            set { SetSetup(2, value); }
-        }
-
-        public bool Landscape
-        {
-            get { return (_setup[10] & 0x02) == 0; }
-            set { SetSetup(10, value ? _setup[10] & ~0x02 : _setup[10] | 0x02); }
-        }
-
-        // Setting a page-setup value marks the setup as valid (clears "no printer settings").
-        void SetSetup(int offset, int value)
-        {
-            Array.Copy(BitConverter.GetBytes((ushort)value), 0, _setup, offset, 2);
-            _setup[10] &= unchecked((byte)~0x04);
-        }
 
         public XLPrintSettings Clone()
         {

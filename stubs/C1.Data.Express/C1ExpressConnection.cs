@@ -74,7 +74,6 @@ namespace C1.Data.Express
         internal void RefreshDataSet()
         {
             _dataSet.RefreshDiagramSession();
-            _dataSet.AttachDataTableSources();
         }
 
         internal void GetChildRows(C1DataRow row, ref ArrayList list, string relationName)
@@ -139,7 +138,7 @@ namespace C1.Data.Express
         public string SerializedSchemaXML
         {
             get { return _schema.ToXml(); }
-            set { SerializedSchema = Schema.FromExpressXml(value); }
+            set { SerializedSchema = Schema.FromXml(value); }
         }
 
         // Takes the tables, relations and first data set of a loaded schema.

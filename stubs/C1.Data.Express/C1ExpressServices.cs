@@ -21,10 +21,7 @@ namespace C1.Data.Express.InternalImpl
                 view.Table = table;
                 expressTable.SchemaTableName = table.Name;
             }
-            List<Field> kept = view.Table == null ? new List<Field>()
-                : view.Fields.Select(f => view.Table.Fields[f.Name]).Where(f => f != null).ToList();
-            view.Fields.Clear();
-            view.Fields.AddRange(kept);
+            CopyTableView(view, view);
         }
 
         // Gives the table's view every field of its table.

@@ -26,9 +26,10 @@ namespace C1.Data.Express
             };
         }
 
-        private C1ExpressTable ExpressTableOf(DataTable table)
+        // The express table whose view is the table `tableName`.
+        private C1ExpressTable ExpressTableOf(string tableName)
         {
-            return _connection.ExpressTablesArray.Cast<C1ExpressTable>().FirstOrDefault(t => t.TableView != null && t.TableView.Name == table.TableName);
+            return _connection.ExpressTablesArray.Cast<C1ExpressTable>().FirstOrDefault(t => t.TableView != null && t.TableView.Name == tableName);
         }
 
         // Read-only tables refuse changes; every change made outside a fill is written back at once.
@@ -58,7 +59,7 @@ namespace C1.Data.Express
 
         private void CheckWritable(DataTable table)
         {
-            C1ExpressTable expressTable = ExpressTableOf(table);
+            C1ExpressTable expressTable = ExpressTableOf(table.TableName);
             TableView view = expressTable == null ? null : expressTable.TableView;
             if (view != null && (view.ReadOnly || (view.Table != null && view.Table.ReadOnly)))
                 throw new ReadOnlyException("The table " + table.TableName + " is read-only.");
@@ -81,7 +82,7 @@ namespace C1.Data.Express
         protected override void OnListRequested(string tableName)
         {
             DataTable table = Tables[tableName];
-            C1ExpressTable expressTable = _connection.ExpressTablesArray.Cast<C1ExpressTable>().FirstOrDefault(t => t.TableViewName == tableName);
+            C1ExpressTable expressTable = ExpressTableOf(tableName);
             if (_connection.FillOnRequest && !_connection.Initializing && expressTable != null && (table == null || !table.ExtendedProperties.ContainsKey(FilledKey)))
                 FillTable(expressTable);
         }
@@ -126,7 +127,7 @@ namespace C1.Data.Express
         // The SELECT of the view's fields from its database table or its SELECT, with the fill's conditions on this view and its sort.
         private static string GenerateSql(C1ExpressTable expressTable, TableView view, DbTable dbTable, FilterConditions filter)
         {
-            ExpressGenerateSqlEventArgs e = new ExpressGenerateSqlEventArgs(view);
+            ExpressGenerateSqlEventArgs e = new ExpressGenerateSqlEventArgs();
             expressTable.OnBeforeGenerateSql(e);
             if (e.Sql == null && ((IExpressTable)expressTable).CommandType == CommandTypeEnum.StoredProcedure)
                 e.Sql = dbTable.SelectCommandText;
@@ -147,7 +148,7 @@ namespace C1.Data.Express
         // Writes one added, changed or deleted row to the database (commands made by the provider from the table's key).
         private void WriteRow(DataRow row)
         {
-            C1ExpressTable expressTable = ExpressTableOf(row.Table);
+            C1ExpressTable expressTable = ExpressTableOf(row.Table.TableName);
             DbTable dbTable = expressTable == null ? null : expressTable.TableView.Table as DbTable;
             if (dbTable == null)
                 return;

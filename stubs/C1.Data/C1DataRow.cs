@@ -1,4 +1,4 @@
-// Stand-in for the DataObjects row: wraps one row of a C1DataSet table for the typed row classes.
+// Stand-in for the C1 data runtime's row: wraps one row of a C1DataSet table for the typed row classes.
 using System;
 using System.Data;
 using System.Linq;
@@ -12,7 +12,7 @@ namespace C1.Data
             DataRow = row;
         }
 
-        public DataRow DataRow { get; private set; }
+        private DataRow DataRow { get; }
 
         public object this[int index]
         {

@@ -1,4 +1,4 @@
-// Stand-in for the DataObjects data set: one DataTable per rowset of a schema data set, filled and updated through ADO.NET.
+// Stand-in for the C1 data runtime's data set: one DataTable per rowset of a schema data set, filled and updated through ADO.NET.
 using System;
 using System.Collections.Generic;
 using System.Configuration;
@@ -20,33 +20,12 @@ namespace C1.Data
         public C1DataSet(C1SchemaDef schemaDef, string dataSetName)
         {
             _schema = schemaDef.SerializedSchema;
+            if (dataSetName.Length > 0 && _schema.DataSetDefs[dataSetName] == null)
+                throw new ArgumentException("The schema has no data set " + dataSetName + ".", "dataSetName");
             ExtendedProperties[DataSetDefKey] = dataSetName;
             if (dataSetName.Length > 0)
                 DataSetName = dataSetName;
-            IEnumerable<Relation> relations;
-            if (dataSetName.Length == 0)
-            {
-                foreach (Table table in _schema.Tables)
-                    AddTable(table.Name, table.Fields);
-                relations = _schema.Relations;
-            }
-            else
-            {
-                DataSetDef def = _schema.DataSetDefs[dataSetName];
-                if (def == null)
-                    throw new ArgumentException("The schema has no data set " + dataSetName + ".", "dataSetName");
-                foreach (TableView view in def.TableViews)
-                    AddTable(view.Name, view.Fields);
-                relations = def.Relations;
-            }
-            foreach (Relation relation in relations)
-            {
-                DataTable parent = Tables[relation.ParentTable], child = Tables[relation.ChildTable];
-                if (parent != null && child != null)
-                    Relations.Add(new DataRelation(relation.Name,
-                        relation.ParentFields.Select(f => parent.Columns[f]).ToArray(),
-                        relation.ChildFields.Select(f => child.Columns[f]).ToArray(), false));
-            }
+            RefreshDiagramSession();
         }
 
         // Used by Clone/GetChanges and by deserialization (remoting).
@@ -54,9 +33,9 @@ namespace C1.Data
         protected C1DataSet(SerializationInfo info, StreamingContext context) : base(info, context) { }
 
         // The schema data set these tables belong to ("" for the schema level).
-        public string DataSetDefName
+        internal string DataSetDefName
         {
-            get { return ExtendedProperties[DataSetDefKey] as string ?? DataSetName; }
+            get { return (string)ExtendedProperties[DataSetDefKey]; }
         }
 
         private void AddTable(string name, IEnumerable<Field> fields)
@@ -68,6 +47,28 @@ namespace C1.Data
                 // New rows take the highest key + 1 (the counter follows the keys loaded by Fill).
                 column.AutoIncrement = field.IsKey && (field.DataType == typeof(int) || field.DataType == typeof(short));
                 column.AutoIncrementSeed = 1;
+            }
+        }
+
+        // Builds the tables and relations anew from the data set's definition in the schema as it is now.
+        public void RefreshDiagramSession()
+        {
+            DataSetDef def = _schema.DataSetDefs[DataSetDefName];
+            Relations.Clear();
+            Tables.Clear();
+            if (def == null)
+                foreach (Table table in _schema.Tables)
+                    AddTable(table.Name, table.Fields);
+            else
+                foreach (TableView view in def.TableViews)
+                    AddTable(view.Name, view.Fields);
+            foreach (Relation relation in def == null ? _schema.Relations : def.Relations)
+            {
+                DataTable parent = Tables[relation.ParentTable], child = Tables[relation.ChildTable];
+                if (parent != null && child != null)
+                    Relations.Add(new DataRelation(relation.Name,
+                        relation.ParentFields.Select(f => parent.Columns[f]).ToArray(),
+                        relation.ChildFields.Select(f => child.Columns[f]).ToArray(), false));
             }
         }
 
@@ -173,9 +174,8 @@ namespace C1.Data
         private static DbConnection OpenConnection(Schema schema)
         {
             ConnectionStringSettings setting = ConfigurationManager.ConnectionStrings[schema.Connection];
-            string provider = setting != null ? setting.ProviderName : schema.Provider;
-            DbConnection connection = DbProviderFactories.GetFactory(provider).CreateConnection();
-            connection.ConnectionString = setting != null ? setting.ConnectionString : schema.ConnectionString;
+            DbConnection connection = setting != null ? Utilities.CreateConnection(setting.ProviderName, setting.ConnectionString)
+                : Utilities.CreateConnection(schema.Provider, schema.ConnectionString);
             connection.Open();
             return connection;
         }

@@ -1,4 +1,4 @@
-// Stand-in for the DataObjects schema component: holds the schema a data library reads from its resources.
+// Stand-in for the C1 data runtime's schema component: holds the schema a data library reads from its resources.
 using System;
 using System.ComponentModel;
 using System.Resources;

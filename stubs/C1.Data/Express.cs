@@ -1,4 +1,4 @@
-// Stand-in for the DataObjects table-source base and the types the express table takes: events, enums, connection
+// Stand-in for the C1 data runtime's table-source base and the types the express table takes: events, enums, connection
 // strings that name their ADO.NET provider, and the import of a database table's fields.
 using System;
 using System.Collections;
@@ -64,34 +64,17 @@ namespace C1.Data
 
     public class ExpressGenerateSqlEventArgs : EventArgs
     {
-        public ExpressGenerateSqlEventArgs(TableView tableView) { TableView = tableView; }
-        public TableView TableView { get; private set; }
         // The SELECT of the fill: a BeforeGenerateSql handler may give it, an AfterGenerateSql handler may change it.
         public string Sql { get; set; }
     }
 
     public delegate void ExpressGenerateSqlEventHandler(object sender, ExpressGenerateSqlEventArgs e);
 
+    // A change of the current row of a table; the express table reads only the table's name.
     public class CurrentRowChangedEventArgs : EventArgs
     {
-        public CurrentRowChangedEventArgs(string tableName, string viewName, string dataMember, C1DataRow row, bool positionChanged, ListChangedType changeType, int changeRowNo)
-        {
-            TableName = tableName;
-            ViewName = viewName;
-            DataMember = dataMember;
-            Row = row;
-            PositionChanged = positionChanged;
-            ChangeType = changeType;
-            ChangeRowNo = changeRowNo;
-        }
-
+        public CurrentRowChangedEventArgs(string tableName) { TableName = tableName; }
         public string TableName { get; private set; }
-        public string ViewName { get; private set; }
-        public string DataMember { get; private set; }
-        public C1DataRow Row { get; private set; }
-        public bool PositionChanged { get; private set; }
-        public ListChangedType ChangeType { get; private set; }
-        public int ChangeRowNo { get; private set; }
     }
 
     public delegate void CurrentRowChangedEventHandler(object sender, CurrentRowChangedEventArgs e);
@@ -123,8 +106,14 @@ namespace C1.Data
             string rest, provider = ProviderOf(connectionString, out rest);
             if (provider.Length == 0)
                 throw new C1DataException("The connection string names no provider (Provider=...).");
+            return CreateConnection(provider, rest);
+        }
+
+        // A connection of the ADO.NET provider with that invariant name, not yet open.
+        internal static DbConnection CreateConnection(string provider, string providerConnectionString)
+        {
             DbConnection connection = DbProviderFactories.GetFactory(provider).CreateConnection();
-            connection.ConnectionString = rest;
+            connection.ConnectionString = providerConnectionString;
             return connection;
         }
 
@@ -165,15 +154,12 @@ namespace C1.Data
         // The tables read by Open; a name that is no table of the database is left out.
         public NamedList<DbTable> Tables { get; } = new NamedList<DbTable>(t => t.Name);
 
-        // Reads the tables named in keepSourceTables, or every table of the database when allTables is set.
+        // Reads the tables named in keepSourceTables (the express table never asks for all tables).
         public void Open(string connectionString, bool allTables, ArrayList keepSourceTables)
         {
             using (DbConnection connection = Utilities.OpenConnection(connectionString))
             {
-                IEnumerable<string> names = allTables
-                    ? connection.GetSchema("Tables").Rows.Cast<DataRow>().Select(r => (string)r["TABLE_NAME"]).ToList()
-                    : keepSourceTables.Cast<string>();
-                foreach (string name in names)
+                foreach (string name in keepSourceTables)
                 {
                     DbTable table = new DbTable { Name = name, DbTableName = name };
                     try
@@ -202,13 +188,11 @@ namespace C1.Data
 
     public class BaseDataSourceComponent : Component
     {
-        // The arguments of a change of the current row of a currency manager's list of rows.
+        // The arguments of a change of the current row of table `tableName`.
         public static CurrentRowChangedEventArgs GetCurrentRowChangedEventArgs(bool forPosChanged, ListChangedType changeType, int changeRowNo,
             CurrencyManager currencyManager, string tableName, string viewName, string dataMember)
         {
-            DataRowView current = currencyManager != null && currencyManager.Position >= 0 ? currencyManager.Current as DataRowView : null;
-            return new CurrentRowChangedEventArgs(tableName, viewName, dataMember, current == null ? null : new C1DataRow(current.Row),
-                forPosChanged, changeType, changeRowNo);
+            return new CurrentRowChangedEventArgs(tableName);
         }
     }
 
@@ -216,11 +200,8 @@ namespace C1.Data
     // Its fields get no initializers: a derived component may be made without running its constructors.
     public abstract class BaseDataTableSource : BaseDataSourceComponent, IListSource
     {
-        private C1DataSet _dataSet;
-        private DataTable _table;
         private string _sort;
         private int _initCount;
-        private CurrencyManager _currencyManager;
         protected ErrorEventHandler UpdateErrorEventField;
 
         public event ErrorEventHandler UpdateError
@@ -229,65 +210,16 @@ namespace C1.Data
             remove { UpdateErrorEventField -= value; }
         }
 
-        public event CurrentRowChangedEventHandler CurrentRowChanged;
-
         public abstract void ShowAboutBox();
 
         protected internal string DiagramEntityName { get; set; }
 
-        protected internal C1DataSet DataSet
-        {
-            get { return _dataSet; }
-            set
-            {
-                if (_dataSet != null)
-                    _dataSet.TableSources.Remove(this);
-                _dataSet = value;
-                _table = null;
-                if (_dataSet != null)
-                    _dataSet.TableSources.Add(this);
-            }
-        }
+        protected internal C1DataSet DataSet { get; set; }
 
-        // The table of the data set this source hands out (set by C1DataSet.AttachDataTableSources).
-        internal void AttachTable(DataTable table)
-        {
-            _table = table;
-        }
+        // The currency manager of the controls bound to this source; none is handed to the stand-in's sources.
+        public CurrencyManager CurrencyManager { get; }
 
-        // The currency manager of the controls bound to this source; its moves raise CurrentRowChanged through the data set.
-        public CurrencyManager CurrencyManager
-        {
-            get { return _currencyManager; }
-            set
-            {
-                if (_currencyManager != null)
-                {
-                    _currencyManager.PositionChanged -= PositionChanged;
-                    _currencyManager.CurrentChanged -= CurrentChanged;
-                }
-                _currencyManager = value;
-                if (_currencyManager != null)
-                {
-                    _currencyManager.PositionChanged += PositionChanged;
-                    _currencyManager.CurrentChanged += CurrentChanged;
-                }
-            }
-        }
-
-        private void PositionChanged(object sender, EventArgs e)
-        {
-            // A source that traces navigation reports a move with the current-row change that follows it.
-            if (!TraceDataSetNavigation && DataSet != null)
-                DataSet.OnCurrentRowChanged(GetCurrentRowChangedEventArgs(true, ListChangedType.ItemMoved, _currencyManager.Position, DiagramEntityName));
-        }
-
-        private void CurrentChanged(object sender, EventArgs e)
-        {
-            if (DataSet != null)
-                DataSet.OnCurrentRowChanged(GetCurrentRowChangedEventArgs(false, ListChangedType.ItemChanged, _currencyManager.Position, DiagramEntityName));
-        }
-
+        // Overridden by the express table; the stand-in tracks no navigation.
         protected virtual bool TraceDataSetNavigation
         {
             get { return false; }
@@ -295,10 +227,8 @@ namespace C1.Data
 
         protected abstract CurrentRowChangedEventArgs GetCurrentRowChangedEventArgs(bool forPosChanged, ListChangedType changeType, int changeRowNo, string dataMember);
 
-        protected void OnCurrentRowChanged(CurrentRowChangedEventArgs e)
-        {
-            CurrentRowChanged?.Invoke(this, e);
-        }
+        // Called by the express table when its data set reports a change of the current row, which the stand-in never does.
+        protected void OnCurrentRowChanged(CurrentRowChangedEventArgs e) { }
 
         protected abstract void OnGetChildRows(C1DataRow row, ref ArrayList list, string relationName);
 
@@ -333,11 +263,8 @@ namespace C1.Data
             }
         }
 
-        protected virtual void RefreshStructure()
-        {
-            if (DataSet != null)
-                DataSet.AttachDataTableSources();
-        }
+        // Overridden by the express table; the source looks its table up each time it is asked for the rows.
+        protected virtual void RefreshStructure() { }
 
         bool IListSource.ContainsListCollection
         {
@@ -350,11 +277,12 @@ namespace C1.Data
             if (DataSet == null)
                 return new DataView();
             DataSet.OnListRequested(DiagramEntityName);
-            if (_table == null)
+            DataTable table = DataSet.Tables[DiagramEntityName];
+            if (table == null)
                 return new DataView();
             TableView view = DataSet.TableViewOf(DiagramEntityName);
             bool readOnly = view != null && (view.ReadOnly || view.UserReadOnly);
-            return new DataView(_table)
+            return new DataView(table)
             {
                 Sort = _sort ?? "",
                 AllowEdit = !readOnly,
@@ -366,15 +294,8 @@ namespace C1.Data
 
     public partial class C1DataSet
     {
-        internal readonly List<BaseDataTableSource> TableSources = new List<BaseDataTableSource>();
-
-        // Raised when the current row of a table changes in the controls bound to one of its table sources.
-        public event CurrentRowChangedEventHandler CurrentRowChanged;
-
-        internal void OnCurrentRowChanged(CurrentRowChangedEventArgs e)
-        {
-            CurrentRowChanged?.Invoke(this, e);
-        }
+        // The express table listens for changes of the current row; the stand-in tracks no navigation and raises none.
+        public event CurrentRowChangedEventHandler CurrentRowChanged { add { } remove { } }
 
         internal TableView TableViewOf(string name)
         {
@@ -385,33 +306,7 @@ namespace C1.Data
         // A table source asks for the rows of a table; a data set that fills on request fills it here.
         protected internal virtual void OnListRequested(string tableName) { }
 
-        // Rebuilds the tables and relations from the data set's definition after the schema changed.
-        public void RefreshDiagramSession()
-        {
-            DataSetDef def = _schema.DataSetDefs[DataSetDefName];
-            Relations.Clear();
-            Tables.Clear();
-            if (def == null)
-                foreach (Table table in _schema.Tables)
-                    AddTable(table.Name, table.Fields);
-            else
-                foreach (TableView view in def.TableViews)
-                    AddTable(view.Name, view.Fields);
-            foreach (Relation relation in def == null ? _schema.Relations : def.Relations)
-            {
-                DataTable parent = Tables[relation.ParentTable], child = Tables[relation.ChildTable];
-                if (parent != null && child != null)
-                    Relations.Add(new DataRelation(relation.Name,
-                        relation.ParentFields.Select(f => parent.Columns[f]).ToArray(),
-                        relation.ChildFields.Select(f => child.Columns[f]).ToArray(), false));
-            }
-        }
-
-        // Binds each table source of this data set to its table.
-        public void AttachDataTableSources()
-        {
-            foreach (BaseDataTableSource source in TableSources)
-                source.AttachTable(Tables[source.DiagramEntityName ?? ""]);
-        }
+        // Called by the express table after the tables changed; its sources look their tables up when asked, so none needs binding.
+        public void AttachDataTableSources() { }
     }
 }

@@ -1,4 +1,4 @@
-// Stand-in for the DataObjects schema object model, the part the express table uses: table views with fill and edit
+// Stand-in for the C1 data runtime's schema object model, the part the express table uses: table views with fill and edit
 // settings, tables filled by a SELECT, fill conditions, unique view names, and the schema as XML.
 using System;
 using System.Collections.Generic;
@@ -49,19 +49,6 @@ namespace C1.Data.SchemaObjects
                         v.Fields.Select(f => new XElement("Field", new XAttribute("name", f.Name))))),
                     d.Relations.Select(relation))));
             return root.ToString();
-        }
-
-        // Reads XML written by ToXml, with the SELECT texts of its tables.
-        public static Schema FromExpressXml(string xml)
-        {
-            Schema schema = FromXml(xml);
-            foreach (XElement t in XElement.Parse(xml).Elements("Table").Where(t => t.Attribute("select") != null))
-            {
-                DbTable table = (DbTable)schema.Tables[(string)t.Attribute("name")];
-                table.SelectCommandText = (string)t.Attribute("select");
-                table.DataMode = DataModeEnum.Sql;
-            }
-            return schema;
         }
     }
 

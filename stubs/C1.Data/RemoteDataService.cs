@@ -1,4 +1,4 @@
-// Stand-in for the DataObjects remote service: serves the data sets of the schema in the derived class's assembly (.NET Remoting).
+// Stand-in for the C1 data runtime's remote service: serves the data sets of the schema in the derived class's assembly (.NET Remoting).
 using System;
 using System.ComponentModel;
 using System.Data;

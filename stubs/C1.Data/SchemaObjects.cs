@@ -1,4 +1,4 @@
-// Stand-in for the DataObjects schema object model: rowsets, fields, relations and data sets read from a plain XML text.
+// Stand-in for the C1 data runtime's schema object model: rowsets, fields, relations and data sets read from a plain XML text.
 using System;
 using System.Collections.Generic;
 using System.Xml;
@@ -36,6 +36,12 @@ namespace C1.Data.SchemaObjects
             foreach (XmlElement t in root.SelectNodes("Table"))
             {
                 DbTable table = new DbTable { Name = t.GetAttribute("name"), DbTableName = t.GetAttribute("dbTable") };
+                // A table filled by a SELECT (written by ToXml) keeps its text in the attribute "select".
+                if (t.HasAttribute("select"))
+                {
+                    table.SelectCommandText = t.GetAttribute("select");
+                    table.DataMode = DataModeEnum.Sql;
+                }
                 foreach (XmlElement f in t.SelectNodes("Field"))
                     table.Fields.Add(new Field(f.GetAttribute("name"), Field.TypeOf(f.GetAttribute("type")), f.GetAttribute("key") == "true"));
                 schema.Tables.Add(table);

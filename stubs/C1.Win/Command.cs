@@ -87,6 +87,7 @@ namespace C1.Win.C1Command
         }
     }
 
+    // Valued as ToolStripItemDisplayStyle, so a tool bar hands it on as it is.
     [Flags]
     public enum ButtonLookFlags
     {
@@ -120,8 +121,7 @@ namespace C1.Win.C1Command
             {
                 var command = link.Command;
                 var button = new ToolStripButton(link.Caption, command?.Icon?.ToBitmap());
-                button.DisplayStyle = ButtonLookVert == (ButtonLookFlags.Image | ButtonLookFlags.Text) ? ToolStripItemDisplayStyle.ImageAndText
-                    : ButtonLookVert == ButtonLookFlags.Text ? ToolStripItemDisplayStyle.Text : ToolStripItemDisplayStyle.Image;
+                button.DisplayStyle = (ToolStripItemDisplayStyle)ButtonLookVert;
                 button.TextImageRelation = TextImageRelation.ImageAboveText;
                 if (command != null)
                     button.Click += (sender, e) => command.OnClick();

@@ -21,20 +21,8 @@ namespace C1.Util.Localization
             return C1Localizer.GetString(text);
         }
 
-        // Passes the texts of the form and its controls through the localizer; components may be null.
-        public static void LocalizeForm(Form form, IContainer components)
-        {
-            LocalizeControl(form);
-        }
-
-        private static void LocalizeControl(Control control)
-        {
-            string text = S(control.Text);
-            if (text != control.Text)
-                control.Text = text;
-            foreach (Control child in control.Controls)
-                LocalizeControl(child);
-        }
+        // The localizer gives every text as it is, so the form's texts stay as they are.
+        public static void LocalizeForm(Form form, IContainer components) { }
     }
 
     public class DescriptionAttribute : System.ComponentModel.DescriptionAttribute

@@ -37,7 +37,7 @@ namespace C1Excel.Tests
                 File.Delete(file);
         }
 
-        // A book with a second sheet holding values of each kind, a merged range, widths, a frozen row and print settings.
+        // A book with a second sheet holding values of each kind, a merged range, widths, a frozen row and grid lines to print.
         static C1XLBook SampleBook()
         {
             C1XLBook book = NewBook();
@@ -53,9 +53,6 @@ namespace C1Excel.Tests
             sheet.Columns[0].Width = 3000;
             sheet.Columns[1].Visible = false;
             sheet.Rows.Frozen = 1;
-            sheet.PrintSettings.Landscape = true;
-            sheet.PrintSettings.MarginLeft = 0.3;
-            sheet.PrintSettings.Header = "Results";
             sheet.PrintSettings.PrintGridlines = true;
             book.Sheets.SelectedIndex = 1;
             return book;
@@ -92,9 +89,6 @@ namespace C1Excel.Tests
             Assert.Equal(saved.Sheets["Data"].Columns[0].Width, sheet.Columns[0].Width);
             Assert.False(sheet.Columns[1].Visible);
             Assert.Equal(1, sheet.Rows.Frozen);
-            Assert.True(sheet.PrintSettings.Landscape);
-            Assert.Equal(0.3, sheet.PrintSettings.MarginLeft);
-            Assert.Equal("Results", sheet.PrintSettings.Header);
             Assert.True(sheet.PrintSettings.PrintGridlines);
             Assert.Equal("Arial", book.DefaultFont.OriginalFontName);
         }

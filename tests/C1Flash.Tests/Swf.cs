@@ -1,6 +1,5 @@
 using System;
 using System.Collections.Generic;
-using System.IO;
 using System.Text;
 
 namespace C1Flash.Tests
@@ -9,7 +8,7 @@ namespace C1Flash.Tests
     public class Swf
     {
         public string Signature;
-        public int Version, FileLength, Xmin, Xmax, Ymin, Ymax, FrameRate, FrameCount;
+        public int FileLength, Xmin, Xmax, Ymin, Ymax, FrameRate, FrameCount;
         public List<Tag> Tags = new List<Tag>();
 
         public class Tag
@@ -22,7 +21,6 @@ namespace C1Flash.Tests
         public Swf(byte[] data)
         {
             Signature = Encoding.ASCII.GetString(data, 0, 3);
-            Version = data[3];
             FileLength = BitConverter.ToInt32(data, 4);
             int bitPos = 64, n = Bits(data, ref bitPos, 5);
             int[] r = new int[4];
@@ -67,7 +65,5 @@ namespace C1Flash.Tests
                 v = v << 1 | (data[bitPos / 8] >> (7 - bitPos % 8) & 1);
             return v;
         }
-
-        public static Swf Read(string file) { return new Swf(File.ReadAllBytes(file)); }
     }
 }

@@ -1,5 +1,3 @@
-Imports System.Threading
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -10,40 +8,21 @@ Friend Class Dialog
     Public MessageBoxes As Integer
 
     Public Function Run(Of T)(show As Func(Of T), act As Action(Of BackupForm)) As T
-        Dim result As T, failure As Exception = Nothing, timedOut As Boolean
-        Dim worker As New Thread(
-            Sub()
-                Try
-                    Dim started As DateTime = DateTime.Now, acted As Boolean
-                    Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-                    AddHandler timer.Tick,
-                        Sub()
-                            For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                Dim backup As BackupForm = TryCast(open, BackupForm)
-                                If backup Is Nothing Then
-                                    MessageBoxes += 1
-                                    open.Close()
-                                ElseIf DateTime.Now - started > TimeSpan.FromSeconds(20) Then
-                                    timedOut = True
-                                    backup.Close()
-                                ElseIf Not acted AndAlso backup.Visible Then
-                                    acted = True
-                                    backup.BeginInvoke(act, backup)
-                                End If
-                            Next
-                        End Sub
-                    timer.Start()
-                    result = show()
-                    timer.Dispose()
-                Catch ex As Exception
-                    failure = ex
-                End Try
+        Dim started As DateTime = DateTime.Now, acted As Boolean, timedOut As Boolean
+        Dim result As T = FormsThread.Run(show,
+            Sub(open)
+                Dim backup As BackupForm = TryCast(open, BackupForm)
+                If backup Is Nothing Then
+                    MessageBoxes += 1
+                    open.Close()
+                ElseIf DateTime.Now - started > TimeSpan.FromSeconds(20) Then
+                    timedOut = True
+                    backup.Close()
+                ElseIf Not acted AndAlso backup.Visible Then
+                    acted = True
+                    backup.BeginInvoke(act, backup)
+                End If
             End Sub)
-        worker.IsBackground = True
-        worker.SetApartmentState(ApartmentState.STA)
-        worker.Start()
-        Assert.True(worker.Join(TimeSpan.FromSeconds(30)), "the dialog thread did not end")
-        If failure IsNot Nothing Then Throw New Exception("the dialog failed", failure)
         Assert.False(timedOut, "the dialog was still open after 20 s")
         Return result
     End Function

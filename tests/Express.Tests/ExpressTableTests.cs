@@ -134,32 +134,22 @@ namespace Express.Tests
         }
 
         [Fact]
-        public void FillFilterAndFillSort_ShapeTheFill()
-        {
-            C1ExpressTable table = CountriesTable();
-            table.FillFilter = "ActiveFlag = 1";
-            table.FillSort = "DisplaySeq DESC";
-            table.ExpressConnection.DataSet.Fill();
-
-            Assert.Equal(new[] { "Peru", "Italy" }, Rows(table).Cast<DataRowView>().Select(r => (string)r["CountryDesc"]));
-        }
-
-        [Fact]
-        public void FillEvents_FireInOrder_AndAFilterSetInBeforeFillApplies()
+        public void FillFilterAndFillSort_ShapeTheFill_FillEventsFireInOrder_AndAFilterSetInBeforeFillApplies()
         {
             C1ExpressTable table = CountriesTable();
             table.FillFilter = "DisplaySeq > 0";
+            table.FillSort = "DisplaySeq DESC";
             var events = new List<string>();
-            table.BeforeFill += (s, e) => { events.Add("BeforeFill"); table.FillFilter = "DisplaySeq = 1"; };
+            table.BeforeFill += (s, e) => { events.Add("BeforeFill"); table.FillFilter = "ActiveFlag = 1"; };
             table.BeforeGenerateSql += (s, e) => events.Add("BeforeGenerateSql");
             table.AfterGenerateSql += (s, e) => events.Add("AfterGenerateSql " + e.Sql);
             table.AfterFill += (s, e) => events.Add("AfterFill " + e.Filter.Count);
             table.ExpressConnection.DataSet.Fill();
 
             Assert.Equal(new[] { "BeforeFill", "BeforeGenerateSql",
-                "AfterGenerateSql SELECT [CountryKey], [ActiveFlag], [CountryDesc], [CuisineDesc], [OtherFlag], [DisplaySeq], [DefaultFlag], [CountryCode] FROM [Countries] WHERE (DisplaySeq = 1)",
+                "AfterGenerateSql SELECT [CountryKey], [ActiveFlag], [CountryDesc], [CuisineDesc], [OtherFlag], [DisplaySeq], [DefaultFlag], [CountryCode] FROM [Countries] WHERE (ActiveFlag = 1) ORDER BY DisplaySeq DESC",
                 "AfterFill 1" }, events);
-            Assert.Equal("Chad", Rows(table)[0]["CountryDesc"]);
+            Assert.Equal(new[] { "Peru", "Italy" }, Rows(table).Cast<DataRowView>().Select(r => (string)r["CountryDesc"]));
         }
 
         [Fact]

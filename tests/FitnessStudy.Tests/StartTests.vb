@@ -1,6 +1,5 @@
 Imports System.ComponentModel
 Imports System.Reflection
-Imports System.Threading
 Imports FitnessStudy
 
 Public Class StartTests
@@ -12,31 +11,16 @@ Public Class StartTests
     <Fact>
     Public Sub StartEndsInTheLicenceMessage()
         Dim refused As LicenseException = Assert.Throws(Of LicenseException)(Function() New main_FitnessStudy())
-        Dim caption As String = Nothing, text As String = Nothing, failure As Exception = Nothing
-        Dim worker As New Thread(
-            Sub()
-                Try
-                    Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-                    AddHandler timer.Tick,
-                        Sub()
-                            For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                caption = open.Text
-                                text = CStr(open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(open))
-                                open.Close()
-                            Next
-                        End Sub
-                    timer.Start()
-                    main_FitnessStudy.Main()
-                    timer.Dispose()
-                Catch ex As Exception
-                    failure = ex
-                End Try
-            End Sub)
-        worker.IsBackground = True
-        worker.SetApartmentState(ApartmentState.STA)
-        worker.Start()
-        Assert.True(worker.Join(TimeSpan.FromSeconds(30)), "Sub Main did not end")
-        Assert.Null(failure)
+        Dim caption As String = Nothing, text As String = Nothing
+        FormsThread.Run(Function()
+                            main_FitnessStudy.Main()
+                            Return True
+                        End Function,
+                        Sub(open)
+                            caption = open.Text
+                            text = CStr(open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(open))
+                            open.Close()
+                        End Sub)
         Assert.Equal("Tallarex", caption)
         Assert.Equal("Application load error: " & refused.Message, text)
     End Sub

@@ -166,7 +166,6 @@ namespace C1.C1Flash.Base
 	internal class ActionTag : Tag
 	{
 		private ArrayList _actions = new ArrayList();
-		private int _frameIndex;
 
 		internal ActionTag(params FActionRecord[] actions)
 		{
@@ -174,11 +173,11 @@ namespace C1.C1Flash.Base
 		}
 
 		/// <summary>
-		/// The zero-based index of the frame that holds the tag, given just before it is written.
+		/// Given the index of the frame that holds the tag just before it is written; no action
+		/// written here depends on its frame.
 		/// </summary>
 		internal void SetFrameIndex(int frameIndex)
 		{
-			_frameIndex = frameIndex;
 		}
 
 		internal override int Code { get { return 12; } }
