@@ -116,9 +116,18 @@ namespace C1.Data.Express
             get { return FromConnection(c => c.Database, ""); }
         }
 
+        // An unopened connection of some providers (SQLite) reports none: then the one its connection string names.
         public string DataSource
         {
-            get { return FromConnection(c => c.DataSource, ""); }
+            get
+            {
+                return FromConnection(c =>
+                {
+                    object named;
+                    return string.IsNullOrEmpty(c.DataSource) && new DbConnectionStringBuilder { ConnectionString = c.ConnectionString }.TryGetValue("Data Source", out named)
+                        ? (string)named : c.DataSource;
+                }, "");
+            }
         }
 
         public string Provider

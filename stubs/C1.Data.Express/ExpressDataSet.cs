@@ -114,6 +114,8 @@ namespace C1.Data.Express
                     {
                         adapter.SelectCommand = Utilities.CreateCommand(connection, sql, ((IExpressTable)expressTable).CommandType);
                         adapter.Fill(table);
+                        if (dbTable.DataMode != DataModeEnum.Sql)
+                            SeedKey(table, connection, dbTable.DbTableName);
                     }
                 table.ExtendedProperties[FilledKey] = true;
             }
@@ -173,10 +175,13 @@ namespace C1.Data.Express
             }
             catch (Exception ex)
             {
-                // Unhandled, the error is thrown; a data table drops what its row-change handlers throw, and the row keeps
-                // its changes and the error the adapter gave it, to be written by Update.
+                // The row keeps its changes, to be written by Update. Unhandled, the error is also left on the row, where a bound
+                // grid shows it, and thrown (a data table drops what its row-change handlers throw).
                 if (!expressTable.CallUpdateError(ex))
+                {
+                    row.RowError = ex.Message;
                     throw;
+                }
                 return;
             }
             if (row.RowState != DataRowState.Detached)

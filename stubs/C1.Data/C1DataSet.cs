@@ -44,7 +44,7 @@ namespace C1.Data
             foreach (Field field in fields)
             {
                 DataColumn column = table.Columns.Add(field.Name, field.DataType);
-                // New rows take the highest key + 1 (the counter follows the keys loaded by Fill).
+                // New rows take the highest key + 1 (Fill starts the counter past the database table's highest key).
                 column.AutoIncrement = field.IsKey && (field.DataType == typeof(int) || field.DataType == typeof(short));
                 column.AutoIncrementSeed = 1;
             }
@@ -80,10 +80,11 @@ namespace C1.Data
                 foreach (DataTable table in Tables)
                 {
                     table.Clear();
+                    string dbTableName = DbTableOf(_schema, DataSetDefName, table.TableName).DbTableName;
                     using (DbCommand command = connection.CreateCommand())
                     {
                         command.CommandText = "SELECT " + string.Join(", ", table.Columns.Cast<DataColumn>().Select(c => "[" + c.ColumnName + "]"))
-                            + " FROM [" + DbTableOf(_schema, DataSetDefName, table.TableName).DbTableName + "]";
+                            + " FROM [" + dbTableName + "]";
                         using (DbDataReader reader = command.ExecuteReader())
                         {
                             object[] values = new object[table.Columns.Count];
@@ -95,8 +96,24 @@ namespace C1.Data
                             }
                         }
                     }
+                    SeedKey(table, connection, dbTableName);
                 }
                 AcceptChanges();
+            }
+        }
+
+        // Starts the key counter of the table past the highest key of its database table, rows a fill left out included.
+        protected static void SeedKey(DataTable table, DbConnection connection, string dbTableName)
+        {
+            DataColumn key = table.Columns.Cast<DataColumn>().FirstOrDefault(c => c.AutoIncrement);
+            if (key == null)
+                return;
+            using (DbCommand command = connection.CreateCommand())
+            {
+                command.CommandText = "SELECT MAX([" + key.ColumnName + "]) FROM [" + dbTableName + "]";
+                object highest = command.ExecuteScalar();
+                if (!(highest is DBNull))
+                    key.AutoIncrementSeed = Convert.ToInt64(highest) + 1;
             }
         }
 

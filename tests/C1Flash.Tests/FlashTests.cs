@@ -7,6 +7,7 @@ using System.IO.Compression;
 using System.Linq;
 using System.Reflection;
 using System.Runtime.Serialization;
+using System.Text;
 using System.Windows.Forms;
 using C1.C1Flash;
 using C1.C1Flash.Base;
@@ -116,8 +117,8 @@ namespace C1Flash.Tests
             {
                 var placed = swf.OfCode(26).Where(t => t.Frame == frame).Select(t => t.UI16(1)).ToList();
                 var buttons = new[] { 0xFF9B, 0xFF9C, 0xFF9D, 0xFF9E };
-                // later pages: their background over the page before, the buttons, the number
-                Assert.Equal(frame == 0 ? buttons.Concat(new[] { 0xFFAF, 0xFFB0, 0xFFB1 }) : new[] { frame }.Concat(buttons).Concat(new[] { 0xFFB1 }), placed);
+                // later pages: their background under their own content, the buttons, the number
+                Assert.Equal(frame == 0 ? buttons.Concat(new[] { 0xFFAF, 0xFFB0, 0xFFB1 }) : new[] { 0 }.Concat(buttons).Concat(new[] { 0xFFB1 }), placed);
             }
             Assert.Equal(new[] { "Page Header", "Page Footer", "1", "2", "3" }, swf.OfCode(37).Select(Swf.EditText));
             // Every button record and place refers to a character defined before it.
@@ -132,6 +133,29 @@ namespace C1Flash.Tests
             while ((n = zlib.Read(pixels, read, pixels.Length - read)) > 0) read += n;
             Assert.Equal(30 * 30 * 4, read);
             Assert.Equal(255, pixels[0]);
+        }
+
+        [Fact]
+        public void SlidePageShowsOnlyItsOwnTextAboveItsBackground()
+        {
+            C1FlashSlide slide = Slide(550, 400);
+            slide.PageNumber.Visible = true;
+            for (int i = 0; i < 3; i++)
+            {
+                FEditText title = FPage.CreateFEditText("Page " + (i + 1), new Font("Arial", 16), Brushes.Black, new Rectangle(20, 40, 300, 30), true, StringFormat.GenericDefault);
+                title.Depth = 10 + i;
+                slide.AddPage().AddEntityInNextShowFrame(title);
+            }
+            Swf swf = Render(slide.RenderToStream);
+
+            var texts = swf.OfCode(37).ToDictionary(t => t.UI16(0), Swf.EditText);
+            for (int frame = 0; frame < 3; frame++)
+            {
+                var shown = swf.DisplayList(frame);
+                Assert.Equal(new[] { "Page " + (frame + 1), (frame + 1).ToString() }, shown.Values.Where(texts.ContainsKey).Select(id => texts[id]));
+                if (frame > 0)
+                    Assert.Equal(0, shown.Keys.First()); // the background, below the page's text
+            }
         }
 
         [Fact]
@@ -154,7 +178,7 @@ namespace C1Flash.Tests
         {
             C1FlashCanvas canvas = Canvas(200, 100);
             canvas.Clear(Color.Red);
-            FEditText text = FPage.CreateFEditText("Hi", new Font("Arial", 12), Brushes.Blue, new Rectangle(10, 10, 80, 20), true, StringFormat.GenericDefault);
+            FEditText text = FPage.CreateFEditText("Hi", new Font("Arial", 12, FontStyle.Bold), Brushes.Blue, new Rectangle(10, 10, 80, 20), true, StringFormat.GenericDefault);
             text.Depth = 1;
             canvas.AddEntityInNextShowFrame(text);
             Swf swf = Render(canvas.RenderToStream);
@@ -163,6 +187,7 @@ namespace C1Flash.Tests
             Assert.Equal(1, swf.FrameCount);
             Assert.Equal(new[] { 9, 48, 37, 26, 1, 0 }, swf.Tags.Select(t => t.Code));
             Assert.Equal("Hi", Swf.EditText(swf.Tags[2]));
+            Assert.Equal("Arial", Encoding.UTF8.GetString(swf.Tags[1].Body, 5, swf.Tags[1].Body[4])); // the font the caller named
         }
 
         [Fact]

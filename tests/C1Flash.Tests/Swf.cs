@@ -47,6 +47,16 @@ namespace C1Flash.Tests
 
         public List<Tag> OfCode(int code) { return Tags.FindAll(t => t.Code == code); }
 
+        // The character id at each depth once a frame is shown; placing at a taken depth throws.
+        public SortedDictionary<int, int> DisplayList(int frame)
+        {
+            var list = new SortedDictionary<int, int>();
+            foreach (Tag t in Tags.FindAll(t => t.Frame <= frame))
+                if (t.Code == 26) list.Add(t.UI16(1), t.UI16(3));
+                else if (t.Code == 28) list.Remove(t.UI16(0));
+            return list;
+        }
+
         // The text of a DefineEditText as the library writes it: after id, bounds, flags, font, colour and layout.
         public static string EditText(Tag tag)
         {

@@ -106,6 +106,36 @@ namespace Express.Tests
         }
 
         [Fact]
+        public void RowAddedThroughAFilterThatHidesTheHighestKey_IsWrittenBack()
+        {
+            Execute("INSERT INTO Countries (CountryKey, ActiveFlag, CountryDesc, DisplaySeq) VALUES (6, 0, 'Laos', 4)");
+            C1ExpressTable table = CountriesTable();
+            table.FillFilter = "ActiveFlag = 1";
+
+            DataRowView row = Rows(table).AddNew();
+            row["CountryDesc"] = "Fiji";
+            row["ActiveFlag"] = true;
+            row.EndEdit();
+
+            Assert.Equal(7, row["CountryKey"]);
+            Assert.Equal("Fiji", Execute("SELECT CountryDesc FROM Countries WHERE CountryKey = 7"));
+        }
+
+        [Fact]
+        public void FailedWriteWithoutAHandler_LeavesTheErrorOnTheUnsavedRow()
+        {
+            C1ExpressTable table = CountriesTable();
+            DataRowView row = Rows(table)[0];
+            table.ExpressConnection.ConnectionString = "Provider=Mono.Data.Sqlite;Data Source=/no/such/folder/tallarex.db"; // the database can't be reached
+
+            row["CountryDesc"] = "Italia";
+            row.EndEdit();
+
+            Assert.NotEqual("", row.Row.RowError);
+            Assert.Equal(DataRowState.Modified, row.Row.RowState);
+        }
+
+        [Fact]
         public void RowDeleted_IsDeletedFromTheDatabase()
         {
             C1ExpressTable table = CountriesTable();

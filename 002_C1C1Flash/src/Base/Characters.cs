@@ -291,7 +291,8 @@ namespace C1.C1Flash.Base
 		internal FEditText(string text, Font font, Color color, Rectangle bounds, bool readOnly, StringAlignment alignment)
 		{
 			_text = text;
-			_fontName = font.Name;
+			// the family asked for: where the system has no such font, Name is the one put in its place
+			_fontName = string.IsNullOrEmpty(font.OriginalFontName) ? font.Name : font.OriginalFontName;
 			_bold = font.Bold;
 			_italic = font.Italic;
 			_fontHeight = (int)(font.SizeInPoints * Constants.TWIPS);

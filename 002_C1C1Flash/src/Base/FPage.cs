@@ -43,13 +43,13 @@ namespace C1.C1Flash.Base
 		}
 
 		/// <summary>
-		/// Covers the pages before with the background colour, at a depth above theirs and
-		/// below the navigation buttons and texts.
+		/// Takes the page before off the display list, all it placed below the navigation buttons
+		/// and texts, and lays the background colour at depth 0, under the page's own content.
 		/// </summary>
 		internal void AddBackground()
 		{
+			Items.Add(new ClearFrameTag(_mov.Frames(_curFrame - 1)));
 			FRectangle background = new FRectangle(_mov);
-			background.Depth = _curFrame;
 			AddEntityInNextShowFrame(background);
 		}
 

@@ -27,7 +27,7 @@ namespace C1.C1Flash.Base
 			return body.ToArray();
 		}
 
-		internal void Write(SwfData data)
+		internal virtual void Write(SwfData data)
 		{
 			byte[] body = GetBody();
 			if (body.Length < 0x3F && !LongHeader)
@@ -128,6 +128,11 @@ namespace C1.C1Flash.Base
 			_depth = character.Depth;
 		}
 
+		internal int Depth
+		{
+			get { return _depth; }
+		}
+
 		internal override int Code { get { return 26; } }
 
 		internal override void WriteBody(SwfData data)
@@ -157,6 +162,39 @@ namespace C1.C1Flash.Base
 		internal override void WriteBody(SwfData data)
 		{
 			data.UI16(_depth);
+		}
+	}
+
+	/// <summary>
+	/// A RemoveObject2 for each depth below the navigation buttons (0xFF9B) that a frame placed
+	/// at: takes that frame's page off the display list. The depths are read when the movie is
+	/// written, so they include what was added to that page later.
+	/// </summary>
+	internal class ClearFrameTag : Tag
+	{
+		private FFrame _frame;
+
+		internal ClearFrameTag(FFrame frame)
+		{
+			_frame = frame;
+		}
+
+		internal override int Code { get { return 28; } }
+
+		internal override void WriteBody(SwfData data)
+		{
+		}
+
+		internal override void Write(SwfData data)
+		{
+			foreach (Tag tag in _frame.GetItems())
+			{
+				PlaceObjectTag place = tag as PlaceObjectTag;
+				if (place != null && place.Depth < 0xFF9B)
+				{
+					new RemoveObjectTag(place.Depth).Write(data);
+				}
+			}
 		}
 	}
 
