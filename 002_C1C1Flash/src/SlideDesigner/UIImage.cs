@@ -27,8 +27,9 @@ namespace C1.C1Flash.SlideDesigner
 
 		public override void OnPaint(PaintEventArgs e)
 		{
-			// Stretches the image to the element's size. image must not be null here.
-			e.Graphics.DrawImage(this.image, this.ClientRectangle);
+			// Stretches the image to the element's size when there is an image.
+			if (this.image != null)
+				e.Graphics.DrawImage(this.image, this.ClientRectangle);
 			base.OnPaint(e);
 		}
 
