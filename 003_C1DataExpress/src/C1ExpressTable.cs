@@ -1021,7 +1021,8 @@ namespace C1.Data.Express
 				if(!this.DesignMode)
 				{
 					SchemaObjects.TableView currentView = this.TableView;
-					currentView.UserReadOnly = _userReadOnly;
+					if(currentView != null)
+						currentView.UserReadOnly = _userReadOnly;
 				}
 			}
 		}
@@ -1041,7 +1042,8 @@ namespace C1.Data.Express
 				if(!this.DesignMode)
 				{
 					SchemaObjects.TableView currentView = this.TableView;
-					currentView.AllowAddNew = _allowAddNew;
+					if(currentView != null)
+						currentView.AllowAddNew = _allowAddNew;
 				}
 			}
 		}
@@ -1061,7 +1063,8 @@ namespace C1.Data.Express
 				if(!this.DesignMode)
 				{
 					SchemaObjects.TableView currentView = this.TableView;
-					currentView.AllowDelete = _allowDelete;
+					if(currentView != null)
+						currentView.AllowDelete = _allowDelete;
 				}
 			}
 		}
