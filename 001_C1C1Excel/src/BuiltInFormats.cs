@@ -13,9 +13,9 @@ namespace C1.C1Excel
         /// </summary>
         static IDictionary _formats;
         
-        static string[] _htEraGgg;
-        static string[] _htEraGg;
-        static string[] _htEraG;
+        static string[] _eraGgg;
+        static string[] _eraGg;
+        static string[] _eraG;
         static DateTime _minJpDate;
         static Calendar _jpCalendar;
 
@@ -41,9 +41,9 @@ namespace C1.C1Excel
             for (int i = 0; i < formats37.Length; i++)
                 _formats[(short)(37 + i)] = formats37[i];
 
-            _htEraGgg = new string[] { "\u660E\u6CBB", "\u5927\u6B63", "\u662D\u548C", "\u5E73\u6210", "\u4EE4\u548C" };
-            _htEraGg = new string[] { "\u660E", "\u5927", "\u662D", "\u5E73", "\u4EE4" };
-            _htEraG = new string[] { "M", "T", "S", "H", "R" };
+            _eraGgg = new string[] { "\u660E\u6CBB", "\u5927\u6B63", "\u662D\u548C", "\u5E73\u6210", "\u4EE4\u548C" };
+            _eraGg = new string[] { "\u660E", "\u5927", "\u662D", "\u5E73", "\u4EE4" };
+            _eraG = new string[] { "M", "T", "S", "H", "R" };
             _minJpDate = new JapaneseCalendar().MinSupportedDateTime;
         }
 
@@ -62,13 +62,13 @@ namespace C1.C1Excel
                     _jpCalendar = new JapaneseCalendar();
                 
                 // Replace era patterns.
-                int i = _jpCalendar.GetEra(value);
-                // Era tables are indexed from zero while eras are numbered from one, hence i - 1.
+                int era = _jpCalendar.GetEra(value);
+                // Era tables are indexed from zero while eras are numbered from one, hence era - 1.
                 // The longer patterns are replaced first so that a single "g" does not eat part of
                 // "gg" or "ggg".
-                fmt = XLStyle.ReplaceUnquoted(fmt, "ggg", _htEraGgg[i - 1]);
-                fmt = XLStyle.ReplaceUnquoted(fmt, "gg", _htEraGg[i - 1]);
-                fmt = XLStyle.ReplaceUnquoted(fmt, "g", _htEraG[i - 1]);
+                fmt = XLStyle.ReplaceUnquoted(fmt, "ggg", _eraGgg[era - 1]);
+                fmt = XLStyle.ReplaceUnquoted(fmt, "gg", _eraGg[era - 1]);
+                fmt = XLStyle.ReplaceUnquoted(fmt, "g", _eraG[era - 1]);
 
                 // Replace year patterns.
                 fmt = XLStyle.ReplaceUnquoted(fmt, "ee", _jpCalendar.GetYear(value).ToString("00"));

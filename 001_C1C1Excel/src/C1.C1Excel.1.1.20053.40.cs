@@ -150,14 +150,14 @@ namespace C1.C1Excel {
         }
         
         internal XLColumnCollection Clone(XLSheet sheet) {
-            XLColumnCollection col = new XLColumnCollection(sheet);
-            col.Frozen = this.Frozen;
+            XLColumnCollection columns = new XLColumnCollection(sheet);
+            columns.Frozen = this.Frozen;
             for (int i = 0; (i < this.Count); i = (i + 1)) {
-                XLColumn xLColumn = this[i].Clone();
-                xLColumn._sheet = sheet;
-                col._list.Add(xLColumn);
+                XLColumn column = this[i].Clone();
+                column._sheet = sheet;
+                columns._list.Add(column);
             }
-            return col;
+            return columns;
         }
         
         internal void Load(BiffReader br) {
@@ -178,41 +178,41 @@ namespace C1.C1Excel {
             }
             XLStyle style = (this._sheet.Book._styles[ixfe] as XLStyle);
             for (int i = iColMin; (i <= iColMax); i = (i + 1)) {
-                XLColumn xLColumn = this._sheet.Columns[i];
-                xLColumn._width = width;
-                xLColumn._hidden = !((flags & 1) == 0);
-                xLColumn.Style = style;
+                XLColumn column = this._sheet.Columns[i];
+                column._width = width;
+                column._hidden = !((flags & 1) == 0);
+                column.Style = style;
             }
         }
         
         internal void Save(BiffWriter bw) {
             for (int i = 0; (i < this.Count); i = (i + 1)) {
-                XLColumn xLColumn = this[i];
-                if (((xLColumn.Width >= 0) 
-                            || ((xLColumn.Visible == false) 
-                            || (xLColumn.Style != null)))) {
+                XLColumn column = this[i];
+                if (((column.Width >= 0) 
+                            || ((column.Visible == false) 
+                            || (column.Style != null)))) {
                     int width = 0;
-                    if ((xLColumn._width < 0)) {
+                    if ((column._width < 0)) {
                         width = this._sheet._defColWidth;
                     }
                     else {
-                        width = xLColumn._width;
+                        width = column._width;
                     }
                     if ((width > 65535)) {
                         width = 65535;
                     }
                     int flags = 0;
-                    if (xLColumn._hidden) {
+                    if (column._hidden) {
                         flags = (flags | 1);
                     }
-                    if ((xLColumn._width >= 0)) {
+                    if ((column._width >= 0)) {
                         flags = (flags | 2);
                     }
                     bw.Open(BiffCode.COLINFO);
                     bw.Write(((ushort)(i)));
                     bw.Write(((ushort)(i)));
                     bw.Write(((ushort)(width)));
-                    bw.Write(((ushort)(xLColumn._ixfe)));
+                    bw.Write(((ushort)(column._ixfe)));
                     bw.Write(((ushort)(flags)));
                     bw.Write(((ushort)(0)));
                     bw.Close();
@@ -302,8 +302,7 @@ namespace C1.C1Excel {
                         row._cells.Add(null);
                     }
                     else {
-                        XLCell newcell = cell.Clone();
-                        row._cells.Add(newcell);
+                        row._cells.Add(cell.Clone());
                     }
                 }
             }
@@ -823,7 +822,6 @@ namespace C1.C1Excel {
         }
         
         internal void Load(System.IO.Stream stream) {
-            XLCell cell;
             bool freezePanes = false;
             this._opaqueTable = null;
             this._horizontalBreaks = null;
@@ -891,10 +889,9 @@ namespace C1.C1Excel {
                         break;
                     case BiffCode.HLINK:
                         XLHyperlink link = new XLHyperlink(br);
-                        for (int i2 = link._rowFirst; (i2 <= link._rowLast); i2 = (i2 + 1)) {
-                            for (int i3 = link._colFirst; (i3 <= link._colLast); i3 = (i3 + 1)) {
-                                cell = this[i2, i3];
-                                cell.Hyperlink = link._link;
+                        for (int row = link._rowFirst; (row <= link._rowLast); row = (row + 1)) {
+                            for (int col = link._colFirst; (col <= link._colLast); col = (col + 1)) {
+                                this[row, col].Hyperlink = link._link;
                             }
                         }
                         break;
@@ -975,68 +972,68 @@ namespace C1.C1Excel {
         
         internal void Save(System.IO.Stream stream) {
             this._offset = ((uint)(stream.Position));
-            BiffWriter record = new BiffWriter(stream);
+            BiffWriter bw = new BiffWriter(stream);
             BiffRecordBOF bof = new BiffRecordBOF(StreamType.SHEET);
-            bof.Save(record);
+            bof.Save(bw);
             if ((this._printSettings != null)) {
                 if ((this.PrintSettings.PrintHeaders == true)) {
-                    record.Open(BiffCode.PRINTHEADERS);
-                    record.Write(((short)(1)));
-                    record.Close();
+                    bw.Open(BiffCode.PRINTHEADERS);
+                    bw.Write(((short)(1)));
+                    bw.Close();
                 }
                 if ((this.PrintSettings.PrintGridlines == true)) {
-                    record.Open(BiffCode.PRINTGRIDLINES);
-                    record.Write(((short)(1)));
-                    record.Close();
+                    bw.Open(BiffCode.PRINTGRIDLINES);
+                    bw.Write(((short)(1)));
+                    bw.Close();
                 }
             }
-            record.Open(BiffCode.DEFROWHEIGHT);
-            record.Write(((short)(13)));
-            record.Write(this._defRowHeight);
-            record.Close();
+            bw.Open(BiffCode.DEFROWHEIGHT);
+            bw.Write(((short)(13)));
+            bw.Write(this._defRowHeight);
+            bw.Close();
             if ((this._printSettings != null)) {
-                this.PrintSettings.Write(record);
+                this.PrintSettings.Write(bw);
             }
             if ((this._horizontalBreaks != null)) {
-                this._horizontalBreaks.Save(record);
+                this._horizontalBreaks.Save(bw);
             }
             if ((this._verticalBreaks != null)) {
-                this._verticalBreaks.Save(record);
+                this._verticalBreaks.Save(bw);
             }
             if ((this.Locked == true)) {
-                record.Open(BiffCode.PROTECT);
-                record.Write(((short)(1)));
-                record.Close();
-                record.Open(BiffCode.OBJECTPROTECT);
-                record.Write(((short)(1)));
-                record.Close();
-                record.Open(BiffCode.SCENPROTECT);
-                record.Write(((short)(1)));
-                record.Close();
+                bw.Open(BiffCode.PROTECT);
+                bw.Write(((short)(1)));
+                bw.Close();
+                bw.Open(BiffCode.OBJECTPROTECT);
+                bw.Write(((short)(1)));
+                bw.Close();
+                bw.Open(BiffCode.SCENPROTECT);
+                bw.Write(((short)(1)));
+                bw.Close();
             }
-            record.Open(BiffCode.DEFCOLWIDTH);
-            record.Write(((ushort)(this._defColWidth / 256)));
-            record.Close();
-            record.Open(BiffCode.STANDARDWIDTH);
-            record.Write(this._defColWidth);
-            record.Close();
-            this.Columns.Save(record);
+            bw.Open(BiffCode.DEFCOLWIDTH);
+            bw.Write(((ushort)(this._defColWidth / 256)));
+            bw.Close();
+            bw.Open(BiffCode.STANDARDWIDTH);
+            bw.Write(this._defColWidth);
+            bw.Close();
+            this.Columns.Save(bw);
             int rows = this.Rows.Count;
             int cols = this.Columns.Count;
             foreach (XLCellRange range in this._merged) {
                 rows = System.Math.Max(rows, (range.RowTo + 1));
                 cols = System.Math.Max(cols, (range.ColumnTo + 1));
             }
-            record.Open(BiffCode.DIMENSIONS);
-            record.Write(0);
-            record.Write(rows);
-            record.Write(((short)(0)));
-            record.Write(((short)(cols)));
-            record.Write(((short)(0)));
-            record.Close();
-            this.Rows.Save(record);
-            for (int i1 = 0; (i1 < this.Rows.Count); i1 = (i1 + 1)) {
-                for (int i2 = 0; (i2 < this.Columns.Count); i2 = (i2 + XLCell.WriteRecord(this, record, i1, i2))) {
+            bw.Open(BiffCode.DIMENSIONS);
+            bw.Write(0);
+            bw.Write(rows);
+            bw.Write(((short)(0)));
+            bw.Write(((short)(cols)));
+            bw.Write(((short)(0)));
+            bw.Close();
+            this.Rows.Save(bw);
+            for (int row = 0; (row < this.Rows.Count); row = (row + 1)) {
+                for (int col = 0; (col < this.Columns.Count); col = (col + XLCell.WriteRecord(this, bw, row, col))) {
                 }
             }
             WindowSheetFlags flags = _defaultSheetFlags;
@@ -1045,48 +1042,48 @@ namespace C1.C1Excel {
                 flags = (flags | WindowSheetFlags.Displayed);
             }
             if ((this._hideGridLines == true)) {
-                flags = ((WindowSheetFlags)((flags & ~WindowSheetFlags.ShowGridLines)));
+                flags = (flags & ~WindowSheetFlags.ShowGridLines);
             }
             if (((this.Rows.Frozen > 0) 
                         || (this.Columns.Frozen > 0))) {
                 flags = (flags | WindowSheetFlags.FreezePanes);
                 flags = (flags | WindowSheetFlags.RemoveSplits);
             }
-            record.Open(BiffCode.WINDOW2);
-            record.Write(((short)(flags)));
-            record.Write(((short)(0)));
-            record.Write(((short)(0)));
-            record.Write(((short)(0)));
-            record.Write(((short)(0)));
-            record.Write(((short)(0)));
-            record.Write(((short)(0)));
-            record.Write(((int)(0)));
-            record.Close();
+            bw.Open(BiffCode.WINDOW2);
+            bw.Write(((short)(flags)));
+            bw.Write(((short)(0)));
+            bw.Write(((short)(0)));
+            bw.Write(((short)(0)));
+            bw.Write(((short)(0)));
+            bw.Write(((short)(0)));
+            bw.Write(((short)(0)));
+            bw.Write(0);
+            bw.Close();
             if (((this.Rows.Frozen > 0) 
                         || (this.Columns.Frozen > 0))) {
-                int pane = this.Rows.Frozen;
+                int rowPane = this.Rows.Frozen;
                 int colPane = this.Columns.Frozen;
                 int active = 3;
-                if (((pane > 0) 
+                if (((rowPane > 0) 
                             && (colPane == 0))) {
                     active = 3;
                 }
-                if (((pane == 0) 
+                if (((rowPane == 0) 
                             && (colPane > 0))) {
                     active = 1;
                 }
-                if (((pane > 0) 
+                if (((rowPane > 0) 
                             && (colPane > 0))) {
                     active = 0;
                 }
-                record.Open(BiffCode.PANE);
-                record.Write(((short)(colPane)));
-                record.Write(((short)(pane)));
-                record.Write(((short)(pane)));
-                record.Write(((short)(colPane)));
-                record.Write(((byte)(active)));
-                record.Write(((byte)(0)));
-                record.Close();
+                bw.Open(BiffCode.PANE);
+                bw.Write(((short)(colPane)));
+                bw.Write(((short)(rowPane)));
+                bw.Write(((short)(rowPane)));
+                bw.Write(((short)(colPane)));
+                bw.Write(((byte)(active)));
+                bw.Write(((byte)(0)));
+                bw.Close();
             }
             if (((this._merged != null) 
                         && (this._merged.Count > 0))) {
@@ -1094,25 +1091,25 @@ namespace C1.C1Excel {
                 int count = this._merged.Count;
                 while ((count > 0)) {
                     int length = System.Math.Min(count, 1024);
-                    record.Open(BiffCode.MERGEDCELLS);
-                    record.Write(((short)(length)));
+                    bw.Open(BiffCode.MERGEDCELLS);
+                    bw.Write(((short)(length)));
                     for (int i = index; (i < (index + length)); i = (i + 1)) {
                         XLCellRange range = this._merged[i];
-                        record.Write(((short)(range.RowFrom)));
-                        record.Write(((short)(range.RowTo)));
-                        record.Write(((short)(range.ColumnFrom)));
-                        record.Write(((short)(range.ColumnTo)));
+                        bw.Write(((short)(range.RowFrom)));
+                        bw.Write(((short)(range.RowTo)));
+                        bw.Write(((short)(range.ColumnFrom)));
+                        bw.Write(((short)(range.ColumnTo)));
                     }
-                    record.Close();
+                    bw.Close();
                     count = (count - length);
                     index = (index + length);
                 }
             }
             if ((this._opaqueTable != null)) {
-                this._opaqueTable.Save(record);
+                this._opaqueTable.Save(bw);
             }
-            record.Open(BiffCode.EOF);
-            record.Close();
+            bw.Open(BiffCode.EOF);
+            bw.Close();
         }
 
         internal enum WindowSheetFlags : short {

@@ -457,7 +457,7 @@ namespace C1.C1Excel
             wr.Write((short)8000);
             wr.Write((short)56);
             wr.Write((short)activeTab); // active tab
-            wr.Write((short)firstVisibleTab); // fist visible tab
+            wr.Write(firstVisibleTab); // fist visible tab
             wr.Write((short)1); // no tabs selected
             wr.Write((short)600); // tab bar width
             wr.Close();
@@ -476,7 +476,7 @@ namespace C1.C1Excel
                 if (fmt >= 164)
                 {
                     wr.Open(BiffCode.FORMAT);
-                    wr.Write((short)fmt);
+                    wr.Write(fmt);
                     wr.Write((string)_formats[fmt]);
                     wr.Close();
                 }

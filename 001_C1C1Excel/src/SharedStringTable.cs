@@ -40,8 +40,7 @@ namespace C1.C1Excel
 		public override int IndexOf(object value) 
 		{
 			// An unknown value makes the Hashtable return null, and the unboxing cast then throws.
-			int result = (int)_ht[value];
-			return result;
+			return (int)_ht[value];
 		}
 
 		//--------------------------------------------------------------------
