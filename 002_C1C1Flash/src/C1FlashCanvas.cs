@@ -63,7 +63,7 @@ namespace C1.C1Flash {
             // Movie dimensions are 20 units per canvas point. For example, 550 by 400 becomes
             // 11000 by 8000. The internal constructor is used, so the movie does not perform its
             // own licence check.
-            _mov = new C1FlashMovie(width * 20, height * 20, true);
+            _mov = new C1FlashMovie(width * Constants.TWIPS, height * Constants.TWIPS, true);
             _curFrame = 0;
         }
 
@@ -137,8 +137,8 @@ namespace C1.C1Flash {
         public void RenderToFile(string fileName) {
             // Canvas size is pushed into the movie on every render, so Width and Height changes
             // made after construction take effect. For example, 2880 becomes 57600.
-            _mov.Width = _width * 20;
-            _mov.Height = _height * 20;
+            _mov.Width = _width * Constants.TWIPS;
+            _mov.Height = _height * Constants.TWIPS;
             _mov.RenderToFile(fileName);
         }
 
@@ -149,8 +149,8 @@ namespace C1.C1Flash {
         [C1Description("Renders the flash content to a memory stream.")]
         public void RenderToStream(System.IO.MemoryStream memStream) {
             // Same size synchronisation as RenderToFile. It must happen before the movie renders.
-            _mov.Width = _width * 20;
-            _mov.Height = _height * 20;
+            _mov.Width = _width * Constants.TWIPS;
+            _mov.Height = _height * Constants.TWIPS;
             _mov.RenderToStream(memStream);
         }
     }

@@ -53,7 +53,7 @@ namespace C1.C1Flash
 
 		private Assembly m_callingAssembly = Assembly.GetCallingAssembly();
 
-		FButton m_frist, m_prev, m_next, m_last;
+		FButton m_first, m_prev, m_next, m_last;
 		#endregion
 
 		enum ButtonType {Back = 0, Next = 1, First = 2, Last = 3};
@@ -612,7 +612,7 @@ namespace C1.C1Flash
 			return (Bitmap)img.Clone();
 		}
 
-		private bool IsCustomerButton
+		private bool IsCustomButton
 		{
 			get 
 			{ 
@@ -626,14 +626,14 @@ namespace C1.C1Flash
 			}
 		}
 
-		private FButton CreateNavigatorButton(int n, ButtonType type, Rectangle bounds)
+		private FButton CreateNavigatorButton(int imageSet, ButtonType type, Rectangle bounds)
 		{
 			Assembly asm = System.Reflection.Assembly.GetExecutingAssembly();
-			string index = asm.GetName().Name + ".ButtonImages._" + n + "." + type.ToString().ToLower() + ".";
+			string resourcePrefix = asm.GetName().Name + ".ButtonImages._" + imageSet + "." + type.ToString().ToLower() + ".";
 
 			Bitmap up;
 
-			if (IsCustomerButton)
+			if (IsCustomButton)
 			{
 				up = this.GetCustomImage(type, 0);
 			}
@@ -641,11 +641,11 @@ namespace C1.C1Flash
 			{
 				try
 				{
-					up = new Bitmap(asm.GetManifestResourceStream(index + "up.jpg"));
+					up = new Bitmap(asm.GetManifestResourceStream(resourcePrefix + "up.jpg"));
 				}
 				catch (Exception)
 				{
-					up = new Bitmap(asm.GetManifestResourceStream(index + "up.bmp"));
+					up = new Bitmap(asm.GetManifestResourceStream(resourcePrefix + "up.bmp"));
 					// Only the BMP fallback images treat red as transparent. The JPEG images are
 					// used as they are.
 					up.MakeTransparent(Color.Red);
@@ -660,7 +660,7 @@ namespace C1.C1Flash
 			up.Dispose();
 
 			Bitmap over;
-			if (IsCustomerButton)
+			if (IsCustomButton)
 			{
 				over = this.GetCustomImage(type, 1);
 			}
@@ -668,11 +668,11 @@ namespace C1.C1Flash
 			{
 				try
 				{
-					over = new Bitmap(asm.GetManifestResourceStream(index + "over.jpg"));
+					over = new Bitmap(asm.GetManifestResourceStream(resourcePrefix + "over.jpg"));
 				}
 				catch (Exception)
 				{
-					over = new Bitmap(asm.GetManifestResourceStream(index + "over.bmp"));
+					over = new Bitmap(asm.GetManifestResourceStream(resourcePrefix + "over.bmp"));
 					over.MakeTransparent(Color.Red);
 				}
 			}
@@ -680,7 +680,7 @@ namespace C1.C1Flash
 			over.Dispose();
 
 			Bitmap down;
-			if (IsCustomerButton)
+			if (IsCustomButton)
 			{
 				down = this.GetCustomImage(type, 2);
 			}
@@ -688,11 +688,11 @@ namespace C1.C1Flash
 			{
 				try
 				{
-					down = new Bitmap(asm.GetManifestResourceStream(index + "down.jpg"));
+					down = new Bitmap(asm.GetManifestResourceStream(resourcePrefix + "down.jpg"));
 				}
 				catch (Exception)
 				{
-					down = new Bitmap(asm.GetManifestResourceStream(index + "down.bmp"));
+					down = new Bitmap(asm.GetManifestResourceStream(resourcePrefix + "down.bmp"));
 					down.MakeTransparent(Color.Red);
 				}
 			}
@@ -806,10 +806,10 @@ namespace C1.C1Flash
 			}
 
 			Rectangle bounds = new Rectangle(staticText.Location, staticText.Size);
-			SolidBrush bgColor = new SolidBrush(staticText.ForeColor);
+			SolidBrush brush = new SolidBrush(staticText.ForeColor);
 
-			FEditText text = FPage.CreateFEditText(staticText.Text, staticText.Font, bgColor, bounds, true, StringFormat.GenericDefault);
-			bgColor.Dispose();
+			FEditText text = FPage.CreateFEditText(staticText.Text, staticText.Font, brush, bounds, true, StringFormat.GenericDefault);
+			brush.Dispose();
 
 			return text;
 		}
@@ -829,9 +829,9 @@ namespace C1.C1Flash
 			}
 
 			Rectangle bounds = new Rectangle(staticText.Location, staticText.Size);
-			SolidBrush bgColor = new SolidBrush(staticText.ForeColor);
-			FEditText text = FPage.CreateFEditText(staticText.Text, staticText.Font, bgColor, bounds, true, StringFormat.GenericDefault);
-			bgColor.Dispose();
+			SolidBrush brush = new SolidBrush(staticText.ForeColor);
+			FEditText text = FPage.CreateFEditText(staticText.Text, staticText.Font, brush, bounds, true, StringFormat.GenericDefault);
+			brush.Dispose();
 			return text;
 		}
 
@@ -849,17 +849,17 @@ namespace C1.C1Flash
 			}
 
 			Rectangle bounds = new Rectangle(pageNumber.Location, pageNumber.Size);
-			SolidBrush bgColor = new SolidBrush(pageNumber.ForeColor);
+			SolidBrush brush = new SolidBrush(pageNumber.ForeColor);
 			// The number shown counts from 1, so the first page (index 0) shows 1.
-			FEditText text = FPage.CreateFEditText((index + 1).ToString(), pageNumber.Font, bgColor, bounds, true, StringFormat.GenericDefault);
-			bgColor.Dispose();
+			FEditText text = FPage.CreateFEditText((index + 1).ToString(), pageNumber.Font, brush, bounds, true, StringFormat.GenericDefault);
+			brush.Dispose();
 
 			return text;
 		}
 
 		private void AddNavToFirstPage()
 		{
-			m_frist = CreateFirstButton();
+			m_first = CreateFirstButton();
 			m_prev = CreatePrevButton();
 			m_next = CreateNextButton();
 			m_last = CreateLastButton();
@@ -867,9 +867,9 @@ namespace C1.C1Flash
 			// The depths are fixed to 0xFF9B to 0xFF9E in First, Back, Next, Last order. They sit
 			// below the header, footer and number depths (0xFFAF and up), so text is drawn over
 			// the buttons.
-			if (m_frist != null)
+			if (m_first != null)
 			{
-				m_frist.Depth = 0xFF9B;
+				m_first.Depth = 0xFF9B;
 			}
 			if (m_prev != null)
 			{
@@ -893,9 +893,9 @@ namespace C1.C1Flash
 
 				if (j == 0)
 				{
-					if (m_frist != null)
+					if (m_first != null)
 					{
-						page.AddEntityInNextShowFrame(m_frist);
+						page.AddEntityInNextShowFrame(m_first);
 					}
 					if (m_prev != null)
 					{
@@ -912,10 +912,10 @@ namespace C1.C1Flash
 				}
 				else
 				{
-					if (m_frist != null)
+					if (m_first != null)
 					{
-						page.SetEntityInOrigState(m_frist);
-						page.AddEntityInNextShowFrame(m_frist);
+						page.SetEntityInOrigState(m_first);
+						page.AddEntityInNextShowFrame(m_first);
 					}
 					if (m_prev != null)
 					{

@@ -53,7 +53,7 @@ namespace C1Flash.Tests
             C1FlashCanvas canvas = (C1FlashCanvas)FormatterServices.GetUninitializedObject(typeof(C1FlashCanvas));
             Set(canvas, "_width", width);
             Set(canvas, "_height", height);
-            Set(canvas, "_mov", new C1FlashMovie(width * 20, height * 20, true));
+            Set(canvas, "_mov", new C1FlashMovie(width * Constants.TWIPS, height * Constants.TWIPS, true));
             Set(canvas, "_curFrame", 0);
             return canvas;
         }

@@ -79,15 +79,15 @@ namespace C1.C1Flash.SlideDesigner
 		{
 			get 
 			{
-				string ausText = this.Text;
-				if (ausText == null || ausText.Length == 0)
+				string text = this.Text;
+				if (text == null || text.Length == 0)
 					return base.DefaultSize;
 				if (this.slide == null)
 					return base.DefaultSize;
 				// Measurement needs the slide's window. Without a slide, or with empty text, the
 				// size is 2x2.
 				Graphics graphics = Graphics.FromHwnd(this.slide.Handle);
-				SizeF textSize = graphics.MeasureString(ausText, this.Font);
+				SizeF textSize = graphics.MeasureString(text, this.Font);
 				graphics.Dispose();
 				// Truncates, then pads, e.g. 57.3x13.8 becomes 61x15.
 				return new Size((int)textSize.Width + 4, (int)textSize.Height + 2);
