@@ -96,7 +96,7 @@ namespace lanlanex.DataObjects {
 			// The relation name must match the schema text exactly, including the spaces around
 			// the hyphen; the matching RelationName property below returns the same string.
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityEventActivities - ActivEvent_Activ_Info");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivEvent_Activ_InfoRow [] rows = new ActivEvent_Activ_InfoRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivEvent_Activ_InfoRow(childRows[i]);
@@ -107,7 +107,7 @@ namespace lanlanex.DataObjects {
 
 		public ActivEvent_F_ActivCalRow[] GetActivEvent_F_ActivCalRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityEventActivities - ActivEvent_F_ActivCal");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivEvent_F_ActivCalRow [] rows = new ActivEvent_F_ActivCalRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivEvent_F_ActivCalRow(childRows[i]);
@@ -118,7 +118,7 @@ namespace lanlanex.DataObjects {
 
 		public ActivEvent_M_ActivCalRow[] GetActivEvent_M_ActivCalRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityEventActivities - ActivEvent_M_ActivCal");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivEvent_M_ActivCalRow [] rows = new ActivEvent_M_ActivCalRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivEvent_M_ActivCalRow(childRows[i]);
@@ -129,7 +129,7 @@ namespace lanlanex.DataObjects {
 
 		public ActivEvent_VigorRow[] GetActivEvent_VigorRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityEventActivities - ActivEvent_Vigor");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivEvent_VigorRow [] rows = new ActivEvent_VigorRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivEvent_VigorRow(childRows[i]);
@@ -140,7 +140,7 @@ namespace lanlanex.DataObjects {
 
 		public ActivityEventDurationRow[] GetActivityEventDurationRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityEventActivities - ActivityEventDuration");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivityEventDurationRow [] rows = new ActivityEventDurationRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivityEventDurationRow(childRows[i]);

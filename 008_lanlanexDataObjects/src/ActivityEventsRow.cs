@@ -108,7 +108,7 @@ namespace lanlanex.DataObjects {
 			// The relation names here must match the schema text exactly, spaces and hyphen
 			// included.
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityEvents - ActivEvent_Activity");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivEvent_ActivityRow [] rows = new ActivEvent_ActivityRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivEvent_ActivityRow(childRows[i]);
@@ -119,7 +119,7 @@ namespace lanlanex.DataObjects {
 
 		public ActivEvent_F_EventCalRow[] GetActivEvent_F_EventCalRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityEvents - ActivEvent_F_EventCal");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivEvent_F_EventCalRow [] rows = new ActivEvent_F_EventCalRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivEvent_F_EventCalRow(childRows[i]);
@@ -130,7 +130,7 @@ namespace lanlanex.DataObjects {
 
 		public ActivEvent_M_EventCalRow[] GetActivEvent_M_EventCalRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityEvents - ActivEvent_M_EventCal");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivEvent_M_EventCalRow [] rows = new ActivEvent_M_EventCalRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivEvent_M_EventCalRow(childRows[i]);
@@ -141,7 +141,7 @@ namespace lanlanex.DataObjects {
 
 		public ActivEvent_Plan_InfoRow[] GetActivEvent_Plan_InfoRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityEvents - ActivEvent_Plan_Info");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivEvent_Plan_InfoRow [] rows = new ActivEvent_Plan_InfoRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivEvent_Plan_InfoRow(childRows[i]);
@@ -152,7 +152,7 @@ namespace lanlanex.DataObjects {
 
 		public ActivEvent_Sum_TimeRow[] GetActivEvent_Sum_TimeRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityEvents - ActivEvent_Sum_Time");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivEvent_Sum_TimeRow [] rows = new ActivEvent_Sum_TimeRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivEvent_Sum_TimeRow(childRows[i]);
@@ -167,7 +167,7 @@ namespace lanlanex.DataObjects {
 		/// </summary>
 		public ActivityEventActivitiesRow[] GetActivityEventActivitiesRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityEvents - ActivityEventActivities");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivityEventActivitiesRow [] rows = new ActivityEventActivitiesRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivityEventActivitiesRow(childRows[i]);

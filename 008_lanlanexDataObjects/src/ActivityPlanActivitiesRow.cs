@@ -105,7 +105,7 @@ namespace lanlanex.DataObjects {
 		/// </summary>
 		public ActivityEventActivitiesRow[] GetActivityEventActivitiesRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityPlanActivities - ActivityEventActivities");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivityEventActivitiesRow [] rows = new ActivityEventActivitiesRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivityEventActivitiesRow(childRows[i]);
@@ -119,7 +119,7 @@ namespace lanlanex.DataObjects {
 		/// </summary>
 		public ActivityPlanEnergyRow[] GetActivityPlanEnergyRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityPlanActivities - ActivityPlanEnergy");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivityPlanEnergyRow [] rows = new ActivityPlanEnergyRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivityPlanEnergyRow(childRows[i]);
@@ -130,7 +130,7 @@ namespace lanlanex.DataObjects {
 
 		public ActivPlan_ActivityInfoRow[] GetActivPlan_ActivityInfoRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityPlanActivities - ActivPlan_ActivityInfo");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivPlan_ActivityInfoRow [] rows = new ActivPlan_ActivityInfoRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivPlan_ActivityInfoRow(childRows[i]);
@@ -141,7 +141,7 @@ namespace lanlanex.DataObjects {
 
 		public ActivPlan_EnergyRow[] GetActivPlan_EnergyRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityPlanActivities - ActivPlan_Energy");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivPlan_EnergyRow [] rows = new ActivPlan_EnergyRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivPlan_EnergyRow(childRows[i]);

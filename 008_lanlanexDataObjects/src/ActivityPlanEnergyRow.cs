@@ -96,7 +96,7 @@ namespace lanlanex.DataObjects {
 		/// </summary>
 		public ActivityEventDurationRow[] GetActivityEventDurationRows() {
 			C1DataRow [] childRows = _c1DataRow.GetChildRows("ActivityPlanEnergy - ActivityEventDuration");
-			int len = (int)childRows.Length;
+			int len = childRows.Length;
 			ActivityEventDurationRow [] rows = new ActivityEventDurationRow[len];
 			for(int i = 0; i < len; i++) {
 				rows[i] = new ActivityEventDurationRow(childRows[i]);

@@ -38,20 +38,20 @@ get
 {
 // Ordinals 0 to 4 must follow the table's column order; a reorder breaks every accessor in this
 // class.
-return (int)(_c1DataRow.GetFieldValueNotNull((int)0));
+return (int)(_c1DataRow.GetFieldValueNotNull(0));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)0, (object)value);
+_c1DataRow.SetFieldValue(0, (object)value);
 }
 }
 public bool IsAthleteSupplementPlanKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)0);
+return _c1DataRow.IsFieldValueNull(0);
 }
 public void SetAthleteSupplementPlanKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)0);
+_c1DataRow.SetFieldValueNull(0);
 }
 public static string FieldNameAthleteSupplementPlanKey
 {
@@ -64,20 +64,20 @@ public int AthleteKey
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)1));
+return (int)(_c1DataRow.GetFieldValueNotNull(1));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)1, (object)value);
+_c1DataRow.SetFieldValue(1, (object)value);
 }
 }
 public bool IsAthleteKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)1);
+return _c1DataRow.IsFieldValueNull(1);
 }
 public void SetAthleteKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)1);
+_c1DataRow.SetFieldValueNull(1);
 }
 public static string FieldNameAthleteKey
 {
@@ -90,20 +90,20 @@ public int SupplementPlanKey
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)2));
+return (int)(_c1DataRow.GetFieldValueNotNull(2));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)2, (object)value);
+_c1DataRow.SetFieldValue(2, (object)value);
 }
 }
 public bool IsSupplementPlanKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)2);
+return _c1DataRow.IsFieldValueNull(2);
 }
 public void SetSupplementPlanKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)2);
+_c1DataRow.SetFieldValueNull(2);
 }
 public static string FieldNameSupplementPlanKey
 {
@@ -118,20 +118,20 @@ get
 {
 // Check IsActiveFlagNull before reading when the flag may be unset, since a null bool cannot be
 // unboxed.
-return (bool)(_c1DataRow.GetFieldValueNotNull((int)3));
+return (bool)(_c1DataRow.GetFieldValueNotNull(3));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)3, (object)value);
+_c1DataRow.SetFieldValue(3, (object)value);
 }
 }
 public bool IsActiveFlagNull()
 {
-return _c1DataRow.IsFieldValueNull((int)3);
+return _c1DataRow.IsFieldValueNull(3);
 }
 public void SetActiveFlagNull()
 {
-_c1DataRow.SetFieldValueNull((int)3);
+_c1DataRow.SetFieldValueNull(3);
 }
 public static string FieldNameActiveFlag
 {
@@ -144,20 +144,20 @@ public string Notes
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)4));
+return (string)(_c1DataRow.GetFieldValueNotNull(4));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)4, (object)value);
+_c1DataRow.SetFieldValue(4, (object)value);
 }
 }
 public bool IsNotesNull()
 {
-return _c1DataRow.IsFieldValueNull((int)4);
+return _c1DataRow.IsFieldValueNull(4);
 }
 public void SetNotesNull()
 {
-_c1DataRow.SetFieldValueNull((int)4);
+_c1DataRow.SetFieldValueNull(4);
 }
 public static string FieldNameNotes
 {

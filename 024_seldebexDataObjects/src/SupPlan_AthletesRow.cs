@@ -36,20 +36,20 @@ public int AthleteKey
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)0));
+return (int)(_c1DataRow.GetFieldValueNotNull(0));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)0, (object)value);
+_c1DataRow.SetFieldValue(0, (object)value);
 }
 }
 public bool IsAthleteKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)0);
+return _c1DataRow.IsFieldValueNull(0);
 }
 public void SetAthleteKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)0);
+_c1DataRow.SetFieldValueNull(0);
 }
 public static string FieldNameAthleteKey
 {
@@ -63,20 +63,20 @@ public string AthleteName
 get
 {
 // Ordinal 1 must stay the name column; the cast fails if another column type sits there.
-return (string)(_c1DataRow.GetFieldValueNotNull((int)1));
+return (string)(_c1DataRow.GetFieldValueNotNull(1));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)1, (object)value);
+_c1DataRow.SetFieldValue(1, (object)value);
 }
 }
 public bool IsAthleteNameNull()
 {
-return _c1DataRow.IsFieldValueNull((int)1);
+return _c1DataRow.IsFieldValueNull(1);
 }
 public void SetAthleteNameNull()
 {
-_c1DataRow.SetFieldValueNull((int)1);
+_c1DataRow.SetFieldValueNull(1);
 }
 public static string FieldNameAthleteName
 {

@@ -36,20 +36,20 @@ public int SupplementPlanDayKey
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)0));
+return (int)(_c1DataRow.GetFieldValueNotNull(0));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)0, (object)value);
+_c1DataRow.SetFieldValue(0, (object)value);
 }
 }
 public bool IsSupplementPlanDayKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)0);
+return _c1DataRow.IsFieldValueNull(0);
 }
 public void SetSupplementPlanDayKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)0);
+_c1DataRow.SetFieldValueNull(0);
 }
 public static string FieldNameSupplementPlanDayKey
 {
@@ -62,20 +62,20 @@ public string Day_Info
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)1));
+return (string)(_c1DataRow.GetFieldValueNotNull(1));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)1, (object)value);
+_c1DataRow.SetFieldValue(1, (object)value);
 }
 }
 public bool IsDay_InfoNull()
 {
-return _c1DataRow.IsFieldValueNull((int)1);
+return _c1DataRow.IsFieldValueNull(1);
 }
 public void SetDay_InfoNull()
 {
-_c1DataRow.SetFieldValueNull((int)1);
+_c1DataRow.SetFieldValueNull(1);
 }
 public static string FieldNameDay_Info
 {

@@ -36,20 +36,20 @@ public int SupplementPlanTimingKey
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)0));
+return (int)(_c1DataRow.GetFieldValueNotNull(0));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)0, (object)value);
+_c1DataRow.SetFieldValue(0, (object)value);
 }
 }
 public bool IsSupplementPlanTimingKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)0);
+return _c1DataRow.IsFieldValueNull(0);
 }
 public void SetSupplementPlanTimingKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)0);
+_c1DataRow.SetFieldValueNull(0);
 }
 public static string FieldNameSupplementPlanTimingKey
 {
@@ -62,20 +62,20 @@ public string Timing_Info
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)1));
+return (string)(_c1DataRow.GetFieldValueNotNull(1));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)1, (object)value);
+_c1DataRow.SetFieldValue(1, (object)value);
 }
 }
 public bool IsTiming_InfoNull()
 {
-return _c1DataRow.IsFieldValueNull((int)1);
+return _c1DataRow.IsFieldValueNull(1);
 }
 public void SetTiming_InfoNull()
 {
-_c1DataRow.SetFieldValueNull((int)1);
+_c1DataRow.SetFieldValueNull(1);
 }
 public static string FieldNameTiming_Info
 {

@@ -47,22 +47,22 @@ get
 {
 // GetFieldValueNotNull is used so a null field is not cast straight to a value type; check
 // IsSupplementKeyNull first when the column may be empty.
-return (int)(_c1DataRow.GetFieldValueNotNull((int)0));
+return (int)(_c1DataRow.GetFieldValueNotNull(0));
 }
 set
 {
 // Value types are boxed to object here; the cast back in the getter must use the same type, so a
 // stored int cannot be read as float or the reverse.
-_c1DataRow.SetFieldValue((int)0, (object)value);
+_c1DataRow.SetFieldValue(0, (object)value);
 }
 }
 public bool IsSupplementKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)0);
+return _c1DataRow.IsFieldValueNull(0);
 }
 public void SetSupplementKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)0);
+_c1DataRow.SetFieldValueNull(0);
 }
 /// <summary>
 /// The FieldName properties return the column names as strings for code that works with columns by
@@ -79,20 +79,20 @@ public string SupplementName
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)1));
+return (string)(_c1DataRow.GetFieldValueNotNull(1));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)1, (object)value);
+_c1DataRow.SetFieldValue(1, (object)value);
 }
 }
 public bool IsSupplementNameNull()
 {
-return _c1DataRow.IsFieldValueNull((int)1);
+return _c1DataRow.IsFieldValueNull(1);
 }
 public void SetSupplementNameNull()
 {
-_c1DataRow.SetFieldValueNull((int)1);
+_c1DataRow.SetFieldValueNull(1);
 }
 public static string FieldNameSupplementName
 {
@@ -105,20 +105,20 @@ public bool SupplementActiveFlag
 {
 get
 {
-return (bool)(_c1DataRow.GetFieldValueNotNull((int)2));
+return (bool)(_c1DataRow.GetFieldValueNotNull(2));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)2, (object)value);
+_c1DataRow.SetFieldValue(2, (object)value);
 }
 }
 public bool IsSupplementActiveFlagNull()
 {
-return _c1DataRow.IsFieldValueNull((int)2);
+return _c1DataRow.IsFieldValueNull(2);
 }
 public void SetSupplementActiveFlagNull()
 {
-_c1DataRow.SetFieldValueNull((int)2);
+_c1DataRow.SetFieldValueNull(2);
 }
 public static string FieldNameSupplementActiveFlag
 {
@@ -131,20 +131,20 @@ public int ServingSizeUOMkey
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)3));
+return (int)(_c1DataRow.GetFieldValueNotNull(3));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)3, (object)value);
+_c1DataRow.SetFieldValue(3, (object)value);
 }
 }
 public bool IsServingSizeUOMkeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)3);
+return _c1DataRow.IsFieldValueNull(3);
 }
 public void SetServingSizeUOMkeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)3);
+_c1DataRow.SetFieldValueNull(3);
 }
 public static string FieldNameServingSizeUOMkey
 {
@@ -157,20 +157,20 @@ public int SupplementTypeKey
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)4));
+return (int)(_c1DataRow.GetFieldValueNotNull(4));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)4, (object)value);
+_c1DataRow.SetFieldValue(4, (object)value);
 }
 }
 public bool IsSupplementTypeKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)4);
+return _c1DataRow.IsFieldValueNull(4);
 }
 public void SetSupplementTypeKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)4);
+_c1DataRow.SetFieldValueNull(4);
 }
 public static string FieldNameSupplementTypeKey
 {
@@ -183,20 +183,20 @@ public int GlycemicIndex
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)5));
+return (int)(_c1DataRow.GetFieldValueNotNull(5));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)5, (object)value);
+_c1DataRow.SetFieldValue(5, (object)value);
 }
 }
 public bool IsGlycemicIndexNull()
 {
-return _c1DataRow.IsFieldValueNull((int)5);
+return _c1DataRow.IsFieldValueNull(5);
 }
 public void SetGlycemicIndexNull()
 {
-_c1DataRow.SetFieldValueNull((int)5);
+_c1DataRow.SetFieldValueNull(5);
 }
 public static string FieldNameGlycemicIndex
 {
@@ -209,20 +209,20 @@ public int ManufacturerKey
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)6));
+return (int)(_c1DataRow.GetFieldValueNotNull(6));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)6, (object)value);
+_c1DataRow.SetFieldValue(6, (object)value);
 }
 }
 public bool IsManufacturerKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)6);
+return _c1DataRow.IsFieldValueNull(6);
 }
 public void SetManufacturerKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)6);
+_c1DataRow.SetFieldValueNull(6);
 }
 public static string FieldNameManufacturerKey
 {
@@ -235,20 +235,20 @@ public string SupplementCode
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)7));
+return (string)(_c1DataRow.GetFieldValueNotNull(7));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)7, (object)value);
+_c1DataRow.SetFieldValue(7, (object)value);
 }
 }
 public bool IsSupplementCodeNull()
 {
-return _c1DataRow.IsFieldValueNull((int)7);
+return _c1DataRow.IsFieldValueNull(7);
 }
 public void SetSupplementCodeNull()
 {
-_c1DataRow.SetFieldValueNull((int)7);
+_c1DataRow.SetFieldValueNull(7);
 }
 public static string FieldNameSupplementCode
 {
@@ -261,20 +261,20 @@ public int SupplementMethodKey
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)8));
+return (int)(_c1DataRow.GetFieldValueNotNull(8));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)8, (object)value);
+_c1DataRow.SetFieldValue(8, (object)value);
 }
 }
 public bool IsSupplementMethodKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)8);
+return _c1DataRow.IsFieldValueNull(8);
 }
 public void SetSupplementMethodKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)8);
+_c1DataRow.SetFieldValueNull(8);
 }
 public static string FieldNameSupplementMethodKey
 {
@@ -287,20 +287,20 @@ public int SupplementGroupKey
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)9));
+return (int)(_c1DataRow.GetFieldValueNotNull(9));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)9, (object)value);
+_c1DataRow.SetFieldValue(9, (object)value);
 }
 }
 public bool IsSupplementGroupKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)9);
+return _c1DataRow.IsFieldValueNull(9);
 }
 public void SetSupplementGroupKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)9);
+_c1DataRow.SetFieldValueNull(9);
 }
 public static string FieldNameSupplementGroupKey
 {
@@ -317,20 +317,20 @@ public float ServingSize
 {
 get
 {
-return (float)(_c1DataRow.GetFieldValueNotNull((int)10));
+return (float)(_c1DataRow.GetFieldValueNotNull(10));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)10, (object)value);
+_c1DataRow.SetFieldValue(10, (object)value);
 }
 }
 public bool IsServingSizeNull()
 {
-return _c1DataRow.IsFieldValueNull((int)10);
+return _c1DataRow.IsFieldValueNull(10);
 }
 public void SetServingSizeNull()
 {
-_c1DataRow.SetFieldValueNull((int)10);
+_c1DataRow.SetFieldValueNull(10);
 }
 public static string FieldNameServingSize
 {
@@ -343,20 +343,20 @@ public float ServingMilligrams
 {
 get
 {
-return (float)(_c1DataRow.GetFieldValueNotNull((int)11));
+return (float)(_c1DataRow.GetFieldValueNotNull(11));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)11, (object)value);
+_c1DataRow.SetFieldValue(11, (object)value);
 }
 }
 public bool IsServingMilligramsNull()
 {
-return _c1DataRow.IsFieldValueNull((int)11);
+return _c1DataRow.IsFieldValueNull(11);
 }
 public void SetServingMilligramsNull()
 {
-_c1DataRow.SetFieldValueNull((int)11);
+_c1DataRow.SetFieldValueNull(11);
 }
 public static string FieldNameServingMilligrams
 {
@@ -369,20 +369,20 @@ public int ConserveMethodKey
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)12));
+return (int)(_c1DataRow.GetFieldValueNotNull(12));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)12, (object)value);
+_c1DataRow.SetFieldValue(12, (object)value);
 }
 }
 public bool IsConserveMethodKeyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)12);
+return _c1DataRow.IsFieldValueNull(12);
 }
 public void SetConserveMethodKeyNull()
 {
-_c1DataRow.SetFieldValueNull((int)12);
+_c1DataRow.SetFieldValueNull(12);
 }
 public static string FieldNameConserveMethodKey
 {
@@ -399,20 +399,20 @@ public int BarscanCode
 {
 get
 {
-return (int)(_c1DataRow.GetFieldValueNotNull((int)13));
+return (int)(_c1DataRow.GetFieldValueNotNull(13));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)13, (object)value);
+_c1DataRow.SetFieldValue(13, (object)value);
 }
 }
 public bool IsBarscanCodeNull()
 {
-return _c1DataRow.IsFieldValueNull((int)13);
+return _c1DataRow.IsFieldValueNull(13);
 }
 public void SetBarscanCodeNull()
 {
-_c1DataRow.SetFieldValueNull((int)13);
+_c1DataRow.SetFieldValueNull(13);
 }
 public static string FieldNameBarscanCode
 {
@@ -425,20 +425,20 @@ public string SupplementDesc
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)14));
+return (string)(_c1DataRow.GetFieldValueNotNull(14));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)14, (object)value);
+_c1DataRow.SetFieldValue(14, (object)value);
 }
 }
 public bool IsSupplementDescNull()
 {
-return _c1DataRow.IsFieldValueNull((int)14);
+return _c1DataRow.IsFieldValueNull(14);
 }
 public void SetSupplementDescNull()
 {
-_c1DataRow.SetFieldValueNull((int)14);
+_c1DataRow.SetFieldValueNull(14);
 }
 public static string FieldNameSupplementDesc
 {
@@ -451,20 +451,20 @@ public string RecommendedUse
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)15));
+return (string)(_c1DataRow.GetFieldValueNotNull(15));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)15, (object)value);
+_c1DataRow.SetFieldValue(15, (object)value);
 }
 }
 public bool IsRecommendedUseNull()
 {
-return _c1DataRow.IsFieldValueNull((int)15);
+return _c1DataRow.IsFieldValueNull(15);
 }
 public void SetRecommendedUseNull()
 {
-_c1DataRow.SetFieldValueNull((int)15);
+_c1DataRow.SetFieldValueNull(15);
 }
 public static string FieldNameRecommendedUse
 {
@@ -477,20 +477,20 @@ public string Warning
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)16));
+return (string)(_c1DataRow.GetFieldValueNotNull(16));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)16, (object)value);
+_c1DataRow.SetFieldValue(16, (object)value);
 }
 }
 public bool IsWarningNull()
 {
-return _c1DataRow.IsFieldValueNull((int)16);
+return _c1DataRow.IsFieldValueNull(16);
 }
 public void SetWarningNull()
 {
-_c1DataRow.SetFieldValueNull((int)16);
+_c1DataRow.SetFieldValueNull(16);
 }
 public static string FieldNameWarning
 {
@@ -503,20 +503,20 @@ public string Theory
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)17));
+return (string)(_c1DataRow.GetFieldValueNotNull(17));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)17, (object)value);
+_c1DataRow.SetFieldValue(17, (object)value);
 }
 }
 public bool IsTheoryNull()
 {
-return _c1DataRow.IsFieldValueNull((int)17);
+return _c1DataRow.IsFieldValueNull(17);
 }
 public void SetTheoryNull()
 {
-_c1DataRow.SetFieldValueNull((int)17);
+_c1DataRow.SetFieldValueNull(17);
 }
 public static string FieldNameTheory
 {
@@ -529,20 +529,20 @@ public string ScientificSupport
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)18));
+return (string)(_c1DataRow.GetFieldValueNotNull(18));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)18, (object)value);
+_c1DataRow.SetFieldValue(18, (object)value);
 }
 }
 public bool IsScientificSupportNull()
 {
-return _c1DataRow.IsFieldValueNull((int)18);
+return _c1DataRow.IsFieldValueNull(18);
 }
 public void SetScientificSupportNull()
 {
-_c1DataRow.SetFieldValueNull((int)18);
+_c1DataRow.SetFieldValueNull(18);
 }
 public static string FieldNameScientificSupport
 {
@@ -555,20 +555,20 @@ public string Safety
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)19));
+return (string)(_c1DataRow.GetFieldValueNotNull(19));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)19, (object)value);
+_c1DataRow.SetFieldValue(19, (object)value);
 }
 }
 public bool IsSafetyNull()
 {
-return _c1DataRow.IsFieldValueNull((int)19);
+return _c1DataRow.IsFieldValueNull(19);
 }
 public void SetSafetyNull()
 {
-_c1DataRow.SetFieldValueNull((int)19);
+_c1DataRow.SetFieldValueNull(19);
 }
 public static string FieldNameSafety
 {
@@ -581,20 +581,20 @@ public string Value
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)20));
+return (string)(_c1DataRow.GetFieldValueNotNull(20));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)20, (object)value);
+_c1DataRow.SetFieldValue(20, (object)value);
 }
 }
 public bool IsValueNull()
 {
-return _c1DataRow.IsFieldValueNull((int)20);
+return _c1DataRow.IsFieldValueNull(20);
 }
 public void SetValueNull()
 {
-_c1DataRow.SetFieldValueNull((int)20);
+_c1DataRow.SetFieldValueNull(20);
 }
 public static string FieldNameValue
 {
@@ -607,20 +607,20 @@ public string Reference
 {
 get
 {
-return (string)(_c1DataRow.GetFieldValueNotNull((int)21));
+return (string)(_c1DataRow.GetFieldValueNotNull(21));
 }
 set
 {
-_c1DataRow.SetFieldValue((int)21, (object)value);
+_c1DataRow.SetFieldValue(21, (object)value);
 }
 }
 public bool IsReferenceNull()
 {
-return _c1DataRow.IsFieldValueNull((int)21);
+return _c1DataRow.IsFieldValueNull(21);
 }
 public void SetReferenceNull()
 {
-_c1DataRow.SetFieldValueNull((int)21);
+_c1DataRow.SetFieldValueNull(21);
 }
 public static string FieldNameReference
 {

@@ -175,7 +175,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivEvent_Athlete_Info - ActivityEvents");
 			int iMax = data.Length;
 			// Empty input gives an empty array, never null.
-			lanlanex.DataObjects.ds_activityevents.ActivityEventsRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivityEventsRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivityEventsRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivityEventsRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivityEventsRow(data[i]);
 			return dataWrappers;
@@ -196,7 +196,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			// RelationNameActivEvent_Athlete_Info___ActivEvent_Plan below.
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivEvent_Athlete_Info - ActivEvent_Plan");
 			int iMax = data.Length;
-			lanlanex.DataObjects.ds_activityevents.ActivEvent_PlanRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_PlanRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivEvent_PlanRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_PlanRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivEvent_PlanRow(data[i]);
 			return dataWrappers;

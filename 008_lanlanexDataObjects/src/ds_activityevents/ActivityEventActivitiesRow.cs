@@ -183,7 +183,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivityEventActivities - ActivityEventDuration");
 			int iMax = data.Length;
 			// Empty input gives an empty array, never null.
-			lanlanex.DataObjects.ds_activityevents.ActivityEventDurationRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivityEventDurationRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivityEventDurationRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivityEventDurationRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivityEventDurationRow(data[i]);
 			return dataWrappers;
@@ -204,7 +204,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			// RelationNameActivityEventActivities___ActivEvent_Activ_Info below.
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivityEventActivities - ActivEvent_Activ_Info");
 			int iMax = data.Length;
-			lanlanex.DataObjects.ds_activityevents.ActivEvent_Activ_InfoRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_Activ_InfoRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivEvent_Activ_InfoRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_Activ_InfoRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivEvent_Activ_InfoRow(data[i]);
 			return dataWrappers;
@@ -225,7 +225,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			// RelationNameActivityEventActivities___ActivEvent_M_ActivCal below.
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivityEventActivities - ActivEvent_M_ActivCal");
 			int iMax = data.Length;
-			lanlanex.DataObjects.ds_activityevents.ActivEvent_M_ActivCalRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_M_ActivCalRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivEvent_M_ActivCalRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_M_ActivCalRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivEvent_M_ActivCalRow(data[i]);
 			return dataWrappers;
@@ -246,7 +246,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			// RelationNameActivityEventActivities___ActivEvent_F_ActivCal below.
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivityEventActivities - ActivEvent_F_ActivCal");
 			int iMax = data.Length;
-			lanlanex.DataObjects.ds_activityevents.ActivEvent_F_ActivCalRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_F_ActivCalRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivEvent_F_ActivCalRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_F_ActivCalRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivEvent_F_ActivCalRow(data[i]);
 			return dataWrappers;
@@ -267,7 +267,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			// RelationNameActivityEventActivities___ActivEvent_Vigor below.
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivityEventActivities - ActivEvent_Vigor");
 			int iMax = data.Length;
-			lanlanex.DataObjects.ds_activityevents.ActivEvent_VigorRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_VigorRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivEvent_VigorRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_VigorRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivEvent_VigorRow(data[i]);
 			return dataWrappers;

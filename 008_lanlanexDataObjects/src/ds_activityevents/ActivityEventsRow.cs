@@ -208,7 +208,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivityEvents - ActivEvent_Activity");
 			int iMax = data.Length;
 			// When there are no child rows the result is an empty array, never null.
-			lanlanex.DataObjects.ds_activityevents.ActivEvent_ActivityRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_ActivityRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivEvent_ActivityRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_ActivityRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivEvent_ActivityRow(data[i]);
 			return dataWrappers;
@@ -228,7 +228,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			// Children here are the per-activity rows that in turn own duration and calorie rows.
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivityEvents - ActivityEventActivities");
 			int iMax = data.Length;
-			lanlanex.DataObjects.ds_activityevents.ActivityEventActivitiesRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivityEventActivitiesRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivityEventActivitiesRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivityEventActivitiesRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivityEventActivitiesRow(data[i]);
 			return dataWrappers;
@@ -248,7 +248,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			// Child rows of the plan-info view keyed by ActivityEventKey.
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivityEvents - ActivEvent_Plan_Info");
 			int iMax = data.Length;
-			lanlanex.DataObjects.ds_activityevents.ActivEvent_Plan_InfoRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_Plan_InfoRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivEvent_Plan_InfoRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_Plan_InfoRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivEvent_Plan_InfoRow(data[i]);
 			return dataWrappers;
@@ -268,7 +268,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			// Same wrapping pattern; an event with no rows in this view yields an empty array.
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivityEvents - ActivEvent_Sum_Time");
 			int iMax = data.Length;
-			lanlanex.DataObjects.ds_activityevents.ActivEvent_Sum_TimeRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_Sum_TimeRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivEvent_Sum_TimeRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_Sum_TimeRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivEvent_Sum_TimeRow(data[i]);
 			return dataWrappers;
@@ -289,7 +289,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			// RelationNameActivityEvents___ActivEvent_M_EventCal below.
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivityEvents - ActivEvent_M_EventCal");
 			int iMax = data.Length;
-			lanlanex.DataObjects.ds_activityevents.ActivEvent_M_EventCalRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_M_EventCalRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivEvent_M_EventCalRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_M_EventCalRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivEvent_M_EventCalRow(data[i]);
 			return dataWrappers;
@@ -310,7 +310,7 @@ namespace lanlanex.DataObjects.ds_activityevents
 			// RelationNameActivityEvents___ActivEvent_F_EventCal below.
 			C1.Data.C1DataRow[] data = this._c1DataRow.GetChildRows("ActivityEvents - ActivEvent_F_EventCal");
 			int iMax = data.Length;
-			lanlanex.DataObjects.ds_activityevents.ActivEvent_F_EventCalRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_F_EventCalRow[(int)data.Length];
+			lanlanex.DataObjects.ds_activityevents.ActivEvent_F_EventCalRow[] dataWrappers = new lanlanex.DataObjects.ds_activityevents.ActivEvent_F_EventCalRow[data.Length];
 			for (int i=0; i<iMax; i++)
 				dataWrappers[i] = new lanlanex.DataObjects.ds_activityevents.ActivEvent_F_EventCalRow(data[i]);
 			return dataWrappers;

@@ -222,7 +222,7 @@ namespace obdalia.DataObjects.ds_nutrients
 			int l = cra.Length;
 			// Array length equals the child count, e.g. three child rows give three wrappers in
 			// the same order.
-			ShoppingItemsRow[] ra = new ShoppingItemsRow[(int)l];
+			ShoppingItemsRow[] ra = new ShoppingItemsRow[l];
 
 			for(int i=0; i < l; i++)
 			{

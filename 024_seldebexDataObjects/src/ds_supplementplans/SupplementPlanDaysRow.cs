@@ -26,7 +26,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
         }
         public int SupplementPlanDayKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(0);
+                return (int)_c1DataRow.GetFieldValueNotNull(0);
             }
             set {
                 _c1DataRow.SetFieldValue(0, (object)value);
@@ -49,7 +49,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
         /// </summary>
         public int SupplementPlanKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(1);
+                return (int)_c1DataRow.GetFieldValueNotNull(1);
             }
             set {
                 _c1DataRow.SetFieldValue(1, (object)value);
@@ -68,7 +68,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
         }
         public bool ActiveFlag {
             get {
-                return (bool)(object)_c1DataRow.GetFieldValueNotNull(2);
+                return (bool)_c1DataRow.GetFieldValueNotNull(2);
             }
             set {
                 _c1DataRow.SetFieldValue(2, (object)value);
@@ -88,7 +88,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
         public int DayNbr {
             get {
                 // Reading DayNbr while null throws; test IsDayNbrNull first.
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(3);
+                return (int)_c1DataRow.GetFieldValueNotNull(3);
             }
             set {
                 _c1DataRow.SetFieldValue(3, (object)value);
@@ -107,7 +107,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
         }
         public string Notes {
             get {
-                return (string)(object)_c1DataRow.GetFieldValueNotNull(4);
+                return (string)_c1DataRow.GetFieldValueNotNull(4);
             }
             set {
                 _c1DataRow.SetFieldValue(4, (object)value);
@@ -126,7 +126,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
         }
         public int WeekPatternKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(5);
+                return (int)_c1DataRow.GetFieldValueNotNull(5);
             }
             set {
                 _c1DataRow.SetFieldValue(5, (object)value);
@@ -166,7 +166,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             C1DataRow[] childRows = _c1DataRow.GetChildRows("SupplementPlanDays - SupplementPlanTiming");
             int count = childRows.Length;
             checked {
-                SupplementPlanTimingRow[] result = new SupplementPlanTimingRow[(int)count];
+                SupplementPlanTimingRow[] result = new SupplementPlanTimingRow[count];
                 for (int i = 0; i < count; i++) {
                     result[i] = new SupplementPlanTimingRow(childRows[i]);
                 }
@@ -186,7 +186,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             C1DataRow[] childRows = _c1DataRow.GetChildRows("SupplementPlanDays - SupPlan_DailyCost");
             int count = childRows.Length;
             checked {
-                SupPlan_DailyCostRow[] result = new SupPlan_DailyCostRow[(int)count];
+                SupPlan_DailyCostRow[] result = new SupPlan_DailyCostRow[count];
                 for (int i = 0; i < count; i++) {
                     result[i] = new SupPlan_DailyCostRow(childRows[i]);
                 }
@@ -205,7 +205,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             C1DataRow[] childRows = _c1DataRow.GetChildRows("SupplementPlanDays - SupPlan_DayInfo");
             int count = childRows.Length;
             checked {
-                SupPlan_DayInfoRow[] result = new SupPlan_DayInfoRow[(int)count];
+                SupPlan_DayInfoRow[] result = new SupPlan_DayInfoRow[count];
                 for (int i = 0; i < count; i++) {
                     result[i] = new SupPlan_DayInfoRow(childRows[i]);
                 }

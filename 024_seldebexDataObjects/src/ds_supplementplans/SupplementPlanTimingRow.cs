@@ -27,7 +27,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
         }
         public int SupplementPlanTimingKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(0);
+                return (int)_c1DataRow.GetFieldValueNotNull(0);
             }
             set {
                 _c1DataRow.SetFieldValue(0, (object)value);
@@ -49,7 +49,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
         /// </summary>
         public int SupplementPlanDayKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(1);
+                return (int)_c1DataRow.GetFieldValueNotNull(1);
             }
             set {
                 _c1DataRow.SetFieldValue(1, (object)value);
@@ -68,7 +68,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
         }
         public bool ActiveFlag {
             get {
-                return (bool)(object)_c1DataRow.GetFieldValueNotNull(2);
+                return (bool)_c1DataRow.GetFieldValueNotNull(2);
             }
             set {
                 _c1DataRow.SetFieldValue(2, (object)value);
@@ -87,7 +87,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
         }
         public string Notes {
             get {
-                return (string)(object)_c1DataRow.GetFieldValueNotNull(3);
+                return (string)_c1DataRow.GetFieldValueNotNull(3);
             }
             set {
                 _c1DataRow.SetFieldValue(3, (object)value);
@@ -108,7 +108,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             get {
                 // TimingKey and MealTimingKey are separate int fields; each throws on read when
                 // null, so test with its own null check.
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(4);
+                return (int)_c1DataRow.GetFieldValueNotNull(4);
             }
             set {
                 _c1DataRow.SetFieldValue(4, (object)value);
@@ -127,7 +127,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
         }
         public int MealTimingKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(5);
+                return (int)_c1DataRow.GetFieldValueNotNull(5);
             }
             set {
                 _c1DataRow.SetFieldValue(5, (object)value);
@@ -167,7 +167,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             C1DataRow[] childRows = _c1DataRow.GetChildRows("SupplementPlanTiming - SupplementPlanSup");
             int count = childRows.Length;
             checked {
-                SupplementPlanSupRow[] result = new SupplementPlanSupRow[(int)count];
+                SupplementPlanSupRow[] result = new SupplementPlanSupRow[count];
                 for (int i = 0; i < count; i++) {
                     result[i] = new SupplementPlanSupRow(childRows[i]);
                 }
@@ -190,7 +190,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             C1DataRow[] childRows = _c1DataRow.GetChildRows("SupplementPlanTiming - SupplementPlanTiming");
             int count = childRows.Length;
             checked {
-                Supl_Timing_InfoRow[] result = new Supl_Timing_InfoRow[(int)count];
+                Supl_Timing_InfoRow[] result = new Supl_Timing_InfoRow[count];
                 for (int i = 0; i < count; i++) {
                     result[i] = new Supl_Timing_InfoRow(childRows[i]);
                 }
@@ -212,7 +212,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             C1DataRow[] childRows = _c1DataRow.GetChildRows("SupplementPlanTiming - SupPlan_TimingInfo");
             int count = childRows.Length;
             checked {
-                SupPlan_TimingInfoRow[] result = new SupPlan_TimingInfoRow[(int)count];
+                SupPlan_TimingInfoRow[] result = new SupPlan_TimingInfoRow[count];
                 for (int i = 0; i < count; i++) {
                     result[i] = new SupPlan_TimingInfoRow(childRows[i]);
                 }

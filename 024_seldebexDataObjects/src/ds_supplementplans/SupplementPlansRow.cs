@@ -33,7 +33,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
 
         public int SupplementPlanKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(0);
+                return (int)_c1DataRow.GetFieldValueNotNull(0);
             }
             set {
                 _c1DataRow.SetFieldValue(0, (object)value);
@@ -58,7 +58,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             get {
                 // Reading a null active flag throws; check IsSupplementPlanActiveFlagNull on rows
                 // that may hold null.
-                return (bool)(object)_c1DataRow.GetFieldValueNotNull(1);
+                return (bool)_c1DataRow.GetFieldValueNotNull(1);
             }
             set {
                 _c1DataRow.SetFieldValue(1, (object)value);
@@ -81,7 +81,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
 
         public string SupplementPlanName {
             get {
-                return (string)(object)_c1DataRow.GetFieldValueNotNull(2);
+                return (string)_c1DataRow.GetFieldValueNotNull(2);
             }
             set {
                 _c1DataRow.SetFieldValue(2, (object)value);
@@ -104,7 +104,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
 
         public string SupplementPlanDesc {
             get {
-                return (string)(object)_c1DataRow.GetFieldValueNotNull(3);
+                return (string)_c1DataRow.GetFieldValueNotNull(3);
             }
             set {
                 _c1DataRow.SetFieldValue(3, (object)value);
@@ -127,7 +127,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
 
         public int WeekFrequencyKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(4);
+                return (int)_c1DataRow.GetFieldValueNotNull(4);
             }
             set {
                 _c1DataRow.SetFieldValue(4, (object)value);
@@ -157,7 +157,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             int count = childRows.Length;
             // Overflow checking is on, but int count and indexes cannot overflow here.
             checked {
-                SupplementPlanDaysRow[] result = new SupplementPlanDaysRow[(int)count];
+                SupplementPlanDaysRow[] result = new SupplementPlanDaysRow[count];
                 for (int i = 0; i < count; i++) {
                     result[i] = new SupplementPlanDaysRow(childRows[i]);
                 }
@@ -179,7 +179,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             C1DataRow[] childRows = _c1DataRow.GetChildRows("SupplementPlans - SupPlan_Pattern");
             int count = childRows.Length;
             checked {
-                SupPlan_PatternRow[] result = new SupPlan_PatternRow[(int)count];
+                SupPlan_PatternRow[] result = new SupPlan_PatternRow[count];
                 for (int i = 0; i < count; i++) {
                     result[i] = new SupPlan_PatternRow(childRows[i]);
                 }
@@ -197,7 +197,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             C1DataRow[] childRows = _c1DataRow.GetChildRows("SupplementPlans - SupPlan_PlanCost");
             int count = childRows.Length;
             checked {
-                SupPlan_PlanCostRow[] result = new SupPlan_PlanCostRow[(int)count];
+                SupPlan_PlanCostRow[] result = new SupPlan_PlanCostRow[count];
                 for (int i = 0; i < count; i++) {
                     result[i] = new SupPlan_PlanCostRow(childRows[i]);
                 }
@@ -219,7 +219,7 @@ namespace seldebex.DataObjects.ds_supplementplans {
             C1DataRow[] childRows = _c1DataRow.GetChildRows("SupplementPlans - AthleteSupplementPlans");
             int count = childRows.Length;
             checked {
-                AthleteSupplementPlansRow[] result = new AthleteSupplementPlansRow[(int)count];
+                AthleteSupplementPlansRow[] result = new AthleteSupplementPlansRow[count];
                 for (int i = 0; i < count; i++) {
                     result[i] = new AthleteSupplementPlansRow(childRows[i]);
                 }

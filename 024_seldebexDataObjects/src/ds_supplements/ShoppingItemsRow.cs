@@ -32,7 +32,7 @@ namespace seldebex.DataObjects.ds_supplements {
                 // GetFieldValueNotNull is used for non-nullable typed access; check
                 // IsShoppingItemKeyNull first on rows that may hold null. Field indexes are
                 // positional, so reordering the table's columns breaks every accessor here.
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(0);
+                return (int)_c1DataRow.GetFieldValueNotNull(0);
             }
             set {
                 _c1DataRow.SetFieldValue(0, (object)value);
@@ -51,7 +51,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public int IngredientKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(1);
+                return (int)_c1DataRow.GetFieldValueNotNull(1);
             }
             set {
                 _c1DataRow.SetFieldValue(1, (object)value);
@@ -70,7 +70,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public int SupplementKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(2);
+                return (int)_c1DataRow.GetFieldValueNotNull(2);
             }
             set {
                 _c1DataRow.SetFieldValue(2, (object)value);
@@ -89,7 +89,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public bool ActiveFlag {
             get {
-                return (bool)(object)_c1DataRow.GetFieldValueNotNull(3);
+                return (bool)_c1DataRow.GetFieldValueNotNull(3);
             }
             set {
                 _c1DataRow.SetFieldValue(3, (object)value);
@@ -108,7 +108,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public int DfltStorageLocationKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(4);
+                return (int)_c1DataRow.GetFieldValueNotNull(4);
             }
             set {
                 _c1DataRow.SetFieldValue(4, (object)value);
@@ -127,7 +127,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public int ContainerKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(5);
+                return (int)_c1DataRow.GetFieldValueNotNull(5);
             }
             set {
                 _c1DataRow.SetFieldValue(5, (object)value);
@@ -148,7 +148,7 @@ namespace seldebex.DataObjects.ds_supplements {
             get {
                 // The column must hold a boxed float exactly; an unboxing cast from a boxed double
                 // or decimal throws InvalidCastException rather than converting.
-                return (float)(object)_c1DataRow.GetFieldValueNotNull(6);
+                return (float)_c1DataRow.GetFieldValueNotNull(6);
             }
             set {
                 _c1DataRow.SetFieldValue(6, (object)value);
@@ -169,7 +169,7 @@ namespace seldebex.DataObjects.ds_supplements {
             get {
                 // String fields use the same not-null read as value fields, so a null Notes must
                 // be tested with IsNotesNull rather than by comparing the result to null.
-                return (string)(object)_c1DataRow.GetFieldValueNotNull(7);
+                return (string)_c1DataRow.GetFieldValueNotNull(7);
             }
             set {
                 _c1DataRow.SetFieldValue(7, (object)value);
@@ -188,7 +188,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public string ShoppingItemName {
             get {
-                return (string)(object)_c1DataRow.GetFieldValueNotNull(8);
+                return (string)_c1DataRow.GetFieldValueNotNull(8);
             }
             set {
                 _c1DataRow.SetFieldValue(8, (object)value);
@@ -207,7 +207,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public string BarCode {
             get {
-                return (string)(object)_c1DataRow.GetFieldValueNotNull(9);
+                return (string)_c1DataRow.GetFieldValueNotNull(9);
             }
             set {
                 _c1DataRow.SetFieldValue(9, (object)value);
@@ -251,7 +251,7 @@ namespace seldebex.DataObjects.ds_supplements {
             // The checked block makes any integer overflow in sizing or indexing throw; with an
             // int count and int indexes nothing here can overflow.
             checked {
-                Supl_ItemCostRow[] result = new Supl_ItemCostRow[(int)count];
+                Supl_ItemCostRow[] result = new Supl_ItemCostRow[count];
                 for (int i = 0; i < count; i++) {
                     result[i] = new Supl_ItemCostRow(childRows[i]);
                 }

@@ -26,7 +26,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public int ContainerKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(0);
+                return (int)_c1DataRow.GetFieldValueNotNull(0);
             }
             set {
                 _c1DataRow.SetFieldValue(0, (object)value);
@@ -47,7 +47,7 @@ namespace seldebex.DataObjects.ds_supplements {
             get {
                 // A null description must be tested with IsContainerDescNull; this getter does not
                 // return null for it.
-                return (string)(object)_c1DataRow.GetFieldValueNotNull(1);
+                return (string)_c1DataRow.GetFieldValueNotNull(1);
             }
             set {
                 _c1DataRow.SetFieldValue(1, (object)value);

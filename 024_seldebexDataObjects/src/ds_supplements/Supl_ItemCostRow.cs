@@ -24,7 +24,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public int SupplementKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(0);
+                return (int)_c1DataRow.GetFieldValueNotNull(0);
             }
             set {
                 _c1DataRow.SetFieldValue(0, (object)value);
@@ -43,7 +43,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public int ShoppingItemKey {
             get {
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(1);
+                return (int)_c1DataRow.GetFieldValueNotNull(1);
             }
             set {
                 _c1DataRow.SetFieldValue(1, (object)value);
@@ -63,7 +63,7 @@ namespace seldebex.DataObjects.ds_supplements {
         public float Supplement_Cost {
             get {
                 // Must hold a boxed float; any other numeric type throws on unboxing.
-                return (float)(object)_c1DataRow.GetFieldValueNotNull(2);
+                return (float)_c1DataRow.GetFieldValueNotNull(2);
             }
             set {
                 _c1DataRow.SetFieldValue(2, (object)value);
@@ -84,7 +84,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public float ContainerServings {
             get {
-                return (float)(object)_c1DataRow.GetFieldValueNotNull(3);
+                return (float)_c1DataRow.GetFieldValueNotNull(3);
             }
             set {
                 _c1DataRow.SetFieldValue(3, (object)value);
@@ -103,7 +103,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public string ContainerDesc {
             get {
-                return (string)(object)_c1DataRow.GetFieldValueNotNull(4);
+                return (string)_c1DataRow.GetFieldValueNotNull(4);
             }
             set {
                 _c1DataRow.SetFieldValue(4, (object)value);

@@ -28,7 +28,7 @@ namespace seldebex.DataObjects.ds_supplements {
             get {
                 // Field 0 is the key; reading it while null throws, so test
                 // IsStorageLocationKeyNull on new rows first.
-                return (int)(object)_c1DataRow.GetFieldValueNotNull(0);
+                return (int)_c1DataRow.GetFieldValueNotNull(0);
             }
             set {
                 _c1DataRow.SetFieldValue(0, (object)value);
@@ -47,7 +47,7 @@ namespace seldebex.DataObjects.ds_supplements {
         }
         public string StorageLocationDesc {
             get {
-                return (string)(object)_c1DataRow.GetFieldValueNotNull(1);
+                return (string)_c1DataRow.GetFieldValueNotNull(1);
             }
             set {
                 _c1DataRow.SetFieldValue(1, (object)value);

@@ -25,7 +25,7 @@ namespace lanlalin.DataObjects.ds_WOEvents
             return nameMatch ? new WOEventsRow(row) : null;
         }
 
-        public C1.Data.C1DataRow Row { get { return (C1DataRow)_c1DataRow;}}
+        public C1.Data.C1DataRow Row { get { return _c1DataRow;}}
 
         public static string TableViewName { get { return "WOEvents"; }}
 
@@ -214,7 +214,7 @@ namespace lanlalin.DataObjects.ds_WOEvents
             return nameMatch ? new WOEventSetsRow(row) : null;
         }
 
-        public C1.Data.C1DataRow Row { get { return (C1DataRow)_c1DataRow;}}
+        public C1.Data.C1DataRow Row { get { return _c1DataRow;}}
 
         public static string TableViewName { get { return "WOEventSets"; }}
 

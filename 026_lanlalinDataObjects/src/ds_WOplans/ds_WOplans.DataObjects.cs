@@ -31,7 +31,7 @@ namespace lanlalin.DataObjects.ds_WOplans
             return nameMatch ? new WOplan_ExerInfoRow(row) : null;
         }
 
-        public C1.Data.C1DataRow Row { get { return (C1DataRow)_c1DataRow;}}
+        public C1.Data.C1DataRow Row { get { return _c1DataRow;}}
 
         public static string TableViewName { get { return "WOplan_ExerInfo"; }}
 
@@ -102,7 +102,7 @@ namespace lanlalin.DataObjects.ds_WOplans
             return nameMatch ? new WOPlanExercisesRow(row) : null;
         }
 
-        public C1.Data.C1DataRow Row { get { return (C1DataRow)_c1DataRow;}}
+        public C1.Data.C1DataRow Row { get { return _c1DataRow;}}
 
         public static string TableViewName { get { return "WOPlanExercises"; }}
 
@@ -268,7 +268,7 @@ namespace lanlalin.DataObjects.ds_WOplans
             return nameMatch ? new WOpl_EquipExerRow(row) : null;
         }
 
-        public C1.Data.C1DataRow Row { get { return (C1DataRow)_c1DataRow;}}
+        public C1.Data.C1DataRow Row { get { return _c1DataRow;}}
 
         public static string TableViewName { get { return "WOpl_EquipExer"; }}
 
@@ -364,7 +364,7 @@ namespace lanlalin.DataObjects.ds_WOplans
             return nameMatch ? new WOPlanWorkDistanceRow(row) : null;
         }
 
-        public C1.Data.C1DataRow Row { get { return (C1DataRow)_c1DataRow;}}
+        public C1.Data.C1DataRow Row { get { return _c1DataRow;}}
 
         public static string TableViewName { get { return "WOPlanWorkDistance"; }}
 
@@ -445,7 +445,7 @@ namespace lanlalin.DataObjects.ds_WOplans
             return nameMatch ? new WOpl_WorkDistanceRow(row) : null;
         }
 
-        public C1.Data.C1DataRow Row { get { return (C1DataRow)_c1DataRow;}}
+        public C1.Data.C1DataRow Row { get { return _c1DataRow;}}
 
         public static string TableViewName { get { return "WOpl_WorkDistance"; }}
 
