@@ -43,10 +43,10 @@ namespace garrelor.DataObjects
 			// without a check.
 			int nrChildren = ar.Length;
 			// The result has the same length and order as the raw child rows.
-			ConditionPlansRow[] rContinously = new ConditionPlansRow[(uint) nrChildren];
+			ConditionPlansRow[] typedRows = new ConditionPlansRow[(uint) nrChildren];
 			for (int childI=0; childI<nrChildren; ++childI)
-				rContinously[childI] = new ConditionPlansRow(ar[childI]);
-			return rContinously;
+				typedRows[childI] = new ConditionPlansRow(ar[childI]);
+			return typedRows;
 		}
 		public static string RelationNameCondPlan_UOMclass___ConditionPlans { get { return "CondPlan_UOMclass - ConditionPlans"; } }
 
@@ -59,10 +59,10 @@ namespace garrelor.DataObjects
 			// use proprietary methods for this, they don't rely on column name position
 			C1.Data.C1DataRow[] ar = _c1DataRow.GetChildRows("CondPlan_UOMclass - CondPlan_Athletes");
 			int nrChildren = ar.Length;
-			CondPlan_AthletesRow[] rContinously = new CondPlan_AthletesRow[(uint) nrChildren];
+			CondPlan_AthletesRow[] typedRows = new CondPlan_AthletesRow[(uint) nrChildren];
 			for (int childI=0; childI<nrChildren; ++childI)
-				rContinously[childI] = new CondPlan_AthletesRow(ar[childI]);
-			return rContinously;
+				typedRows[childI] = new CondPlan_AthletesRow(ar[childI]);
+			return typedRows;
 		}
 		public static string RelationNameCondPlan_UOMclass___CondPlan_Athletes { get { return "CondPlan_UOMclass - CondPlan_Athletes"; } }
 	}

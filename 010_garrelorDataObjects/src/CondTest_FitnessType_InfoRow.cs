@@ -54,10 +54,10 @@ namespace garrelor.DataObjects
 			C1.Data.C1DataRow[] ar = _c1DataRow.GetChildRows("CondTest_FitnessType_Info - FitTests");
 			int nrChildren = ar.Length;
 			// The result has the same length and order as the raw child rows.
-			FitTestsRow[] rContinously = new FitTestsRow[(uint) nrChildren];
+			FitTestsRow[] typedRows = new FitTestsRow[(uint) nrChildren];
 			for (int childI=0; childI<nrChildren; ++childI)
-				rContinously[childI] = new FitTestsRow(ar[childI]);
-			return rContinously;
+				typedRows[childI] = new FitTestsRow(ar[childI]);
+			return typedRows;
 		}
 		public static string RelationNameCondTest_FitnessType_Info___FitTests { get { return "CondTest_FitnessType_Info - FitTests"; } }
 	}

@@ -122,8 +122,8 @@ namespace dl_readingtypes.DataObjects
         public ReadPlan_UOMclassRow GetReadPlan_UOMclassRow()
         {
             // Returns null when UOMClassKey is null or has no matching parent.
-            C1.Data.C1DataRow __1DataRow = _c1DataRow.GetParentRow("ReadPlan_UOMclass - ReadPlan_Athletes");
-            return __1DataRow == null ? null : new ReadPlan_UOMclassRow(__1DataRow);
+            C1.Data.C1DataRow parentRow = _c1DataRow.GetParentRow("ReadPlan_UOMclass - ReadPlan_Athletes");
+            return parentRow == null ? null : new ReadPlan_UOMclassRow(parentRow);
         }
     }
 }

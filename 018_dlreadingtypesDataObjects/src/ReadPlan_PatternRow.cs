@@ -249,8 +249,8 @@ namespace dl_readingtypes.DataObjects
         public ReadingPlansRow GetReadingPlansRow()
         {
             // Returns null when ReadingPlanKey is null or has no matching plan.
-            C1.Data.C1DataRow __1DataRow = _c1DataRow.GetParentRow("ReadingPlans - ReadPlan_Pattern");
-            return __1DataRow == null ? null : new ReadingPlansRow(__1DataRow);
+            C1.Data.C1DataRow parentRow = _c1DataRow.GetParentRow("ReadingPlans - ReadPlan_Pattern");
+            return parentRow == null ? null : new ReadingPlansRow(parentRow);
         }
     }
 }

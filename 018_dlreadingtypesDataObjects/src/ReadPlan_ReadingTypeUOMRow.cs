@@ -58,8 +58,7 @@ public class ReadPlan_ReadingTypeUOMRow
 		{
 			// The cast assumes the field holds a non-null Int32; test IsReadingPlanKeyNull first
 			// when the column can be empty.
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(0);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(0);
 		}
 		set
 		{
@@ -89,8 +88,7 @@ public class ReadPlan_ReadingTypeUOMRow
 	{
 		get
 		{
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(1);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(1);
 		}
 		set
 		{
@@ -120,8 +118,7 @@ public class ReadPlan_ReadingTypeUOMRow
 	{
 		get
 		{
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(2);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(2);
 		}
 		set
 		{
@@ -153,8 +150,7 @@ public class ReadPlan_ReadingTypeUOMRow
 		{
 			// String fields are cast the same way, so a null value must be tested with the
 			// matching Is...Null method first.
-			string value = (string)_c1DataRow.GetFieldValueNotNull(3);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(3);
 		}
 		set
 		{
@@ -184,8 +180,7 @@ public class ReadPlan_ReadingTypeUOMRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(4);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(4);
 		}
 		set
 		{
@@ -215,8 +210,7 @@ public class ReadPlan_ReadingTypeUOMRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(5);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(5);
 		}
 		set
 		{
@@ -246,8 +240,7 @@ public class ReadPlan_ReadingTypeUOMRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(6);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(6);
 		}
 		set
 		{
@@ -277,8 +270,7 @@ public class ReadPlan_ReadingTypeUOMRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(7);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(7);
 		}
 		set
 		{

@@ -54,8 +54,7 @@ public class ReadPlan_Timing_InfoRow
 		{
 			// Casting assumes a non-null value; check IsReadingPlanTimingKeyNull beforehand if the
 			// key may be unset.
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(0);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(0);
 		}
 		set
 		{
@@ -85,8 +84,7 @@ public class ReadPlan_Timing_InfoRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(1);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(1);
 		}
 		set
 		{
@@ -116,8 +114,7 @@ public class ReadPlan_Timing_InfoRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(2);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(2);
 		}
 		set
 		{
@@ -147,8 +144,7 @@ public class ReadPlan_Timing_InfoRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(3);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(3);
 		}
 		set
 		{

@@ -52,8 +52,7 @@ public class ReadPlan_UOMclassRow
 	{
 		get
 		{
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(0);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(0);
 		}
 		set
 		{
@@ -83,8 +82,7 @@ public class ReadPlan_UOMclassRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(1);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(1);
 		}
 		set
 		{

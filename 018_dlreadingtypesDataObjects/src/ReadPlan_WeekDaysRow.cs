@@ -53,8 +53,7 @@ public class ReadPlan_WeekDaysRow
 		get
 		{
 			// Throws on cast if the key is null; test IsWeekDayKeyNull first.
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(0);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(0);
 		}
 		set
 		{
@@ -84,8 +83,7 @@ public class ReadPlan_WeekDaysRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(1);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(1);
 		}
 		set
 		{

@@ -53,8 +53,7 @@ public class ReadPlan_WeekFrequencyRow
 		get
 		{
 			// The cast requires a non-null Int32 in the field.
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(0);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(0);
 		}
 		set
 		{
@@ -84,8 +83,7 @@ public class ReadPlan_WeekFrequencyRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(1);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(1);
 		}
 		set
 		{

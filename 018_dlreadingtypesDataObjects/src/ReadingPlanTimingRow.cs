@@ -189,8 +189,8 @@ namespace dl_readingtypes.DataObjects
         {
             // The relation name has to match the dataset's relation exactly, including the spaces
             // around the hyphen; the lookup is by string.
-            C1.Data.C1DataRow __1DataRow = _c1DataRow.GetParentRow("ReadingPlanDays - ReadingPlanTiming");
-            return __1DataRow == null ? null : new ReadingPlanDaysRow(__1DataRow);
+            C1.Data.C1DataRow parentRow = _c1DataRow.GetParentRow("ReadingPlanDays - ReadingPlanTiming");
+            return parentRow == null ? null : new ReadingPlanDaysRow(parentRow);
         }
 
         /// <summary>

@@ -188,8 +188,8 @@ namespace dl_readingtypes.DataObjects
         {
             // Returns null when no parent row matches, for example when the key column is null or
             // has no match.
-            C1.Data.C1DataRow __1DataRow = _c1DataRow.GetParentRow("ReadingPlanTiming - ReadingPlanTypes");
-            return __1DataRow == null ? null : new ReadingPlanTimingRow(__1DataRow);
+            C1.Data.C1DataRow parentRow = _c1DataRow.GetParentRow("ReadingPlanTiming - ReadingPlanTypes");
+            return parentRow == null ? null : new ReadingPlanTimingRow(parentRow);
         }
 
         /// <summary>
@@ -221,8 +221,8 @@ namespace dl_readingtypes.DataObjects
         /// </summary>
         public ReadingTypeUOMRow GetReadingTypeUOMRow()
         {
-            C1.Data.C1DataRow __1DataRow = _c1DataRow.GetParentRow("ReadingTypeUOM - ReadingPlanTypes");
-            return __1DataRow == null ? null : new ReadingTypeUOMRow(__1DataRow);
+            C1.Data.C1DataRow parentRow = _c1DataRow.GetParentRow("ReadingTypeUOM - ReadingPlanTypes");
+            return parentRow == null ? null : new ReadingTypeUOMRow(parentRow);
         }
     }
 }

@@ -285,8 +285,8 @@ namespace dl_readingtypes.DataObjects
         public ReadingTypesRow GetReadingTypesRow()
         {
             // Returns null when the reading type key is null or has no matching parent.
-            C1.Data.C1DataRow __1DataRow = _c1DataRow.GetParentRow("ReadingTypes - ReadingTypeUOM");
-            return __1DataRow == null ? null : new ReadingTypesRow(__1DataRow);
+            C1.Data.C1DataRow parentRow = _c1DataRow.GetParentRow("ReadingTypes - ReadingTypeUOM");
+            return parentRow == null ? null : new ReadingTypesRow(parentRow);
         }
 
         /// <summary>

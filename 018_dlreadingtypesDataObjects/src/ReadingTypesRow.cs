@@ -154,8 +154,8 @@ namespace dl_readingtypes.DataObjects
         public ReadingClassesRow GetReadingClassesRow()
         {
             // Returns null when the reading class key is null or has no matching parent.
-            C1.Data.C1DataRow __1DataRow = _c1DataRow.GetParentRow("ReadingClasses - ReadingTypes");
-            return __1DataRow == null ? null : new ReadingClassesRow(__1DataRow);
+            C1.Data.C1DataRow parentRow = _c1DataRow.GetParentRow("ReadingClasses - ReadingTypes");
+            return parentRow == null ? null : new ReadingClassesRow(parentRow);
         }
 
         /// <summary>

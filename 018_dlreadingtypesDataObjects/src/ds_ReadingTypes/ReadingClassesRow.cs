@@ -53,8 +53,7 @@ public class ReadingClassesRow
 	{
 		get
 		{
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(0);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(0);
 		}
 		set
 		{
@@ -84,8 +83,7 @@ public class ReadingClassesRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(1);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(1);
 		}
 		set
 		{
@@ -117,8 +115,7 @@ public class ReadingClassesRow
 		{
 			// The flag columns use the row indexer directly rather than GetFieldValueNotNull, so a
 			// null flag fails the bool cast; test the matching Is...Null method first.
-			bool value = (bool)_c1DataRow[2];
-			return (value);
+			return (bool)_c1DataRow[2];
 		}
 		set
 		{
@@ -150,8 +147,7 @@ public class ReadingClassesRow
 	{
 		get
 		{
-			bool value = (bool)_c1DataRow[3];
-			return (value);
+			return (bool)_c1DataRow[3];
 		}
 		set
 		{
@@ -181,8 +177,7 @@ public class ReadingClassesRow
 	{
 		get
 		{
-			bool value = (bool)_c1DataRow[4];
-			return (value);
+			return (bool)_c1DataRow[4];
 		}
 		set
 		{
@@ -212,8 +207,7 @@ public class ReadingClassesRow
 	{
 		get
 		{
-			bool value = (bool)_c1DataRow[5];
-			return (value);
+			return (bool)_c1DataRow[5];
 		}
 		set
 		{
@@ -243,8 +237,7 @@ public class ReadingClassesRow
 	{
 		get
 		{
-			bool value = (bool)_c1DataRow[6];
-			return (value);
+			return (bool)_c1DataRow[6];
 		}
 		set
 		{

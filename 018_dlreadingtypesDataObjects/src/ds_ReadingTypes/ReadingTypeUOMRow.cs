@@ -52,8 +52,7 @@ public class ReadingTypeUOMRow
 	{
 		get
 		{
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(0);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(0);
 		}
 		set
 		{
@@ -83,8 +82,7 @@ public class ReadingTypeUOMRow
 	{
 		get
 		{
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(1);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(1);
 		}
 		set
 		{
@@ -115,8 +113,7 @@ public class ReadingTypeUOMRow
 		get
 		{
 			// The indexer cast fails on a null flag; test IsActiveFlagNull first.
-			bool value = (bool)_c1DataRow[2];
-			return (value);
+			return (bool)_c1DataRow[2];
 		}
 		set
 		{
@@ -146,8 +143,7 @@ public class ReadingTypeUOMRow
 	{
 		get
 		{
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(3);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(3);
 		}
 		set
 		{
@@ -179,8 +175,7 @@ public class ReadingTypeUOMRow
 		{
 			// The value is unboxed straight to float, so the stored field must be exactly a float;
 			// a double or other numeric type would fail the cast.
-			float value = (float)_c1DataRow.GetFieldValueNotNull(4);
-			return (value);
+			return (float)_c1DataRow.GetFieldValueNotNull(4);
 		}
 		set
 		{
@@ -212,8 +207,7 @@ public class ReadingTypeUOMRow
 	{
 		get
 		{
-			float value = (float)_c1DataRow.GetFieldValueNotNull(5);
-			return (value);
+			return (float)_c1DataRow.GetFieldValueNotNull(5);
 		}
 		set
 		{
@@ -243,8 +237,7 @@ public class ReadingTypeUOMRow
 	{
 		get
 		{
-			float value = (float)_c1DataRow.GetFieldValueNotNull(6);
-			return (value);
+			return (float)_c1DataRow.GetFieldValueNotNull(6);
 		}
 		set
 		{
@@ -274,8 +267,7 @@ public class ReadingTypeUOMRow
 	{
 		get
 		{
-			float value = (float)_c1DataRow.GetFieldValueNotNull(7);
-			return (value);
+			return (float)_c1DataRow.GetFieldValueNotNull(7);
 		}
 		set
 		{

@@ -53,8 +53,7 @@ public class ReadingTypesRow
 	{
 		get
 		{
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(0);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(0);
 		}
 		set
 		{
@@ -84,8 +83,7 @@ public class ReadingTypesRow
 	{
 		get
 		{
-			string value = (string)_c1DataRow.GetFieldValueNotNull(1);
-			return (value);
+			return (string)_c1DataRow.GetFieldValueNotNull(1);
 		}
 		set
 		{
@@ -116,8 +114,7 @@ public class ReadingTypesRow
 		get
 		{
 			// A null active flag fails this cast, so check IsReadingTypeActiveFlagNull first.
-			bool value = (bool)_c1DataRow[2];
-			return (value);
+			return (bool)_c1DataRow[2];
 		}
 		set
 		{
@@ -148,8 +145,7 @@ public class ReadingTypesRow
 		get
 		{
 			// ReadingClassKey is the field that links this row to its ReadingClasses parent.
-			Int32 value = (Int32)_c1DataRow.GetFieldValueNotNull(3);
-			return (value);
+			return (Int32)_c1DataRow.GetFieldValueNotNull(3);
 		}
 		set
 		{

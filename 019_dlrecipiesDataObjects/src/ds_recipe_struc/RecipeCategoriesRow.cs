@@ -168,15 +168,15 @@ namespace dl_recipies.DataObjects.ds_recipe_struc
 		/// </summary>
 		public RecipeTypesRow GetRecipeTypesRow()
 		{
-			C1.Data.C1DataRow c1DataRow1 = this._c1DataRow.GetParentRow("RecipeTypes - RecipeCategories");
+			C1.Data.C1DataRow parentRow = this._c1DataRow.GetParentRow("RecipeTypes - RecipeCategories");
 			RecipeTypesRow result;
-			if (c1DataRow1 == null)
+			if (parentRow == null)
 			{
 				result = null;
 			}
 			else
 			{
-				result = new RecipeTypesRow(c1DataRow1);
+				result = new RecipeTypesRow(parentRow);
 			}
 			return result;
 		}

@@ -414,13 +414,13 @@ namespace dl_recipies.DataObjects.ds_recipe_struc
 		public RecipeTypesRow[] GetRecipeTypesRows()
 		{
 			C1.Data.C1DataRow[] c1DataRows = this._c1DataRow.GetChildRows("RecipeClasses - RecipeTypes");
-			int i = c1DataRows.Length;
-			RecipeTypesRow[] recipeTypesRows1 = new RecipeTypesRow[i];
-			for (int i1 = 0; i1 < i; i1++)
+			int count = c1DataRows.Length;
+			RecipeTypesRow[] recipeTypesRows = new RecipeTypesRow[count];
+			for (int i = 0; i < count; i++)
 			{
-				recipeTypesRows1[i1] = new RecipeTypesRow(c1DataRows[i1]);
+				recipeTypesRows[i] = new RecipeTypesRow(c1DataRows[i]);
 			}
-			return recipeTypesRows1;
+			return recipeTypesRows;
 		}
 
 		/// <summary>

@@ -257,15 +257,15 @@ namespace dl_recipies.DataObjects.ds_recipe_struc
 		/// </summary>
 		public RecipeClassesRow GetRecipeClassesRow()
 		{
-			C1.Data.C1DataRow c1DataRow1 = this._c1DataRow.GetParentRow("RecipeClasses - RecipeTypes");
+			C1.Data.C1DataRow parentRow = this._c1DataRow.GetParentRow("RecipeClasses - RecipeTypes");
 			RecipeClassesRow result;
-			if (c1DataRow1 == null)
+			if (parentRow == null)
 			{
 				result = null;
 			}
 			else
 			{
-				result = new RecipeClassesRow(c1DataRow1);
+				result = new RecipeClassesRow(parentRow);
 			}
 			return result;
 		}
@@ -277,13 +277,13 @@ namespace dl_recipies.DataObjects.ds_recipe_struc
 		public RecipeCategoriesRow[] GetRecipeCategoriesRows()
 		{
 			C1.Data.C1DataRow[] c1DataRows = this._c1DataRow.GetChildRows("RecipeTypes - RecipeCategories");
-			int i = c1DataRows.Length;
-			RecipeCategoriesRow[] recipeCategoriesRows1 = new RecipeCategoriesRow[i];
-			for (int i1 = 0; i1 < i; i1++)
+			int count = c1DataRows.Length;
+			RecipeCategoriesRow[] recipeCategoriesRows = new RecipeCategoriesRow[count];
+			for (int i = 0; i < count; i++)
 			{
-				recipeCategoriesRows1[i1] = new RecipeCategoriesRow(c1DataRows[i1]);
+				recipeCategoriesRows[i] = new RecipeCategoriesRow(c1DataRows[i]);
 			}
-			return recipeCategoriesRows1;
+			return recipeCategoriesRows;
 		}
 
 		public static string RelationNameRecipeTypes___RecipeCategories

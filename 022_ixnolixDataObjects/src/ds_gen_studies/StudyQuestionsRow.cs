@@ -144,8 +144,7 @@ namespace ixnolix.DataObjects.ds_gen_studies
         public StudiesRow GetStudiesRow()
         {
             C1DataRow cparent = _c1DataRow.GetParentRow("Studies - StudyQuestions");
-            StudiesRow parent = cparent==null? null :new StudiesRow(cparent);
-            return parent;
+            return cparent==null? null :new StudiesRow(cparent);
         }
     }
 }
