@@ -66,8 +66,8 @@ Public Class DataClass
         CType(Me.Schema_nutrients, System.ComponentModel.ISupportInitialize).BeginInit()
         'Schema_nutrients
         Me.Schema_nutrients.DataLibraryOptions = CType(resources.GetObject("Schema_nutrients.DataLibraryOptions"), C1.Data.Design.DataLibraryOptions)
-        Me.Schema_nutrients.DataObjectsAssemblyFlags = CType(((C1.Data.DataObjectsAssemblyFlags.VBDataObjects Or C1.Data.DataObjectsAssemblyFlags.TableFillAllMethods) _
-                    Or C1.Data.DataObjectsAssemblyFlags.Datasets), C1.Data.DataObjectsAssemblyFlags)
+        Me.Schema_nutrients.DataObjectsAssemblyFlags = C1.Data.DataObjectsAssemblyFlags.VBDataObjects Or C1.Data.DataObjectsAssemblyFlags.TableFillAllMethods _
+                    Or C1.Data.DataObjectsAssemblyFlags.Datasets
         Me.Schema_nutrients.SerializedSchema = Me.Schema_nutrients.GetSchemaFromResources2(resources, "Schema_nutrients", Me)
         CType(Me.Schema_nutrients, System.ComponentModel.ISupportInitialize).EndInit()
 

@@ -49,7 +49,7 @@ Public Class DataClass
         'Schema_supplements
         '
         Me.Schema_supplements.DataLibraryOptions = CType(resources.GetObject("Schema_supplements.DataLibraryOptions"), C1.Data.Design.DataLibraryOptions)
-        Me.Schema_supplements.DataObjectsAssemblyFlags = CType((C1.Data.DataObjectsAssemblyFlags.Design Or C1.Data.DataObjectsAssemblyFlags.SchemaOnly), C1.Data.DataObjectsAssemblyFlags)
+        Me.Schema_supplements.DataObjectsAssemblyFlags = C1.Data.DataObjectsAssemblyFlags.Design Or C1.Data.DataObjectsAssemblyFlags.SchemaOnly
         Me.Schema_supplements.SerializedSchema = Me.Schema_supplements.GetSchemaFromResources2(resources, "Schema_supplements", Me)
         CType(Me.Schema_supplements, System.ComponentModel.ISupportInitialize).EndInit()
 

@@ -59,7 +59,7 @@ Call InitializeComponent
    'Schema_Recipes
    '
    Me.Schema_Recipes.DataLibraryOptions = CType(resources.GetObject("Schema_Recipes.DataLibraryOptions"), C1.Data.Design.DataLibraryOptions)
-   Me.Schema_Recipes.DataObjectsAssemblyFlags = CType((C1.Data.DataObjectsAssemblyFlags.UseAnnotatedObject Or C1.Data.DataObjectsAssemblyFlags.UseStronglyTypedValueAccess), C1.Data.DataObjectsAssemblyFlags)
+   Me.Schema_Recipes.DataObjectsAssemblyFlags = C1.Data.DataObjectsAssemblyFlags.UseAnnotatedObject Or C1.Data.DataObjectsAssemblyFlags.UseStronglyTypedValueAccess
    Me.Schema_Recipes.SerializedSchema = Me.Schema_Recipes.GetSchemaFromResources2(resources, "Schema_Recipes", Me)
    CType(Me.Schema_Recipes, System.ComponentModel.ISupportInitialize).EndInit()
 

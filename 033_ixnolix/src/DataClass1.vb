@@ -52,7 +52,7 @@ Public Class DataClass
     'Schema_studies
     '
     Me.Schema_studies.DataLibraryOptions = CType(resources.GetObject("Schema_studies.DataLibraryOptions"), C1.Data.Design.DataLibraryOptions)
-    Me.Schema_studies.DataObjectsAssemblyFlags = CType((C1.Data.DataObjectsAssemblyFlags.WinForms Or C1.Data.DataObjectsAssemblyFlags.SerializedSchema), C1.Data.DataObjectsAssemblyFlags)
+    Me.Schema_studies.DataObjectsAssemblyFlags = C1.Data.DataObjectsAssemblyFlags.WinForms Or C1.Data.DataObjectsAssemblyFlags.SerializedSchema
     Me.Schema_studies.SerializedSchema = Me.Schema_studies.GetSchemaFromResources2(resources, "Schema_studies", Me)
     CType(Me.Schema_studies, System.ComponentModel.ISupportInitialize).EndInit()
 
