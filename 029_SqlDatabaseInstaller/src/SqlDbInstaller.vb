@@ -97,9 +97,9 @@ Public MustInherit Class SqlDbInstaller
             sqlConn = New SqlConnection(ConnectionString)
             sqlConn.Open()
             Try
-                Dim sqlov3Script As String
-                For Each sqlov3Script In createTblScript
-                    sqlcmd = New SqlCommand(sqlov3Script, sqlConn)
+                Dim tableScript As String
+                For Each tableScript In createTblScript
+                    sqlcmd = New SqlCommand(tableScript, sqlConn)
                     sqlcmd.ExecuteNonQuery()
                 Next
             Finally

@@ -201,8 +201,7 @@ Public Class Cachedws_recipes
 	''' is supplied.
 	''' </summary>
 	Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-		Dim key As String = Nothing
-		Return key
+		Return Nothing
 	End Function
 End Class
 
@@ -410,8 +409,7 @@ Public Class Cachedws_readingplans
 	''' is supplied.
 	''' </summary>
 	Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-		Dim key As String = Nothing
-		Return key
+		Return Nothing
 	End Function
 End Class
 
@@ -634,8 +632,7 @@ Public Class Cachedws_mealplan
 	''' is supplied.
 	''' </summary>
 	Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-		Dim key As String = Nothing
-		Return key
+		Return Nothing
 	End Function
 End Class
 
@@ -842,7 +839,6 @@ Public Class Cachedws_maxloadexer
 	''' is supplied.
 	''' </summary>
 	Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-		Dim key As String = Nothing
-		Return key
+		Return Nothing
 	End Function
 End Class
