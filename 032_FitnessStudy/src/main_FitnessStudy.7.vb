@@ -32,192 +32,183 @@ Partial Public Class main_FitnessStudy
         ' and without an owner. Repeated clicks open extra copies, the screens stay
         ' independent of this window when it is minimized, and each copy is disposed when its
         ' own window closes.
-        Dim fftest As New md_nutrients.fm_nutrients
-        fftest.Show()
+        Dim window As New md_nutrients.fm_nutrients
+        window.Show()
     End Sub
     Private Sub cmd_supplements_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_supplements.Click
-        Dim fftest As New md_supplements.fm_supplements
-        fftest.Show()
+        Dim window As New md_supplements.fm_supplements
+        window.Show()
     End Sub
 
     Private Sub cmd_diets_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_diets.Click
-        Dim fftest As New md_nutrients.fm_diets
-        fftest.Show()
+        Dim window As New md_nutrients.fm_diets
+        window.Show()
     End Sub
 
-    ''' <summary>
-    ''' Runs for cmd_meals, not cmd_recipes; the handler bound to cmd_recipes is
-    ''' cmd_recipes_Click_1.
-    ''' </summary>
-    Private Sub cmd_recipes_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_meals.Click
-        Dim fftest As New md_nutrients.fm_recipies
-        fftest.Show()
+    Private Sub cmd_meals_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_meals.Click
+        Dim window As New md_nutrients.fm_recipies
+        window.Show()
     End Sub
     Private Sub cmd_recipe_classes_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_recipe_classes.Click
-        Dim fftest As New md_nutrients.fm_recipe_struc
-        fftest.Show()
+        Dim window As New md_nutrients.fm_recipe_struc
+        window.Show()
     End Sub
 
 
     Private Sub cmd_exercises_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_exercises.Click
-        Dim fftest As New md_woplans.fm_exercises
-        fftest.Show()
+        Dim window As New md_woplans.fm_exercises
+        window.Show()
     End Sub
 
     Private Sub cmd_equipment_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_equipment.Click
-        Dim fftest As New md_woplans.fm_equipment
-        fftest.Show()
+        Dim window As New md_woplans.fm_equipment
+        window.Show()
     End Sub
 
     Private Sub cmd_study_general_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_study_general.Click
-        Dim fftest As New md_studies.fm_gen_studies
-        fftest.Show()
+        Dim window As New md_studies.fm_gen_studies
+        window.Show()
     End Sub
 
     Private Sub cmd_woplans_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_woplans.Click
-        Dim fftest As New md_woplans.fm_woplans
-        fftest.Show()
+        Dim window As New md_woplans.fm_woplans
+        window.Show()
     End Sub
     Private Sub cmd_activities_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_activities.Click
-        ' The type created here is md_fitness.md_activities, used as a form only through Show;
-        ' its name is kept as it stands.
-        Dim fftest As New md_fitness.md_activities
-        fftest.Show()
+        ' md_fitness.md_activities is a form like the fm_* screens, despite its md_ prefix.
+        Dim window As New md_fitness.md_activities
+        window.Show()
     End Sub
 
     Private Sub cmd_Testgroups_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_testgroups.Click
-        Dim fftest As New md_studies.fm_testgroup
-        fftest.Show()
+        Dim window As New md_studies.fm_testgroup
+        window.Show()
     End Sub
     Private Sub cmd_readings_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_readings.Click
-        Dim fftest As New md_readingtypes.fm_readingEvents
-        fftest.Show()
+        Dim window As New md_readingtypes.fm_readingEvents
+        window.Show()
     End Sub
 
     Private Sub cmd_mealIntake_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_mealIntake.Click
-        Dim fftest As New md_nutrients.fm_MealEvents
-        fftest.Show()
+        Dim window As New md_nutrients.fm_MealEvents
+        window.Show()
     End Sub
 
     Private Sub cmd_intk_supplements_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_intk_supplements.Click
-        Dim fftest As New md_supplements.fm_supplementevents
-        fftest.Show()
+        Dim window As New md_supplements.fm_supplementevents
+        window.Show()
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, decides the binding: this runs for
-    ''' cmd_supplement_results and opens the test group results screen.
-    ''' </summary>
-    Private Sub cmd_test_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_supplement_results.Click
-        Dim fftest As New md_studies.fm_testgroupresults
-        fftest.Show()
+    Private Sub cmd_supplement_results_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_supplement_results.Click
+        Dim window As New md_studies.fm_testgroupresults
+        window.Show()
     End Sub
     Private Sub cmd_rec_activities_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rec_activities.Click
-        Dim fftest As New md_fitness.fm_activityEvents
-        fftest.Show()
+        Dim window As New md_fitness.fm_activityEvents
+        window.Show()
     End Sub
 
     Private Sub cmd_athlete_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_athlete.Click
-        Dim fftest As New md_studies.fm_athletes
-        fftest.Show()
+        Dim window As New md_studies.fm_athletes
+        window.Show()
     End Sub
 
     Private Sub cmd_readingtypes_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_readingtypes.Click
-        Dim fftest As New md_readingtypes.fm_readingtypes
-        fftest.Show()
+        Dim window As New md_readingtypes.fm_readingtypes
+        window.Show()
     End Sub
     Private Sub cmd_maxload_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_maxload.Click
-        Dim fftest As New md_woplans.fm_woMaxLoad
-        fftest.Show()
+        Dim window As New md_woplans.fm_woMaxLoad
+        window.Show()
     End Sub
     Private Sub cmd_workouts_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_workouts.Click
-        Dim fftest As New md_woplans.fm_woEvents
-        fftest.Show()
+        Dim window As New md_woplans.fm_woEvents
+        window.Show()
     End Sub
     Private Sub cmd_questions_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_questions.Click
-        Dim fftest As New md_lookups.fm_question
-        fftest.Show()
+        Dim window As New md_lookups.fm_question
+        window.Show()
     End Sub
     Private Sub cmd_claims_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_claims.Click
-        Dim fftest As New md_lookups.fm_claims
-        fftest.Show()
+        Dim window As New md_lookups.fm_claims
+        window.Show()
     End Sub
     Private Sub cmd_fact_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_fact.Click
-        Dim fftest As New md_lookups.fm_facts
-        fftest.Show()
+        Dim window As New md_lookups.fm_facts
+        window.Show()
     End Sub
     Private Sub cmd_manuf_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_manuf.Click
-        Dim fftest As New md_lookups.fm_manufacturers
-        fftest.Show()
+        Dim window As New md_lookups.fm_manufacturers
+        window.Show()
     End Sub
     Private Sub cmd_UOM_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_UOM.Click
-        Dim fftest As New md_lookups.fm_unitofmeasure
-        fftest.Show()
+        Dim window As New md_lookups.fm_unitofmeasure
+        window.Show()
     End Sub
     ''' <summary>
     ''' cmd_recipes and cmd_meals both open fm_recipies; each click builds a separate instance,
     ''' so the two menu entries can show two independent copies side by side.
     ''' </summary>
-    Private Sub cmd_recipes_Click_1(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_recipes.Click
-        Dim fftest As New md_nutrients.fm_recipies
-        fftest.Show()
+    Private Sub cmd_recipes_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_recipes.Click
+        Dim window As New md_nutrients.fm_recipies
+        window.Show()
     End Sub
     Private Sub cmd_mealplans_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_mealplans.Click
-        Dim fftest As New md_nutrients.fm_mealplans
-        fftest.Show()
+        Dim window As New md_nutrients.fm_mealplans
+        window.Show()
     End Sub
     Private Sub cmd_Supplement_Plans_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_Supplement_Plans.Click
-        Dim fftest As New md_supplements.fm_supplementplans
-        fftest.Show()
+        Dim window As New md_supplements.fm_supplementplans
+        window.Show()
     End Sub
     Private Sub cmd_reading_plans_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_reading_plans.Click
-        Dim fftest As New md_readingtypes.fm_readingPlans
-        fftest.Show()
+        Dim window As New md_readingtypes.fm_readingPlans
+        window.Show()
     End Sub
 
     Private Sub cmd_activity_plans_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_activity_plans.Click
-        Dim fftest As New md_fitness.fm_activityplan
-        fftest.Show()
+        Dim window As New md_fitness.fm_activityplan
+        window.Show()
     End Sub
 
 
     Private Sub cmd_elements_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_elements.Click
-        Dim fftest As New md_lookups.fm_elements
-        fftest.Show()
+        Dim window As New md_lookups.fm_elements
+        window.Show()
     End Sub
 
     Private Sub cmd_fitness_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_fitness.Click
-        Dim fftest As New md_fitness.fm_fittest
-        fftest.Show()
+        Dim window As New md_fitness.fm_fittest
+        window.Show()
     End Sub
 
     Private Sub cmd_resources_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_resources.Click
-        Dim fftest As New md_lookups.fm_resources
-        fftest.Show()
+        Dim window As New md_lookups.fm_resources
+        window.Show()
     End Sub
 
     Private Sub cmd_fitnesstest_plan_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_fitnesstest_plan.Click
-        Dim fftest As New md_fitness.fm_fitnessplan
-        fftest.Show()
+        Dim window As New md_fitness.fm_fitnessplan
+        window.Show()
     End Sub
 
     Private Sub cmd_record_fitnesstest_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_record_fitnesstest.Click
-        Dim fftest As New md_fitness.fm_fitevent
-        fftest.Show()
+        Dim window As New md_fitness.fm_fitevent
+        window.Show()
     End Sub
     Private Sub cmd_question_results_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_question_results.Click
-        Dim fftest As New md_studies.fm_studyresults
-        fftest.Show()
+        Dim window As New md_studies.fm_studyresults
+        window.Show()
     End Sub
 
     Private Sub cmd_drugclasses_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_drugclasses.Click
-        Dim fftest As New md_lookups.fm_disorders
-        fftest.Show()
+        Dim window As New md_lookups.fm_disorders
+        window.Show()
     End Sub
 
     Private Sub cmd_drugs_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_drugs.Click
-        Dim fftest As New md_supplements.fm_drugs
-        fftest.Show()
+        Dim window As New md_supplements.fm_drugs
+        window.Show()
     End Sub
 
 #Region "Sportcation"
@@ -227,25 +218,25 @@ Partial Public Class main_FitnessStudy
     ''' each New decides which screen a command opens.
     ''' </summary>
     Private Sub cmd_recuptypes_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_recuptypes.Click
-        Dim fftest As New md_fitness.fm_recuperatesetup
-        fftest.Show()
+        Dim window As New md_fitness.fm_recuperatesetup
+        window.Show()
     End Sub
     Private Sub cmd_recupevents_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_recupevents.Click
-        Dim fftest As New md_fitness.fm_recupevent
-        fftest.Show()
+        Dim window As New md_fitness.fm_recupevent
+        window.Show()
     End Sub
 
     Private Sub cmd_configsports_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_configsports.Click
-        Dim fftest As New md_woplans.fm_sportconfig
-        fftest.Show()
+        Dim window As New md_woplans.fm_sportconfig
+        window.Show()
     End Sub
     Private Sub cmd_sportplans_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_sportplans.Click
-        Dim fftest As New md_woplans.fm_sportplan
-        fftest.Show()
+        Dim window As New md_woplans.fm_sportplan
+        window.Show()
     End Sub
     Private Sub cmd_sportevents_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_sportevents.Click
-        Dim fftest As New md_woplans.fm_sportevents
-        fftest.Show()
+        Dim window As New md_woplans.fm_sportevents
+        window.Show()
     End Sub
 #End Region
 
@@ -253,22 +244,22 @@ Partial Public Class main_FitnessStudy
     Private Sub cmd_wo_read_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_wo_read.Click
         ' The research screens share no state with this window. Each opens as its own
         ' instance, so several analyses can be open at once.
-        Dim fftest As New md_research.fm_research_woread_
-        fftest.Show()
+        Dim window As New md_research.fm_research_woread_
+        window.Show()
     End Sub
 
     Private Sub cmd_wosupplement_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_wosupplement.Click
-        Dim fftest As New md_research.fm_research_wosuppl
-        fftest.Show()
+        Dim window As New md_research.fm_research_wosuppl
+        window.Show()
     End Sub
 
     Private Sub cmd_wo_drugs_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_wo_drugs.Click
-        Dim fftest As New md_research.fm_reasearch_wodrug
-        fftest.Show()
+        Dim window As New md_research.fm_reasearch_wodrug
+        window.Show()
     End Sub
     Private Sub cmd_rs_wo_mealfacts_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_wo_mealfacts.Click
-        Dim fftest As New md_research.fm_rsch_wo_mealfacts
-        fftest.Show()
+        Dim window As New md_research.fm_rsch_wo_mealfacts
+        window.Show()
     End Sub
 
     ''' <summary>
@@ -276,12 +267,12 @@ Partial Public Class main_FitnessStudy
     ''' name, not the method name, to find its menu entry.
     ''' </summary>
     Private Sub C1Command3_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1Command3.Click
-        Dim fftest As New md_research.fm_rsrch_worecup
-        fftest.Show()
+        Dim window As New md_research.fm_rsrch_worecup
+        window.Show()
     End Sub
     Private Sub cmd_woblood_compl_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_woblood_compl.Click
-        Dim fftest As New md_research.fm_rsrch_woblood
-        fftest.Show()
+        Dim window As New md_research.fm_rsrch_woblood
+        window.Show()
     End Sub
 #End Region
 
@@ -292,34 +283,34 @@ Partial Public Class main_FitnessStudy
     ''' md_nutrients and the athlete analyses from md_research.
     ''' </summary>
     Private Sub cmd_athlete_config_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_athlete_config.Click
-        Dim fftest As New md_studies.fm_athlete_config
-        fftest.Show()
+        Dim window As New md_studies.fm_athlete_config
+        window.Show()
     End Sub
 
 #Region "Diet"
     Private Sub cmd_athlete_diets_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_athlete_diets.Click
-        Dim fftest As New md_nutrients.fm_athlete_Diets
-        fftest.Show()
+        Dim window As New md_nutrients.fm_athlete_Diets
+        window.Show()
     End Sub
 
     Private Sub cmd_diet_readings_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_diet_readings.Click
-        Dim fftest As New md_research.fm_rsrch_Dietread
-        fftest.Show()
+        Dim window As New md_research.fm_rsrch_Dietread
+        window.Show()
     End Sub
 
     Private Sub cmd_calories_foodactivty_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_calories_foodactivty.Click
-        Dim fftest As New md_research.fm_rsch_dietcalories
-        fftest.Show()
+        Dim window As New md_research.fm_rsch_dietcalories
+        window.Show()
     End Sub
 
     Private Sub cmd_dietfoodfacts_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_dietfoodfacts.Click
-        Dim fftest As New md_research.fm_rsch_DietFacts
-        fftest.Show()
+        Dim window As New md_research.fm_rsch_DietFacts
+        window.Show()
     End Sub
 
     Private Sub cmd_rs_bloodread_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_bloodread.Click
-        Dim fftest As New md_research.fm_rs_dietblood
-        fftest.Show()
+        Dim window As New md_research.fm_rs_dietblood
+        window.Show()
     End Sub
 
 #End Region
@@ -327,33 +318,33 @@ Partial Public Class main_FitnessStudy
 #Region "Training"
 
     Private Sub cmd_rs_sportdrug_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_sportdrug.Click
-        Dim fftest As New md_research.fm_rs_SportDrug
-        fftest.Show()
+        Dim window As New md_research.fm_rs_SportDrug
+        window.Show()
     End Sub
 
     Private Sub cmd_rs_sportsuppl_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_sportsuppl.Click
-        Dim fftest As New md_research.fm_rs_SportSupl
-        fftest.Show()
+        Dim window As New md_research.fm_rs_SportSupl
+        window.Show()
     End Sub
 
     Private Sub cmd_rs_sportfood_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_sportfood.Click
-        Dim fftest As New md_research.fm_rs_SportFood
-        fftest.Show()
+        Dim window As New md_research.fm_rs_SportFood
+        window.Show()
     End Sub
 
     Private Sub cmd_rs_sportRecup_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_sportRecup.Click
-        Dim fftest As New md_research.fm_rs_SportRecup
-        fftest.Show()
+        Dim window As New md_research.fm_rs_SportRecup
+        window.Show()
     End Sub
 
     Private Sub cmd_rs_sportread_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_sportread.Click
-        Dim fftest As New md_research.fm_rs_SportRead
-        fftest.Show()
+        Dim window As New md_research.fm_rs_SportRead
+        window.Show()
     End Sub
 
     Private Sub cmd_rs_sportblood_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_sportblood.Click
-        Dim fftest As New md_research.fm_rs_sportblood
-        fftest.Show()
+        Dim window As New md_research.fm_rs_sportblood
+        window.Show()
     End Sub
 
 #End Region
@@ -361,33 +352,33 @@ Partial Public Class main_FitnessStudy
 #Region "Fitness"
 
     Private Sub cmd_rs_fitread_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_fitread.Click
-        Dim fftest As New md_research.fm_rs_fitread
-        fftest.Show()
+        Dim window As New md_research.fm_rs_fitread
+        window.Show()
     End Sub
 
     Private Sub cmd_rs_fitrecup_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_fitrecup.Click
-        Dim fftest As New md_research.fm_rs_fitrecup
-        fftest.Show()
+        Dim window As New md_research.fm_rs_fitrecup
+        window.Show()
     End Sub
 
     Private Sub cmd_rs_fitsuppl_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_fitsuppl.Click
-        Dim fftest As New md_research.fm_rs_fitsuppl
-        fftest.Show()
+        Dim window As New md_research.fm_rs_fitsuppl
+        window.Show()
     End Sub
 
     Private Sub cmd_rs_fitfood_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_fitfood.Click
-        Dim fftest As New md_research.fm_rs_fitfood
-        fftest.Show()
+        Dim window As New md_research.fm_rs_fitfood
+        window.Show()
     End Sub
 
     Private Sub cmd_rs_fitdrugs_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_fitdrugs.Click
-        Dim fftest As New md_research.fm_rs_fitdrug
-        fftest.Show()
+        Dim window As New md_research.fm_rs_fitdrug
+        window.Show()
     End Sub
 
     Private Sub cmd_rs_fitblood_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_rs_fitblood.Click
-        Dim fftest As New md_research.fm_rs_fit_blood
-        fftest.Show()
+        Dim window As New md_research.fm_rs_fit_blood
+        window.Show()
     End Sub
 #End Region
 
@@ -406,39 +397,39 @@ Partial Public Class main_FitnessStudy
     ''' shopping lists and shopping events come from md_nutrients.
     ''' </summary>
     Private Sub cmd_countries_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_countries.Click
-        Dim fftest As New md_lookups.fm_countries
-        fftest.Show()
+        Dim window As New md_lookups.fm_countries
+        window.Show()
     End Sub
 
     Private Sub cmd_vendors_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_vendors.Click
-        Dim fftest As New md_nutrients.fm_vendor
-        fftest.Show()
+        Dim window As New md_nutrients.fm_vendor
+        window.Show()
     End Sub
 
     Private Sub cmd_shoppingLists_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_shoppingLists.Click
-        Dim fftest As New md_nutrients.fm_shoplist
-        fftest.Show()
+        Dim window As New md_nutrients.fm_shoplist
+        window.Show()
     End Sub
 
     Private Sub cmd_shopevent_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_shopevent.Click
-        Dim fftest As New md_nutrients.fm_shopevent
-        fftest.Show()
+        Dim window As New md_nutrients.fm_shopevent
+        window.Show()
     End Sub
 
     Private Sub cmd_containers_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_containers.Click
-        Dim fftest As New md_lookups.fm_containers
-        fftest.Show()
+        Dim window As New md_lookups.fm_containers
+        window.Show()
     End Sub
 
     Private Sub cmd_shoplist_prnt_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_shoplist_prnt.Click
         ' The print entries for shopping lists and recipes are viewers, not edit screens; like
         ' the others they are created fresh on every click.
-        Dim fftest As New md_reporting.vwr_shoppinglist
-        fftest.Show()
+        Dim window As New md_reporting.vwr_shoppinglist
+        window.Show()
     End Sub
     Private Sub cmd_prnt_recipes_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_prnt_recipes.Click
-        Dim fftest As New md_reporting.vwr_recipes
-        fftest.Show()
+        Dim window As New md_reporting.vwr_recipes
+        window.Show()
     End Sub
 
 #End Region
@@ -452,21 +443,21 @@ Partial Public Class main_FitnessStudy
     ''' ownerless, modeless window per click, so two clicks give two viewers.
     ''' </summary>
     Private Sub cmd_ws_workout_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_ws_workout.Click
-        Dim fftest As New md_reporting.vwr_woplans
-        fftest.Show()
+        Dim window As New md_reporting.vwr_woplans
+        window.Show()
     End Sub
     Private Sub cmd_ws_maxload_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_ws_maxload.Click
-        Dim fftest As New md_reporting.vwr_maxloadexer
-        fftest.Show()
+        Dim window As New md_reporting.vwr_maxloadexer
+        window.Show()
     End Sub
     Private Sub cmd_ws_supl_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_ws_supl.Click
-        Dim fftest As New md_reporting.vwr_supplements
-        fftest.Show()
+        Dim window As New md_reporting.vwr_supplements
+        window.Show()
     End Sub
 
     Private Sub cmd_workdistance_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_workdistance.Click
-        Dim fftest As New md_woplans.fm_workdistance
-        fftest.Show()
+        Dim window As New md_woplans.fm_workdistance
+        window.Show()
     End Sub
 
     Private Sub cmd_hlp_contents_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_hlp_contents.Click
@@ -475,61 +466,57 @@ Partial Public Class main_FitnessStudy
         Help.ShowHelp(Me, hp_Overviews.HelpNamespace, "C:\Program Files\Common Files\Help\FitnessStudy_Help.chm")
     End Sub
     Private Sub cmd_ws_readings_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_ws_readings.Click
-        Dim fftest As New md_reporting.vwr_readingplans
-        fftest.Show()
+        Dim window As New md_reporting.vwr_readingplans
+        window.Show()
     End Sub
 
     Private Sub cmd_ws_activity_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_ws_activity.Click
-        Dim fftest As New md_reporting.vwr_activityplan
-        fftest.Show()
+        Dim window As New md_reporting.vwr_activityplan
+        window.Show()
     End Sub
     Private Sub cmd_ws_fitness_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_ws_fitness.Click
-        Dim fftest As New md_reporting.vwr_fitplan
-        fftest.Show()
+        Dim window As New md_reporting.vwr_fitplan
+        window.Show()
     End Sub
     Private Sub cmd_ws_training_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_ws_training.Click
-        Dim fftest As New md_reporting.vwr_training
-        fftest.Show()
+        Dim window As New md_reporting.vwr_training
+        window.Show()
     End Sub
 
     Private Sub cmd_nav_mealworksheet_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_nav_mealworksheet.Click
-        Dim fftest As New md_reporting.vwr_mealplan
-        fftest.Show()
+        Dim window As New md_reporting.vwr_mealplan
+        window.Show()
     End Sub
 
 #End Region
 
 
     Private Sub main_FitnessStudy_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim c1p As C1.Win.C1Command.C1DockingTabPage
-
-        ' Index 0 requires C1DockingTab5 to have at least one page; with none, this lookup
-        ' fails during Load.
-        c1p = C1DockingTab5.TabPages(0)
         ' Shows the first page when the window loads, regardless of which page is active in
-        ' the designer.
-        c1p.Show()
+        ' the designer. Index 0 requires C1DockingTab5 to have at least one page; with none,
+        ' this lookup fails during Load.
+        C1DockingTab5.TabPages(0).Show()
     End Sub
 
     Private Sub cmd_read_supplement_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_read_supplement.Click
-        Dim fftest As New md_research.fm_rs_readsupl
-        fftest.Show()
+        Dim window As New md_research.fm_rs_readsupl
+        window.Show()
     End Sub
 
     Private Sub cmd_read_drug_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_read_drug.Click
-        Dim fftest As New md_research.fm_rs_readdrug
-        fftest.Show()
+        Dim window As New md_research.fm_rs_readdrug
+        window.Show()
     End Sub
 
 
     Private Sub cmd_nav_circumstances_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_nav_circumstances.Click
-        Dim fftest As New md_woplans.fm_circumstances
-        fftest.Show()
+        Dim window As New md_woplans.fm_circumstances
+        window.Show()
     End Sub
 
     Private Sub cmd_nav_locations_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_nav_locations.Click
-        Dim fftest As New md_nutrients.fm_locations
-        fftest.Show()
+        Dim window As New md_nutrients.fm_locations
+        window.Show()
     End Sub
 
     ''' <summary>
@@ -537,14 +524,12 @@ Partial Public Class main_FitnessStudy
     ''' bound to its own command and opens its own screen.
     ''' </summary>
     Private Sub cmd_nav_drugclasses_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_nav_drugclasses.Click
-        Dim fftest As New md_lookups.fm_drugclasses
-        fftest.Show()
+        Dim window As New md_lookups.fm_drugclasses
+        window.Show()
     End Sub
 
     Private Sub cmd_about_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_about.Click
-        ' VB names are case-insensitive, so FFTest here and fftest on the next line are the
-        ' same variable; changing the case of one spelling changes nothing.
-        Dim FFTest As New fm_about
-        fftest.Show()
+        Dim window As New fm_about
+        window.Show()
     End Sub
 End Class
