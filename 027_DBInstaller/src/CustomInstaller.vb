@@ -2,6 +2,7 @@ Option Strict On
 
 Imports System.Windows.Forms
 Imports System.ComponentModel
+Imports System.Text.RegularExpressions
 
 Public Class CustomInstaller : Inherits SqlDatabaseInstaller.SqlDbInstaller
 
@@ -54,11 +55,10 @@ Public Class CustomInstaller : Inherits SqlDatabaseInstaller.SqlDbInstaller
     '  A string array containing the SQL commands that should be executed to install the required objects to the assigned database.
     '</Returns>
     Protected Overrides Function GetDatabaseInstallScript() As String()
-        ' "GO" is a client-side batch separator, not T-SQL, so it becomes ";" before the script is
-        ' split into separate commands.
+        ' "GO" is a client-side batch separator, not T-SQL, so the script is split into separate
+        ' commands at each line that holds only "GO".
         Dim install As String = LoadManifestResource("DBInstaller.dbinstall.sql")
-        install = install.Replace("GO", ";")
-        Return install.Split(";"c)
+        Return Regex.Split(install, "^\s*GO\s*$", RegexOptions.Multiline)
     End Function
 
 	Protected Overrides Function GetDatabaseCreationScript() As String()
@@ -75,15 +75,16 @@ Public Class CustomInstaller : Inherits SqlDatabaseInstaller.SqlDbInstaller
         ' continuing.
         Dim result As String() = Nothing
 
-        Dim backupDialog As BackupForm = New BackupForm
-        If backupDialog.ShowDialog() = DialogResult.OK Then
-            ' The backup script is returned as one command and is not split on GO.
-            result = New String(0) {}
-            result(0) = MyBase.LoadManifestResource("DBInstaller.dbuninstall.sql")
-            ' {1} receives the path with each single quote doubled, so it stays a single T-SQL
-            ' string literal.
-            result(0) = String.Format(result(0), DatabaseName, backupDialog.BackupFile.Replace("'", "''"))
-        End If
+        Using backupDialog As BackupForm = New BackupForm
+            If backupDialog.ShowDialog() = DialogResult.OK Then
+                ' The backup script is returned as one command and is not split on GO.
+                result = New String(0) {}
+                result(0) = MyBase.LoadManifestResource("DBInstaller.dbuninstall.sql")
+                ' {1} receives the path with each single quote doubled, so it stays a single T-SQL
+                ' string literal.
+                result(0) = String.Format(result(0), DatabaseName, backupDialog.BackupFile.Replace("'", "''"))
+            End If
+        End Using
 
         Return result
     End Function
