@@ -86,8 +86,10 @@ Public MustInherit Class SqlDbInstaller
                 ' Each array element is sent as its own batch, so a script must not span elements.
                 ' A Nothing array throws here.
                 For Each sqlScript In createDbScript
-                    sqlcmd = New SqlCommand(sqlScript.Trim, sqlConn)
-                    sqlcmd.ExecuteNonQuery()
+                    If sqlScript.Trim.Length > 0 Then
+                        sqlcmd = New SqlCommand(sqlScript.Trim, sqlConn)
+                        sqlcmd.ExecuteNonQuery()
+                    End If
                 Next
             Finally
                 sqlConn.Close()
