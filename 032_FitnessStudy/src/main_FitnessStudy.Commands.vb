@@ -463,7 +463,7 @@ Partial Public Class main_FitnessStudy
     Private Sub cmd_hlp_contents_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_hlp_contents.Click
         ' The help file shown is whatever hp_Overviews.HelpNamespace holds; passing Me makes
         ' this window the parent of the help viewer.
-        Help.ShowHelp(Me, hp_Overviews.HelpNamespace, "C:\Program Files\Common Files\Help\FitnessStudy_Help.chm")
+        Help.ShowHelp(Me, hp_Overviews.HelpNamespace, HelpNavigator.TableOfContents)
     End Sub
     Private Sub cmd_ws_readings_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles cmd_ws_readings.Click
         Dim window As New md_reporting.vwr_readingplans
