@@ -66,8 +66,7 @@ Public Class CustomInstaller : Inherits SqlDatabaseInstaller.SqlDbInstaller
 		' {0} receives DatabaseName; any other brace in the script must be doubled or
 		' String.Format throws.
 		create = String.Format(create, DatabaseName)
-		create = create.Replace("GO", ";")
-		Return create.Split(";"c)
+		Return Regex.Split(create, "^\s*GO\s*$", RegexOptions.Multiline)
 	End Function
 
     Protected Overrides Function GetDatabaseBackupScript() As String()
@@ -99,8 +98,7 @@ Public Class CustomInstaller : Inherits SqlDatabaseInstaller.SqlDbInstaller
 	Protected Overrides Function GetDatabaseDropScript() As String()
 		Dim uninstall As String = MyBase.LoadManifestResource("DBInstaller.dbdrop.sql")
 		uninstall = String.Format(uninstall, DatabaseName)
-        uninstall = uninstall.Replace("GO", ";")
-		Return uninstall.Split(";"c)
+		Return Regex.Split(uninstall, "^\s*GO\s*$", RegexOptions.Multiline)
 	End Function
 
 End Class
