@@ -239,8 +239,7 @@ public class IngredientCookMethodsRow {
       // num-1 + 1 is simply num; for 3 child rows the array has 3 slots and the loop runs index 0
       // through 2.
       IngredientFactsRow[] rowArray = new IngredientFactsRow[num-1 + 1];
-      int num2 = num-1;
-      for (int index = 0; index <= num2; index++) {
+      for (int index = 0; index <= num-1; index++) {
         rowArray[index] = new IngredientFactsRow(childRows[index]);
       }
       return rowArray;
@@ -258,8 +257,7 @@ public class IngredientCookMethodsRow {
       C1.Data.C1DataRow[] childRows = this._c1DataRow.GetChildRows("IngredientCookMethods - Nutr_DailyValue");
       int num = childRows.Length;
       Nutr_DailyValueRow[] rowArray = new Nutr_DailyValueRow[num-1 + 1];
-      int num2 = num-1;
-      for (int index = 0; index <= num2; index++) {
+      for (int index = 0; index <= num-1; index++) {
         rowArray[index] = new Nutr_DailyValueRow(childRows[index]);
       }
       return rowArray;

@@ -179,8 +179,7 @@ public class IngredientsRow {
       C1.Data.C1DataRow[] childRows = this._c1DataRow.GetChildRows("Ingredients - Nutr_Ingredient_info");
       int num = childRows.Length;
       Nutr_Ingredient_infoRow[] rowArray = new Nutr_Ingredient_infoRow[num-1 + 1];
-      int num2 = num-1;
-      for (int index = 0; index <= num2; index++) {
+      for (int index = 0; index <= num-1; index++) {
         rowArray[index] = new Nutr_Ingredient_infoRow(childRows[index]);
       }
       return rowArray;
@@ -194,8 +193,7 @@ public class IngredientsRow {
       C1.Data.C1DataRow[] childRows = this._c1DataRow.GetChildRows("Ingredients - FoodElements");
       int num = childRows.Length;
       FoodElementsRow[] rowArray = new FoodElementsRow[num-1 + 1];
-      int num2 = num-1;
-      for (int index = 0; index <= num2; index++) {
+      for (int index = 0; index <= num-1; index++) {
         rowArray[index] = new FoodElementsRow(childRows[index]);
       }
       return rowArray;
@@ -213,8 +211,7 @@ public class IngredientsRow {
       C1.Data.C1DataRow[] childRows = this._c1DataRow.GetChildRows("Ingredients - FoodImages");
       int num = childRows.Length;
       FoodImagesRow[] rowArray = new FoodImagesRow[num-1 + 1];
-      int num2 = num-1;
-      for (int index = 0; index <= num2; index++) {
+      for (int index = 0; index <= num-1; index++) {
         rowArray[index] = new FoodImagesRow(childRows[index]);
       }
       return rowArray;
@@ -228,8 +225,7 @@ public class IngredientsRow {
       C1.Data.C1DataRow[] childRows = this._c1DataRow.GetChildRows("Ingredients - Nutr_FoodItemInfo");
       int num = childRows.Length;
       Nutr_FoodItemInfoRow[] rowArray = new Nutr_FoodItemInfoRow[num-1 + 1];
-      int num2 = num-1;
-      for (int index = 0; index <= num2; index++) {
+      for (int index = 0; index <= num-1; index++) {
         rowArray[index] = new Nutr_FoodItemInfoRow(childRows[index]);
       }
       return rowArray;
@@ -247,8 +243,7 @@ public class IngredientsRow {
       C1.Data.C1DataRow[] childRows = this._c1DataRow.GetChildRows("Ingredients - IngredientCookMethods");
       int num = childRows.Length;
       IngredientCookMethodsRow[] rowArray = new IngredientCookMethodsRow[num-1 + 1];
-      int num2 = num-1;
-      for (int index = 0; index <= num2; index++) {
+      for (int index = 0; index <= num-1; index++) {
         rowArray[index] = new IngredientCookMethodsRow(childRows[index]);
       }
       return rowArray;
